@@ -1,0 +1,60 @@
+Partial Class LashdForm
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents LASPh1xxTxt As Module1.TextBoxEx
+	Public WithEvents LASPh1yxTxt As Module1.TextBoxEx
+	Public WithEvents LASPh2xxTxt As Module1.TextBoxEx
+	Public WithEvents LASPh2yxTxt As Module1.TextBoxEx
+	Public WithEvents _Label11_28 As System.Windows.Forms.Label
+	Public WithEvents _Label11_27 As System.Windows.Forms.Label
+	Public WithEvents _Label11_26 As System.Windows.Forms.Label
+	Public WithEvents _Label11_25 As System.Windows.Forms.Label
+	Public WithEvents _Frame18_1 As System.Windows.Forms.GroupBox
+	Public WithEvents LASXpbp2yxTxt As Module1.TextBoxEx
+	Public WithEvents LASXpbp2xxTxt As Module1.TextBoxEx
+	Public WithEvents LASXpbp1yxTxt As Module1.TextBoxEx
+	Public WithEvents LASXpbp1xxTxt As Module1.TextBoxEx
+	Public WithEvents _Label11_20 As System.Windows.Forms.Label
+	Public WithEvents _Label11_19 As System.Windows.Forms.Label
+	Public WithEvents _Label11_18 As System.Windows.Forms.Label
+	Public WithEvents _Label11_17 As System.Windows.Forms.Label
+	Public WithEvents _Frame18_0 As System.Windows.Forms.GroupBox
+	Public WithEvents _LASAgsxOpt_0 As Module1.RadioButtonEx
+	Public WithEvents _LASAgsxOpt_1 As Module1.RadioButtonEx
+	Public WithEvents _Frame17_7 As System.Windows.Forms.GroupBox
+	Public WithEvents _LASNcfxOpt_0 As Module1.RadioButtonEx
+	Public WithEvents _LASNcfxOpt_1 As Module1.RadioButtonEx
+	Public WithEvents _Frame17_6 As System.Windows.Forms.GroupBox
+	Public WithEvents LASWhyxTxt As Module1.TextBoxEx
+	Public WithEvents LASIduxTxt As Module1.TextBoxEx
+	Public WithEvents LASHedxTxt As Module1.TextBoxEx
+	Public WithEvents LASZatxCmb As Module1.ComboBoxEx
+	Public WithEvents LASVrpxTxt As Module1.TextBoxEx
+	Public WithEvents LASMcsxTxt As Module1.TextBoxEx
+	Public WithEvents _LASZacxOpt_0 As Module1.RadioButtonEx
+	Public WithEvents _LASZacxOpt_1 As Module1.RadioButtonEx
+	Public WithEvents _Frame17_3 As System.Windows.Forms.GroupBox
+	Public WithEvents _LASAlcxOpt_0 As Module1.RadioButtonEx
+	Public WithEvents _LASAlcxOpt_1 As Module1.RadioButtonEx
+	Public WithEvents _Frame17_2 As System.Windows.Forms.GroupBox
+	Public WithEvents _LASClcxOpt_0 As Module1.RadioButtonEx
+	Public WithEvents _LASClcxOpt_1 As Module1.RadioButtonEx
+	Public WithEvents _Frame17_1 As System.Windows.Forms.GroupBox
+	Public WithEvents _LASWnoxOpt_0 As Module1.RadioButtonEx
+	Public WithEvents _LASWnoxOpt_1 As Module1.RadioButtonEx
+	Public WithEvents _Frame17_0 As System.Windows.Forms.GroupBox
+	Public WithEvents _Label11_0 As System.Windows.Forms.Label
+	Public WithEvents _Label11_16 As System.Windows.Forms.Label
+	Public WithEvents _Label11_15 As System.Windows.Forms.Label
+	Public WithEvents _Label11_14 As System.Windows.Forms.Label
+	Public WithEvents _Label11_13 As System.Windows.Forms.Label
+	Public WithEvents _Label11_12 As System.Windows.Forms.Label
+	Public WithEvents _Label11_11 As System.Windows.Forms.Label
+	Public WithEvents BasePicLaser As System.Windows.Forms.Panel
+	Public WithEvents NonDataLbl As System.Windows.Forms.Label
+    Public WithEvents Frame17 As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents Frame18 As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents LASAgsxOpt As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents LASAlcxOpt As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+#End Region
+End Class

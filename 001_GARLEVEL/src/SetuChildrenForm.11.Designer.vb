@@ -1,0 +1,39 @@
+Partial Class SetuChildrenForm
+	Inherits System.Windows.Forms.Form
+	Public WithEvents SelectThnxLbl As System.Windows.Forms.Label
+	Public WithEvents _Label2_2 As System.Windows.Forms.Label
+	Public WithEvents SelectMtlxLbl As System.Windows.Forms.Label
+	Public WithEvents _Label2_1 As System.Windows.Forms.Label
+	Public WithEvents SelectLascrmkLbl As System.Windows.Forms.Label
+	Public WithEvents _Label2_0 As System.Windows.Forms.Label
+	Public WithEvents NonDataLbl As System.Windows.Forms.Label
+    Public WithEvents CUTapproachxOpt As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents CUTwnozinfxOpt As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents CpiasDetailBtn As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+	Public WithEvents Cproc4DetailBtn As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents DECFromValue1Lbl As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents DECFromValue2Lbl As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents DECFromValue3Lbl As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents DECFromValue4Lbl As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents DECchekx0Opt As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents DECchekx1Opt As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents DECmax1xTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents DECmax2xTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents DECmax3xTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents DECmax4xTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents DECtype1xCmb As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents DECtype2xCmb As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents DECtype3xCmb As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents DECtype4xCmb As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents DECtype5xCmb As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents EGEAnlxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGEDutxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGEFrqxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGEGkdxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGEGpsxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGEOutxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGERdsxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGERdtxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGERfqxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents EGERspxTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+End Class

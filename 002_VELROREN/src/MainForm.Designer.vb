@@ -1,0 +1,54 @@
+Partial Friend Class MainForm
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで生成されたコード "
+    Public WithEvents PNHSeaRangeCmb As System.Windows.Forms.ComboBox
+    Public WithEvents PNHAllDspBtn As System.Windows.Forms.Button
+    Public WithEvents KanrenBtn As System.Windows.Forms.Button
+    Public WithEvents SituationBtn As System.Windows.Forms.Button
+    Public WithEvents ShapeImg As System.Windows.Forms.PictureBox
+    Public WithEvents TxtPNHtnmk As Module1.TextBoxEx
+    Public WithEvents CmbPNHuses1x As Module1.ComboBoxEx
+    Public WithEvents CmbPNHuses2x As Module1.ComboBoxEx
+    Public WithEvents CmbPNHuses3x As Module1.ComboBoxEx
+    Public WithEvents CmbPNHuses4x As Module1.ComboBoxEx
+    Public WithEvents CmbPNHshasbcdx As Module1.ComboBoxEx
+    Public WithEvents CmbPNHkidx As Module1.ComboBoxEx
+    Public WithEvents TxtPNHtlcmtx As Module1.TextBoxEx
+    Public WithEvents _OptPNHectlswx_0 As Module1.RadioButtonEx
+    Public WithEvents _OptPNHectlswx_1 As Module1.RadioButtonEx
+    Public WithEvents _Frame3_1 As System.Windows.Forms.GroupBox
+    Public WithEvents TxtPNHudclmcdx As Module1.TextBoxEx
+    Public WithEvents CmbPNHrszx As Module1.ComboBoxEx
+    Public WithEvents CmbPNHshapex As Module1.ComboBoxEx
+    Public WithEvents TxtPNHsltnmx As Module1.TextBoxEx
+    Public WithEvents _OptPNHairbswx_1 As Module1.RadioButtonEx
+    Public WithEvents _OptPNHairbswx_0 As Module1.RadioButtonEx
+    Public WithEvents _Frame3_0 As System.Windows.Forms.GroupBox
+    Public WithEvents TxtPNHtlangx As Module1.TextBoxEx
+    Public WithEvents TxtPNHaxspedx As Module1.TextBoxEx
+    Public WithEvents TxtPNHrsgx As Module1.TextBoxEx
+    Public WithEvents TxtPNHysgx As Module1.TextBoxEx
+    Public WithEvents TxtPNHvipmcdx As Module1.TextBoxEx
+    Public WithEvents TxtPNHxsgx As Module1.TextBoxEx
+    Public WithEvents TxtSPTprojhtx As Module1.TextBoxEx
+    Public WithEvents PNHysgxCmb As Module1.ComboBoxEx
+    Public WithEvents _Label7_0 As System.Windows.Forms.Label
+    Public WithEvents _Label3_0 As System.Windows.Forms.Label
+    Public WithEvents _Label11_0 As System.Windows.Forms.Label
+    Public WithEvents _Label2_19 As System.Windows.Forms.Label
+    Public WithEvents _Label3_18 As System.Windows.Forms.Label
+    Public WithEvents _Label4_17 As System.Windows.Forms.Label
+    Public WithEvents PNHtlangxLbl As System.Windows.Forms.Label
+    Public WithEvents _Label6_15 As System.Windows.Forms.Label
+    Public WithEvents _Label7_14 As System.Windows.Forms.Label
+    Public WithEvents _Label8_13 As System.Windows.Forms.Label
+    Public WithEvents _Label9_12 As System.Windows.Forms.Label
+    Public WithEvents _Label10_11 As System.Windows.Forms.Label
+    Public WithEvents PNHxsgxLbl As System.Windows.Forms.Label
+    Public WithEvents PNHysgxLbl As System.Windows.Forms.Label
+    Public WithEvents PNHrsgxLbl As System.Windows.Forms.Label
+    Public WithEvents _Label15_6 As System.Windows.Forms.Label
+    Public WithEvents _Label16_5 As System.Windows.Forms.Label
+    Public WithEvents _Label18_3 As System.Windows.Forms.Label
+#End Region 
+End Class
