@@ -1,0 +1,15 @@
+# Sourced: `source scripts/env.sh`. Sets the environment the programs and tests run with, and writes
+# the registry file (read by the advapi32 stand-in) for the run folder run/; `winreg DIR` rewrites it for DIR.
+ROOT=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
+export ROOT ODBCINI=$ROOT/db/odbc.ini MONO_IOMAP=all WINREG_FILE=$ROOT/.db/winreg.ini
+winreg() {
+  local dir key
+  dir=$(realpath -m "$1")
+  mkdir -p "$(dirname "$WINREG_FILE")"
+  for key in CYDABEXNetwork GaldaVia; do
+    printf '[HKEY_LOCAL_MACHINE\\SOFTWARE\\%s\\COMMON\\SystemInformation]\n' "$key"
+    printf '%s\n' SQLUserName=mcnuser SQLUserPassword=mcnpass MeasureUnit=metric "ASISSystemRoot=$dir" \
+      "ParentComputerRoot=$dir" SIUnits=OFF Language=English ''
+  done >"$WINREG_FILE"
+}
+winreg "$ROOT/run"

@@ -1,0 +1,120 @@
+' Test harness shared by both test projects: one thread that owns every form of the program (the
+' programs' default form instances are per thread), replies to the modal dialogs the program opens,
+' and direct access to the database for the rows a test inserts and checks.
+Imports System.Data.Odbc
+Imports System.Reflection
+Imports System.Threading
+
+Friend Module Ui
+    Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private UiThread As Thread
+    Private ReadOnly Handled As New HashSet(Of Form)
+    ''' <summary>Replies for the next modal dialogs, in order: a DialogResult closes one, an Action(Of Form) drives it.</summary>
+    Friend ReadOnly Replies As New Queue(Of Object)
+    ''' <summary>Texts of the message boxes shown so far.</summary>
+    Friend ReadOnly Messages As New List(Of String)
+
+    ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
+    Friend Sub Run(body As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(AddressOf Serve) With {.IsBackground = True}
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim err As Exception = Nothing
+        Using done As New ManualResetEventSlim()
+            Work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             err = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If err IsNot Nothing Then ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
+    End Sub
+
+    Private Sub Serve()
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 40}
+        AddHandler t.Tick, AddressOf Answer
+        t.Start()
+        For Each a In Work.GetConsumingEnumerable()
+            a()
+        Next
+    End Sub
+
+    ''' <summary>Processes pending window messages.</summary>
+    Friend Sub Pump()
+        For i = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    Private Sub Answer(sender As Object, e As EventArgs)
+        Dim top As Form = Nothing
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible AndAlso Not Handled.Contains(f) Then top = f
+        Next
+        If top Is Nothing Then Return
+        Handled.Add(top)
+        Dim text = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(top)))
+        Dim reply As Object = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.OK)
+        If TypeOf reply Is Action(Of Form) Then
+            DirectCast(reply, Action(Of Form))(top)
+        Else
+            top.DialogResult = DirectCast(reply, DialogResult)
+        End If
+    End Sub
+
+
+Friend Module Db
+    Friend Function Open(Optional dsn As String = "MASINF") As OdbcConnection
+        Dim c As New OdbcConnection("DSN=" & dsn & ";UID=mcnuser;PWD=mcnpass")
+        c.Open()
+        Return c
+    End Function
+
+    ''' <summary>Runs a statement with ? placeholders on the given DSN.</summary>
+    Friend Function Exec(sql As String, ParamArray values() As Object) As Integer
+        Using c = Open(), cmd = Command(c, sql, values)
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Friend Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Using c = Open(), cmd = Command(c, sql, values)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Function Command(c As OdbcConnection, sql As String, values() As Object) As OdbcCommand
+        Dim cmd As New OdbcCommand(sql, c)
+        For Each v In values
+            cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, v)
+        Next
+        Return cmd
+    End Function
+
+    ''' <summary>Deletes every row of every table of the three databases.</summary>
+    Friend Sub Reset()
+        For Each dsn In {"MASINF", "PRCMNG", "PRDINF"}
+            Using c = Open(dsn)
+                Dim tables As New List(Of String)
+                Using cmd As New OdbcCommand("show tables", c), r = cmd.ExecuteReader()
+                    While r.Read()
+                        tables.Add(r.GetString(0))
+                    End While
+                End Using
+                For Each t In tables
+                    Using cmd As New OdbcCommand("delete from " & t, c)
+                        cmd.ExecuteNonQuery()
+                    End Using
+                Next
+            End Using
+        Next
+    End Sub
+End Module
