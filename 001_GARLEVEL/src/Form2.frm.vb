@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
-Imports RDO = RDO
+Imports RDO
 Partial Friend Class CopyForm
 	Inherits System.Windows.Forms.Form
 	

@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Imports rdo = RDO
+Imports RDO
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
