@@ -222,7 +222,7 @@ Err_Rtn:
 		
 		M_File.Text = MyLoadResString(hLib, 17)
 		B_Add.Text = MyLoadResString(hLib, 18)
-		B_Add_AMADA.Text = MyLoadResString(hLib, 28)
+		B_Add_FENVILIN.Text = MyLoadResString(hLib, 28)
 		B_Add_PDL.Text = MyLoadResString(hLib, 29)
 		B_Add_MACHINE_D.Text = MyLoadResString(hLib, 30)
 		B_Chg.Text = MyLoadResString(hLib, 19)

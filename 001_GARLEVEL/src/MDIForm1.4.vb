@@ -5,9 +5,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Friend Class MDIForm1
 	Inherits System.Windows.Forms.Form
 
-	Private Declare Function BrirevanL_SharePrmDlg Lib "L_SharePrm.dll" (ByRef mcn_name As String, ByVal mcn_type As Integer) As Integer
-	Private Declare Function SMmIjpInfDlg Lib "SDDIJP.dll" (ByRef mcn_name As String) As Integer
-	Private Declare Function SMmMjcInfDlg Lib "SDDMJC.dll" (ByRef mcn_name As String) As Integer
 	
 	''' <summary>
 	''' Restores the four menu items from the last MenuEnabledSave. If Save never ran, all four come

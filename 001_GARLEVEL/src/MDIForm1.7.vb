@@ -134,7 +134,7 @@ Friend Partial Class MDIForm1
 
     End Function
 
-    Public Sub B_Add_AMADA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles B_Add_AMADA.Click
+    Public Sub B_Add_FENVILIN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles B_Add_FENVILIN.Click
         ' 2004.11.25 start
         Dim w_node As System.Windows.Forms.TreeNode
         ' 2004.11.25 end
