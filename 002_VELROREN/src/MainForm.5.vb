@@ -30,7 +30,7 @@ Partial Friend Class MainForm
 			b_KI.Width = i_KIInfo.Chars(k).dspWidth
 			b_KI.Weight = i_KIInfo.Chars(k).dspWeight
 			b_KI.Escapement = i_KIInfo.Chars(k).dspAng
-			b_font = New Font(New String(b_KI.LGFont.lfFaceName), b_KI.Width / 10, GraphicsUnit.Point)
+			b_font = New Font(New String(b_KI.LGFont.lfFaceName), CSng(b_KI.Width / 10), GraphicsUnit.Point)
 			b_brush = New SolidBrush(System.Drawing.Color.FromArgb(i_KIInfo.CharColor Or &HFFFF00FF))
 			ObjGrp.DrawString(Trim(New String(i_KIInfo.Chars(k).Word)), b_font, b_brush, CSng(i_KIInfo.Chars(k).dspX / 15), CSng(i_KIInfo.Chars(k).dspY / 15))
 		Next 

@@ -197,14 +197,6 @@ Partial Friend Class MainForm
 	''' 180 degrees becomes 3.14159 radians instead of 3.1415927.
 	''' </summary>
 	Private Const PAI As Double = 3.14159
-	Private Const EPS As Double = 1.0E-03
 	
-	
-	''' <summary>
-	''' A Declare without Ansi or Unicode marshals strings as ANSI, and ByRef lets the callee's
-	''' string be copied back to the caller. The DLL is loaded on the first call, so a missing
-	''' AsisVer.dll raises DllNotFoundException only then, not when the form loads.
-	''' </summary>
-	Private Declare Sub PclShowVersion Lib "AsisVer.dll" (ByVal app_type As Integer, ByRef ipszVersionFileName As String)
 	
 End Class
