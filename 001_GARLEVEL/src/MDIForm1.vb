@@ -133,6 +133,10 @@ Imports System.Runtime.InteropServices
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
 		MyBase.New()
 		InitializeComponent()
+		' The toolbar's buttons were held in its lost OcxState: separators at 1 and 5.
+		For Each key As String In New String() {"", "ADD", "CHG", "DEL", "", "CPY"}
+			Toolbar1.Buttons.Add(key, key)
+		Next
 	End Sub
 	
 	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)

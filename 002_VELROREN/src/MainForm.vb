@@ -14,6 +14,10 @@ Partial Friend Class MainForm
 		MyBase.New()
 		'この呼び出しは、Windows フォーム デザイナで必要です。
 		InitializeComponent()
+		' The toolbar's buttons were held in its lost OcxState: separators at 1 and 5.
+		For Each key As String In New String() {"", "ADD", "CHG", "DEL", "", "PRT"}
+			Toolbar1.Buttons.Add(key, key)
+		Next
 	End Sub
 	
 	'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
