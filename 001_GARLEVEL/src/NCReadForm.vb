@@ -8,11 +8,11 @@ Friend Class NCReadForm
 
     Private Const FILE_SIZE_AMNC As Integer = 127200
 
-    Private Declare Function BrirevanJkf_FS16 Lib "BrirevanJkf.dll" (ByRef lpszJkfFileName As String) As Short
-    Private Declare Function BrirevanJkf_AMNC Lib "BrirevanJkf.dll" (ByRef lpszJkfFileName As String) As Short
-    Private Declare Function BrirevanJkf_AMNC_F Lib "BrirevanJkf.dll" (ByRef lpszJkfFileName As String) As Short
-    Private Declare Function BrirevanJkf_AMNC_F_JKA Lib "BrirevanJkf.dll" (ByRef lpszJkfFileName As String) As Short
-    Private Declare Function BrirevanJkf_AMNC_F_JKAX Lib "BrirevanJkf2.dll" (ByRef lpszJkfFileName As String) As Short
+    Private Declare Function BrirevanJkf_FS16 Lib "BrirevanJkf.dll" (ByVal lpszJkfFileName As String) As Short
+    Private Declare Function BrirevanJkf_AMNC Lib "BrirevanJkf.dll" (ByVal lpszJkfFileName As String) As Short
+    Private Declare Function BrirevanJkf_AMNC_F Lib "BrirevanJkf.dll" (ByVal lpszJkfFileName As String) As Short
+    Private Declare Function BrirevanJkf_AMNC_F_JKA Lib "BrirevanJkf.dll" (ByVal lpszJkfFileName As String) As Short
+    Private Declare Function BrirevanJkf_AMNC_F_JKAX Lib "BrirevanJkf2.dll" (ByVal lpszJkfFileName As String) As Short
 
     ''' <summary>
     ''' Appends a backslash only if the trimmed path lacks one; a blank path returns "". Example:

@@ -208,22 +208,22 @@ Partial Friend Class MainForm
 		ImageShapeList.Images.Clear()
 		' The order and key set differ from ShapexImageList, so positions in the two lists do not
 		' match. Keys NONE, CP, SP, SE and IT all use picture 544.
-		ImageShapeList.Images.Add("NONE", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 544), System.IntPtr))) '横用 none
-		ImageShapeList.Images.Add("RO", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 547), System.IntPtr))) '横用 角 正方形
-		ImageShapeList.Images.Add("SQ", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 550), System.IntPtr))) '横用 正方形
-		ImageShapeList.Images.Add("OB", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 545), System.IntPtr))) '横用 楕円
-		ImageShapeList.Images.Add("RE", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 546), System.IntPtr))) '横用 角 長方形
-		ImageShapeList.Images.Add("CP", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 544), System.IntPtr))) '横用 R&P
-		ImageShapeList.Images.Add("DD", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 542), System.IntPtr))) '横用
-		ImageShapeList.Images.Add("SD", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 549), System.IntPtr))) '横用
-		ImageShapeList.Images.Add("BR", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 540), System.IntPtr))) '横用
-		ImageShapeList.Images.Add("RR", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 548), System.IntPtr))) '横用
-		ImageShapeList.Images.Add("SP", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 544), System.IntPtr))) '横用 正方形パンチ
-		ImageShapeList.Images.Add("TP", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 551), System.IntPtr))) '横用 正方形
-		ImageShapeList.Images.Add("SE", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 544), System.IntPtr))) '横用
-		ImageShapeList.Images.Add("KI", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 543), System.IntPtr))) '横用
-		ImageShapeList.Images.Add("CR", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 541), System.IntPtr))) '横用
-		ImageShapeList.Images.Add("TR", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 552), System.IntPtr))) '横用
-		ImageShapeList.Images.Add("IT", System.Drawing.Image.FromHbitmap(CType(LoadBitmap(hLib, 544), System.IntPtr))) '横用 inlay T
+		ImageShapeList.Images.Add("NONE", MyLoadResPicture(Me.Handle.ToInt32, hLib, 544)) '横用 none
+		ImageShapeList.Images.Add("RO", MyLoadResPicture(Me.Handle.ToInt32, hLib, 547)) '横用 角 正方形
+		ImageShapeList.Images.Add("SQ", MyLoadResPicture(Me.Handle.ToInt32, hLib, 550)) '横用 正方形
+		ImageShapeList.Images.Add("OB", MyLoadResPicture(Me.Handle.ToInt32, hLib, 545)) '横用 楕円
+		ImageShapeList.Images.Add("RE", MyLoadResPicture(Me.Handle.ToInt32, hLib, 546)) '横用 角 長方形
+		ImageShapeList.Images.Add("CP", MyLoadResPicture(Me.Handle.ToInt32, hLib, 544)) '横用 R&P
+		ImageShapeList.Images.Add("DD", MyLoadResPicture(Me.Handle.ToInt32, hLib, 542)) '横用
+		ImageShapeList.Images.Add("SD", MyLoadResPicture(Me.Handle.ToInt32, hLib, 549)) '横用
+		ImageShapeList.Images.Add("BR", MyLoadResPicture(Me.Handle.ToInt32, hLib, 540)) '横用
+		ImageShapeList.Images.Add("RR", MyLoadResPicture(Me.Handle.ToInt32, hLib, 548)) '横用
+		ImageShapeList.Images.Add("SP", MyLoadResPicture(Me.Handle.ToInt32, hLib, 544)) '横用 正方形パンチ
+		ImageShapeList.Images.Add("TP", MyLoadResPicture(Me.Handle.ToInt32, hLib, 551)) '横用 正方形
+		ImageShapeList.Images.Add("SE", MyLoadResPicture(Me.Handle.ToInt32, hLib, 544)) '横用
+		ImageShapeList.Images.Add("KI", MyLoadResPicture(Me.Handle.ToInt32, hLib, 543)) '横用
+		ImageShapeList.Images.Add("CR", MyLoadResPicture(Me.Handle.ToInt32, hLib, 541)) '横用
+		ImageShapeList.Images.Add("TR", MyLoadResPicture(Me.Handle.ToInt32, hLib, 552)) '横用
+		ImageShapeList.Images.Add("IT", MyLoadResPicture(Me.Handle.ToInt32, hLib, 544)) '横用 inlay T
 	End Sub
 End Class

@@ -195,6 +195,7 @@ Module Module1
     ''' lpBitmapName is declared Integer so a numeric resource ID can be passed in place of a name.
     ''' </summary>
     Public Declare Function LoadBitmap Lib "user32" Alias "LoadBitmapA" (ByVal hInstance As Integer, ByVal lpBitmapName As Integer) As Integer
+    Private Declare Function GetBitmapFile Lib "user32" Alias "GetBitmapFileA" (ByVal hBitmap As Integer, ByVal lpBuffer As String, ByVal nBufferMax As Integer) As Integer
     Private Declare Function SetClipboardData Lib "user32" (ByVal wFormat As Integer, ByVal hMem As Integer) As Integer
     Private Declare Function EmptyClipboard Lib "user32" () As Integer
     Private Declare Function CloseClipboard Lib "user32" () As Integer
@@ -371,8 +372,8 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' Turns a bitmap resource into an Image by passing it through the clipboard with format 2
-    ''' (CF_BITMAP). Whatever the clipboard held before is replaced.
+    ''' Turns a bitmap resource into an Image read from the file behind its handle (GetBitmapFile);
+    ''' the clipboard calls with format 2 (CF_BITMAP) are kept from the Windows version.
     ''' </summary>
     Public Function MyLoadResPicture(ByRef i_hwnd As Integer, ByRef i_hinstance As Integer, ByRef i_res_id As Integer) As System.Drawing.Image
 
@@ -392,7 +393,9 @@ RetryLoad:
         res = CloseClipboard()
 
         'クリップボードからpictureオブジェクトを取得
-        MyLoadResPicture = My.Computer.Clipboard.GetImage()
+        Dim BmpFile As String : BmpFile = Space(260)
+        res = GetBitmapFile(Bhd, BmpFile, 260)
+        MyLoadResPicture = System.Drawing.Image.FromFile(Left(BmpFile, res))
 
         res = DeleteObject(Bhd)
 
