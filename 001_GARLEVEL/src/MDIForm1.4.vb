@@ -56,7 +56,7 @@ Partial Friend Class MDIForm1
         End If
 
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("NCTVIP.BMP", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("NCTVIP.BMP", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         FName = ASISRootDir + "BITMAP\APELIO.BMP"
         If Trim(Dir(FName, vbNormal)) = "" Then
@@ -64,7 +64,7 @@ Partial Friend Class MDIForm1
             GoTo L1
         End If
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("APELIO.BMP", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("APELIO.BMP", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         FName = ASISRootDir + "BITMAP\LASER.BMP"
         If Trim(Dir(FName, vbNormal)) = "" Then
@@ -72,7 +72,7 @@ Partial Friend Class MDIForm1
             GoTo L1
         End If
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("LASER.BMP", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("LASER.BMP", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         FName = ASISRootDir + "BITMAP\WC_BEND.BMP"
         If Trim(Dir(FName, vbNormal)) = "" Then
@@ -80,7 +80,7 @@ Partial Friend Class MDIForm1
             GoTo L1
         End If
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("WC_BEND.BMP", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("WC_BEND.BMP", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         FName = ASISRootDir + "BITMAP\ANOTHER.BMP"
         If Trim(Dir(FName, vbNormal)) = "" Then
@@ -88,7 +88,7 @@ Partial Friend Class MDIForm1
             GoTo L1
         End If
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("ANOTHER.BMP", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("ANOTHER.BMP", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         FName = ASISRootDir + "BITMAP\ANOTHER2.BMP"
         If Trim(Dir(FName, vbNormal)) = "" Then
@@ -96,7 +96,7 @@ Partial Friend Class MDIForm1
             GoTo L1
         End If
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("ANOTHER2.BMP", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("ANOTHER2.BMP", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         FName = ASISRootDir + "BITMAP\Punch-PDL-S.bmp"
         If Trim(Dir(FName, vbNormal)) = "" Then
@@ -104,7 +104,7 @@ Partial Friend Class MDIForm1
             GoTo L1
         End If
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("Punch-PDL-S.bmp", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("Punch-PDL-S.bmp", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         FName = ASISRootDir + "BITMAP\Combination-PDL-S.bmp"
         If Trim(Dir(FName, vbNormal)) = "" Then
@@ -112,7 +112,7 @@ Partial Friend Class MDIForm1
             GoTo L1
         End If
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("Combination-PDL-S.bmp", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("Combination-PDL-S.bmp", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         FName = ASISRootDir + "BITMAP\Laser-PDL-S.bmp"
         If Trim(Dir(FName, vbNormal)) = "" Then
@@ -120,11 +120,11 @@ Partial Friend Class MDIForm1
             GoTo L1
         End If
         wRet = wRet + 1
-        ImageList_Tree.Images.Add("Laser-PDL-S.bmp", System.Drawing.Bitmap.FromFile(FName))
+        ImageList_Tree.Images.Add("Laser-PDL-S.bmp", System.Drawing.Bitmap.FromStream(IO.File.OpenRead(FName)))
 
         Exit Sub
 
-' FName still holds the file that failed, so the message names it. Runtime errors from FromFile
+' FName still holds the file that failed, so the message names it. Runtime errors from FromStream
 ' also land here.
 L1:
         'ファイルがオープンできない場合
