@@ -34,7 +34,7 @@ Friend Module Ui
                      End Sub)
             done.Wait()
         End Using
-        If err IsNot Nothing Then ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
+        If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
     Private Sub Serve()
@@ -53,6 +53,11 @@ Friend Module Ui
         Next
     End Sub
 
+    ''' <summary>The text of the last message box.</summary>
+    Friend Function LastMessage() As String
+        Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
+    End Function
+
     Private Sub Answer(sender As Object, e As EventArgs)
         Dim top As Form = Nothing
         For Each f As Form In Application.OpenForms
@@ -64,12 +69,12 @@ Friend Module Ui
         If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(top)))
         Dim reply As Object = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.OK)
         If TypeOf reply Is Action(Of Form) Then
-            DirectCast(reply, Action(Of Form))(top)
+            top.BeginInvoke(DirectCast(reply, Action(Of Form)), top) ' after this tick, so a dialog it opens is answered too
         Else
             top.DialogResult = DirectCast(reply, DialogResult)
         End If
     End Sub
-
+End Module
 
 Friend Module Db
     Friend Function Open(Optional dsn As String = "MASINF") As OdbcConnection

@@ -1,0 +1,65 @@
+' GARLEVEL's main window, started once as the program starts it (closing it ends the process, as the
+' program does), and the steps the tests share: fresh rows, the tree rebuilt, a node clicked.
+
+
+Friend Module MainWindow
+    Private Started As Boolean
+
+    ''' <summary>The main window, loaded on first use.</summary>
+    Friend Function Main() As MDIForm1
+        Dim f = Global.GARLEVEL.My.MyProject.Forms.MDIForm1
+        If Not Started Then
+            Started = True
+            f.Show()
+            Ui.Pump()
+        End If
+        Return f
+    End Function
+
+    ''' <summary>Back to display mode on an empty database, then the given machines (name, kind, NC type; 0 = no TB_NCPRM row) and the tree rebuilt.</summary>
+    Friend Function Fresh(ParamArray machines() As Object) As MDIForm1
+        Dim f = Main()
+        If EditMode <> 100 Then
+            Ui.Replies.Enqueue(DialogResult.Yes)
+            f.CancelBtn.PerformClick()
+        End If
+        Ui.Replies.Clear()
+        Ui.Messages.Clear()
+        Db.Reset()
+        For i = 0 To machines.Length - 1 Step 3
+            Db.Exec("insert into TB_MACMT (MACmcnk, MACmctx) values (?, ?)", machines(i), machines(i + 1))
+            If CInt(machines(i + 2)) <> 0 Then Db.Exec("insert into TB_NCPRM (NCPmcnk, NCPnctx) values (?, ?)", machines(i), machines(i + 2))
+        Next
+        f.TreeView_window.SelectedNode = Nothing
+        f.B_Redisplay.PerformClick()
+        Ui.Pump()
+        Return f
+    End Function
+
+    ''' <summary>The node of the machine, or of its page with the given caption id (RESDEFINE's ID_ITEM_*).</summary>
+    Friend Function Node(machine As String, Optional pageId As Integer = 0) As TreeNode
+        Dim top = Main().TreeView_window.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = machine)
+        If pageId = 0 Then Return top
+        Dim caption = MyLoadResString(hLib, pageId)
+        Return Flatten(top).First(Function(n) n.Name.StartsWith(">") AndAlso n.Text = caption)
+    End Function
+
+    Private Iterator Function Flatten(n As TreeNode) As IEnumerable(Of TreeNode)
+        Yield n
+        For Each c As TreeNode In n.Nodes
+            For Each d In Flatten(c)
+                Yield d
+            Next
+        Next
+    End Function
+
+    ''' <summary>Clicks a node with the mouse, as the user selects a machine or a page.</summary>
+    Friend Function Click(machine As String, Optional pageId As Integer = 0) As TreeNode
+        Dim n = Node(machine, pageId)
+        Dim f = Main()
+        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(f.TreeView_window, {New TreeNodeMouseClickEventArgs(n, MouseButtons.Left, 1, 0, 0)})
+        Ui.Pump()
+        Return n
+    End Function
+End Module
