@@ -682,13 +682,13 @@ ERROR_SKIP:
         SetUpTreeView1()
         ' ***** End Add 2009/12/22 *****
         CreTreeView1()
-        TreeView_window.SelectedNode = TreeView_window.Nodes(0)
 
         ' 初期表示画面セット
         If TreeView_window.Nodes.Count = 0 Then
             SelectMcnk = ""
             SelectMcnEtc = ""
         Else
+            TreeView_window.SelectedNode = TreeView_window.Nodes(0)
             SelectMcnk = TreeView_window.Nodes(0).Text
             ' The node name holds fixed-position fields: characters 22 to 26 are the machine kind,
             ' and the last two characters are the code checked against "KR" below.
@@ -768,9 +768,11 @@ ERROR_SKIP:
 
         End If
 
-        TreeView_window.SelectedNode.EnsureVisible()
         TreeView_window.HideSelection = False
-        TreeView_window.SelectedNode = TreeView_window.Nodes(0)
+        If TreeView_window.Nodes.Count > 0 Then
+            TreeView_window.SelectedNode.EnsureVisible()
+            TreeView_window.SelectedNode = TreeView_window.Nodes(0)
+        End If
         'ツリービュー表示の次の
         TreeView_window.Select()
 
