@@ -3,9 +3,10 @@
 #   bash scripts/db.sh          start it if needed, create the user, load db/schema.sql (rows stay)
 #   bash scripts/db.sh --reset  the same, but drop the three databases first (also done when schema.sql changed)
 #   bash scripts/db.sh --stop   stop it
+# DB_DIR and DB_PORT (default .db/ and 13306) run another instance, e.g. one per developer.
 set -euo pipefail
 ROOT=$(cd "$(dirname "$0")/.." && pwd)
-D=$ROOT/.db; SOCK=$D/mysqld.sock; U=$(id -un)
+D=${DB_DIR:-$ROOT/.db}; SOCK=$D/mysqld.sock; U=$(id -un)
 cli() { mariadb --no-defaults --socket="$SOCK" -u "$U" "$@"; }
 up() { mariadb-admin --no-defaults --socket="$SOCK" -u "$U" ping >/dev/null 2>&1; }
 if [ "${1:-}" = --stop ]; then
@@ -18,7 +19,7 @@ if ! up; then
     mariadb-install-db --defaults-file="$ROOT/db/my.cnf" --datadir="$D/data" --user="$U" \
       --auth-root-authentication-method=socket --skip-test-db >"$D/install.log" 2>&1 || { cat "$D/install.log"; exit 1; }
   fi
-  setsid mariadbd --defaults-file="$ROOT/db/my.cnf" --datadir="$D/data" --socket="$SOCK" --pid-file="$D/mysqld.pid" \
+  setsid mariadbd --defaults-file="$ROOT/db/my.cnf" --datadir="$D/data" --port="${DB_PORT:-13306}" --socket="$SOCK" --pid-file="$D/mysqld.pid" \
     --log-error="$D/mysqld.log" --user="$U" </dev/null >/dev/null 2>&1 &
   pid=$!
   for _ in $(seq 150); do up && break; kill -0 $pid 2>/dev/null || break; sleep 0.2; done

@@ -1,7 +1,11 @@
 # Sourced: `source scripts/env.sh`. Sets the environment the programs and tests run with, and writes
 # the registry file (read by the advapi32 stand-in) for the run folder run/; `winreg DIR` rewrites it for DIR.
 ROOT=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
-export ROOT ODBCINI=$ROOT/db/odbc.ini MONO_IOMAP=all WINREG_FILE=$ROOT/.db/winreg.ini
+export ROOT ODBCINI=$ROOT/db/odbc.ini MONO_IOMAP=all WINREG_FILE=${DB_DIR:-$ROOT/.db}/winreg.ini
+if [ -n "${DB_PORT:-}" ]; then  # another instance (scripts/db.sh): the same DSNs on its port
+  mkdir -p "${DB_DIR:-$ROOT/.db}"; ODBCINI=${DB_DIR:-$ROOT/.db}/odbc.ini
+  sed "s/13306/$DB_PORT/" "$ROOT/db/odbc.ini" >"$ODBCINI"
+fi
 winreg() {
   local dir key
   dir=$(realpath -m "$1")
