@@ -37,4 +37,20 @@ Public Class MainWindowTests
                    Assert.Equal("NEW", f.TreeView_window.Nodes(1).Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub StartUpCheckShowsTheDriversMessageWhenTheDatabaseRefuses()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Dim kept = SqlConnect
+                   SqlConnect = "UID=mcnuser;PWD=wrong"
+                   Try
+                       Assert.False(f.ChkDBStartUp())
+                       Assert.Contains("Access denied", Ui.LastMessage())
+                   Finally
+                       SqlConnect = kept
+                       f.ChkDBStartUp()
+                   End Try
+               End Sub)
+    End Sub
 End Class
