@@ -60,6 +60,7 @@ Friend Module Ui
 
     Private Sub Answer(sender As Object, e As EventArgs)
         Dim top As Form = Nothing
+        Handled.RemoveWhere(Function(f) Not f.Visible) ' a default instance shown again is a new dialog
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible AndAlso Not Handled.Contains(f) Then top = f
         Next
