@@ -8,6 +8,7 @@ Imports System.Threading
 Friend Module Ui
     Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private UiThread As Thread
+    Private Blocked As Boolean
     Private ReadOnly Handled As New HashSet(Of Form)
     ''' <summary>Replies for the next modal dialogs, in order: a DialogResult closes one, an Action(Of Form) drives it.</summary>
     Friend ReadOnly Replies As New Queue(Of Object)
@@ -22,18 +23,20 @@ Friend Module Ui
             UiThread.Start()
         End If
         Dim err As Exception = Nothing
-        Using done As New ManualResetEventSlim()
-            Work.Add(Sub()
-                         Try
-                             body()
-                         Catch ex As Exception
-                             err = ex
-                         Finally
-                             done.Set()
-                         End Try
-                     End Sub)
-            done.Wait()
-        End Using
+        Dim done As New ManualResetEventSlim()
+        Work.Add(Sub()
+                Try
+                    body()
+                Catch ex As Exception
+                    err = ex
+                Finally
+                    done.Set()
+                End Try
+            End Sub)
+        If Blocked OrElse Not done.Wait(TimeSpan.FromSeconds(120)) Then
+            Blocked = True ' the thread that owns the forms is stuck: later tests can't run either
+            Throw New TimeoutException("The UI thread did not finish within 2 minutes.")
+        End If
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
