@@ -121,6 +121,7 @@ Partial Friend Class MainForm
 			ModeLbl.Text = GetModeStr(EditMode)
 		Else
 			DoMenuStatusOnlyEnd()
+			FormLoadFlg = False
 		End If
 		
 		' Runs whether or not the database check succeeded.

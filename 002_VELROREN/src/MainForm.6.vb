@@ -298,7 +298,7 @@ Partial Friend Class MainForm
 			' The path sits in an 80-character fixed-length string, so a longer stored path is cut
 			' at 80 characters.
 			foldname.Value = Trim(SptolRS.rdoColumns("SPT2dfilenmx").Value & Space(10))
-			If Trim(Dir(foldname.Value, vbNormal)) <> "" Then
+			If Trim(Dir(Trim(foldname.Value), vbNormal)) <> "" Then
 				Call DeleteFile(foldname.Value)
 			End If
 			SptolRS.Delete()

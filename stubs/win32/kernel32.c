@@ -13,6 +13,7 @@ char *w32_path(const char *p)
 {
     char *s = strdup(p ? p : ""), *c;
     for (c = s; *c; c++) if (*c == '\\') *c = '/';
+    while (c > s && c[-1] == ' ') *--c = 0; /* Windows drops trailing spaces (fixed-length string buffers) */
     return s;
 }
 
