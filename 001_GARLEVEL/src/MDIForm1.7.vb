@@ -467,6 +467,7 @@ Friend Partial Class MDIForm1
         Else
             MasinfDB.RollbackTrans()
         End If
+        EditMode = 100
 
         'UPGRADE_WARNING: スクリーン オブジェクト Screen のプロパティ MousePointer をその既定のプロパティに設定し直す必要があります。詳細についてはクリックしてください。 ' をクリックしてください。
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
