@@ -349,6 +349,7 @@ Public Class BRIREVANLaserMaterialChg
         Else
             strSQLSTR = "select * from TB_CUTHD where CUTmcnk = '" & Replace(Trim(i_mcnk), "'", "''") & "'"
             strSQLSTR = strSQLSTR + " and CUTlascrmk = '" & Replace(Trim(i_mtlk), "'", "''") & "'"
+            strSQLSTR = strSQLSTR + " and CUTthnk = " & Trim(Str(mthn))
         End If
         ' A dynamic resultset with lock concurrency is opened so that the record can be edited.
         CuthdRS = MasinfDB.OpenResultset(strSQLSTR, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)

@@ -1318,6 +1318,7 @@ LOOP_ERR:
 			
 			SetUpBothLists()
 			CreBothLists()
+			SetBtnEnabled()
 			
 			StatusBar1.Panels(1).Text = hEizi
 		Else
@@ -1592,6 +1593,7 @@ LOOP_ERR:
 		Dim ret As Integer
 		
 		Dim hNco2 As String
+		If AriLst.SelectedItem Is Nothing Then Exit Sub
 		hNco2 = Trim(AriLst.SelectedItem.Default)
 		
 		ret = SMmCpinfEdit(SelectMcnk, hNco2)
@@ -1690,6 +1692,7 @@ LOOP_ERR:
 		' Reset first so a True left by an earlier dialog cannot trigger a list rebuild when this
 		' dialog is cancelled.
 		BtnStatus = False
+		If AriLst.SelectedItem Is Nothing Then Exit Sub
 		chkString = Trim(AriLst.SelectedItem.Default) '境界K
 		
 		BRIREVANLaserMaterialChg.SetMatDefault(chkString)
@@ -1697,6 +1700,7 @@ LOOP_ERR:
 		
 		If BtnStatus = True Then
 			Call CreBothLists()
+			SetBtnEnabled()
 		End If
 		
 	End Sub
