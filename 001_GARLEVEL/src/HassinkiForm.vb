@@ -220,6 +220,7 @@ Friend Class HassinkiForm
 
         Else
             NonDataLbl.Visible = True
+            BasePicPLPRM.Visible = False
 
         End If
 

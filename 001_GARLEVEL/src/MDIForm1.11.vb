@@ -274,7 +274,7 @@ Partial Friend Class MDIForm1
 				If WshotForm.WshotChk(index).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 					adrs = Math.Abs(MyVal(gl_WSTwnok(index))) - 1
 					idx = gl_WShotChk(index)
-					Call WshotForm.SetEnabled(adrs, idx)
+					If adrs >= 0 Then Call WshotForm.SetEnabled(adrs, idx)
 				End If
 			Next 
 			For index = 0 To 1
@@ -289,7 +289,7 @@ Partial Friend Class MDIForm1
 				If TapinForm.TapinChk(index).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 					adrs = Math.Abs(MyVal(gl_TAPtnok(index))) - 1
 					idx = gl_TapinChk(index)
-					Call TapinForm.SetEnabled(adrs, idx)
+					If adrs >= 0 Then Call TapinForm.SetEnabled(adrs, idx)
 				End If
 			Next 
 			For index = 0 To 7
@@ -308,7 +308,7 @@ Partial Friend Class MDIForm1
 				If HoldrForm.HoldrChk(index).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 					adrs = Math.Abs(MyVal(gl_HLDhnok(index))) - 1
 					idx = gl_HoldrChk(index)
-					Call HoldrForm.SetEnabled(adrs, idx)
+					If adrs >= 0 Then Call HoldrForm.SetEnabled(adrs, idx)
 				End If
 			Next 
 			For index = 0 To 2
@@ -332,7 +332,7 @@ Partial Friend Class MDIForm1
 			HassinkiForm.PLPPlnxTxt.BackColor = System.Drawing.ColorTranslator.FromOle(&HFFFFFF)
 			Call MySetFocus(HassinkiForm.PLPPkminxTxt)
 		ElseIf VB.Trim(CurFormName) = ITEM_SETUDAN_INF Then 
-			Module1.SetUpControls((ActiveMdiChild), i_mode)
+			If ActiveMdiChild IsNot Nothing Then Module1.SetUpControls((ActiveMdiChild), i_mode)
 		End If
 		
 		' Focus ends on the tree, after any focus set on the form above.

@@ -56,10 +56,23 @@ Friend Module MainWindow
     ''' <summary>Clicks a node with the mouse, as the user selects a machine or a page.</summary>
     Friend Function Click(machine As String, Optional pageId As Integer = 0) As TreeNode
         Dim n = Node(machine, pageId)
-        Dim f = Main()
-        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(f.TreeView_window, {New TreeNodeMouseClickEventArgs(n, MouseButtons.Left, 1, 0, 0)})
-        Ui.Pump()
+        ' A node in a collapsed folder: the user first opens each folder with a click on its plus sign (which the program skips).
+        Dim path As New Stack(Of TreeNode)
+        Dim a = n.Parent
+        While a IsNot Nothing
+            path.Push(a)
+            a = a.Parent
+        End While
+        For Each a In path
+            If Not a.IsExpanded Then a.Expand() : MouseClick(a)
+        Next
+        MouseClick(n)
         Return n
     End Function
+
+    Private Sub MouseClick(n As TreeNode)
+        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(Main().TreeView_window, {New TreeNodeMouseClickEventArgs(n, MouseButtons.Left, 1, 0, 0)})
+        Ui.Pump()
+    End Sub
 End Module
