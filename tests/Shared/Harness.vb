@@ -10,6 +10,7 @@ Friend Module Ui
     Private UiThread As Thread
     Private Blocked As Boolean
     Private ReadOnly Handled As New HashSet(Of Form)
+    Private ReadOnly Answered As New List(Of Form) ' disposed once closed: Mono's finalizer of an undisposed owned dialog fails at exit
     ''' <summary>Replies for the next modal dialogs, in order: a DialogResult closes one, an Action(Of Form) drives it.</summary>
     Friend ReadOnly Replies As New Queue(Of Object)
     ''' <summary>Texts of the message boxes shown so far.</summary>
@@ -30,6 +31,12 @@ Friend Module Ui
                 Catch ex As Exception
                     err = ex
                 Finally
+                    For Each d In Answered.Where(Function(x) Not x.Visible).ToList()
+                        Answered.Remove(d)
+                        d.Dispose()
+                    Next
+                    GC.Collect() ' finalize the forms' discarded fonts now, while no form is being built
+                    GC.WaitForPendingFinalizers()
                     done.Set()
                 End Try
             End Sub)
@@ -69,6 +76,8 @@ Friend Module Ui
         Next
         If top Is Nothing Then Return
         Handled.Add(top)
+        If Not Answered.Contains(top) Then Answered.Add(top)
+        AddHandler top.VisibleChanged, Sub() Handled.Remove(top) ' closed and shown again between two ticks: a new dialog too
         Dim text = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(top)))
         Dim reply As Object = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.OK)
