@@ -166,7 +166,7 @@ Friend Class AddForm
 	Public Function ChkDuplicated(ByVal i_mcnk As String) As Boolean
 		Dim rs As RDO.rdoResultset
 		Try
-			rs = MasinfDB.OpenResultset("select MACmcnk from TB_MACMT", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly)
+			rs = OpenQuery(MasinfDB, "select MACmcnk from TB_MACMT where trim(MACmcnk) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
 			ChkDuplicated = False
 			Do Until rs.EOF
 				If StrComp(Trim(rs.rdoColumns("MACmcnk").Value & ""), Trim(i_mcnk), CompareMethod.Text) = 0 Then ChkDuplicated = True

@@ -338,6 +338,7 @@ Public Class BRIREVANLaserMaterialChg
     Function UpdateCUTHD(ByRef i_mcnk As String, ByRef i_mtlk As String, ByRef i_thnk As String, ByRef i_lascrmk As String) As Boolean
         Dim mthn As Double
         Dim strSQLSTR As String
+        Dim qy As RDO.rdoQuery
 
 
         mthn = i_thnk
@@ -349,10 +350,12 @@ Public Class BRIREVANLaserMaterialChg
         Else
             strSQLSTR = "select * from TB_CUTHD where CUTmcnk = '" & Replace(Trim(i_mcnk), "'", "''") & "'"
             strSQLSTR = strSQLSTR + " and CUTlascrmk = '" & Replace(Trim(i_mtlk), "'", "''") & "'"
-            strSQLSTR = strSQLSTR + " and CUTthnk = " & Trim(Str(mthn))
+            strSQLSTR = strSQLSTR + " and CUTthnk = ?"
         End If
         ' A dynamic resultset with lock concurrency is opened so that the record can be edited.
-        CuthdRS = MasinfDB.OpenResultset(strSQLSTR, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
+        qy = MasinfDB.CreateQuery("", strSQLSTR)
+        If (Trim(i_lascrmk) <> "") Then qy.rdoParameters(0).Value = mthn
+        CuthdRS = qy.OpenResultset(RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
             ErrArgCnt = 0

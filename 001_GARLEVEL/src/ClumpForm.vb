@@ -83,8 +83,8 @@ Friend Class ClumpForm
 
 	''' <summary>
 	''' Reads the machine's TB_CLUMP rows into the slot globals. Slots without a row are set unused
-	''' and blank. Returns False when there is no row or the query fails. Rows are picked in code,
-	''' so the SQL carries no values.
+	''' and blank. Returns False when there is no row or the query fails. Rows match the trimmed
+	''' name, case included (the check in code).
 	''' </summary>
 	Function GetCurDBCLUMP(ByRef i_mcnk As String) As Boolean
 		On Error Resume Next
@@ -98,7 +98,7 @@ Friend Class ClumpForm
 			gl_CLPcoxx(j) = "" : gl_CLPcoyx(j) = "" : gl_CLPssxx(j) = "" : gl_CLPssyx(j) = "" : gl_CLPdzxx(j) = "" : gl_CLPdzyx(j) = ""
 		Next j
 
-		ClumpRS = MasinfDB.OpenResultset("select * from TB_CLUMP", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly)
+		ClumpRS = OpenQuery(MasinfDB, "select * from TB_CLUMP where trim(CLPmcnk) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
 
 		If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 		Else

@@ -40,14 +40,12 @@ Partial Friend Class MDIForm1
 	Private Function UpdateByMcnk(ByVal i_mode As Short, ByVal i_db As RDO.rdoConnection, ByVal i_tbl As String, ByVal i_col As String, ByVal i_mcnk As String) As Boolean
 		On Error Resume Next
 		Dim rs As RDO.rdoResultset
-		Dim sql As String
 		UpdateByMcnk = False
 		If i_mode = 200 Then
-			sql = "select * from " & i_tbl
+			rs = OpenLockRS("select * from " & i_tbl, i_db)
 		Else
-			sql = "select * from " & i_tbl & " where " & i_col & " = '" & Replace(VB.Trim(i_mcnk & Space(1)), "'", "''") & "'"
+			rs = OpenLockRS("select * from " & i_tbl & " where " & i_col & " = ?", i_db, VB.Trim(i_mcnk & Space(1)))
 		End If
-		rs = OpenLockRS(sql, i_db)
 		If rs Is Nothing Then Exit Function
 		If i_mode = 500 Then DelRows(rs)
 		rs.Close()
@@ -75,7 +73,7 @@ Partial Friend Class MDIForm1
 		Dim rs As RDO.rdoResultset
 		HasRowsOf = False
 		If VB.Trim(i_key & "") = "" Then Exit Function
-		rs = MasinfDB.OpenResultset("select * from " & i_tbl & " where " & i_col & " = '" & Replace(VB.Trim(i_key), "'", "''") & "'", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly)
+		rs = OpenQuery(MasinfDB, "select * from " & i_tbl & " where " & i_col & " = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, VB.Trim(i_key))
 		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			HasRowsOf = Not rs.EOF
 			rs.Close()

@@ -106,9 +106,9 @@ Module Module2
         If i_mode = 200 Then
             MacmtRS = MasinfDB.OpenResultset("select * from TB_MACMT", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         Else
-            MacmtRS = MasinfDB.OpenResultset("select * from TB_MACMT where MACmcnk = '" & SqlKey(i_mcnk) & "'", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
+            MacmtRS = OpenQuery(MasinfDB, "select * from TB_MACMT where MACmcnk = ?", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock, VB.Trim(i_mcnk))
             If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
-                Machine_OpRS = MasinfDB.OpenResultset("select * from TB_MACHINE_OPTION where Mac_name = '" & SqlKey(i_mcnk) & "' AND (Kind = 3 or Kind = 5)", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
+                Machine_OpRS = OpenQuery(MasinfDB, "select * from TB_MACHINE_OPTION where Mac_name = ? AND (Kind = 3 or Kind = 5)", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock, VB.Trim(i_mcnk))
             End If
         End If
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
@@ -193,19 +193,14 @@ Module Module2
         Return True
     End Function
 
-    ' Key text for the SQL literals, as the siblings quote it.
-    Private Function SqlKey(ByVal i_key As String) As String
-        SqlKey = Replace(VB.Trim(i_key & ""), "'", "''")
-    End Function
-
     ''' <summary>
-    ''' Opens an updatable resultset for the Update* routines; shows rdoErrors(1) and returns Nothing
-    ''' when the open fails.
+    ''' Opens an updatable resultset for the Update* routines, i_vals for the ? markers of i_sql; shows
+    ''' rdoErrors(1) and returns Nothing when the open fails.
     ''' </summary>
-    Public Function OpenLockRS(ByVal i_sql As String, Optional ByVal i_db As RDO.rdoConnection = Nothing) As RDO.rdoResultset
+    Public Function OpenLockRS(ByVal i_sql As String, ByVal i_db As RDO.rdoConnection, ByVal ParamArray i_vals() As Object) As RDO.rdoResultset
         On Error Resume Next
         OpenLockRS = Nothing
-        OpenLockRS = If(i_db, MasinfDB).OpenResultset(i_sql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
+        OpenLockRS = OpenQuery(i_db, i_sql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock, i_vals)
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then Exit Function
         MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
         OpenLockRS = Nothing
@@ -234,13 +229,14 @@ Module Module2
         On Error Resume Next
         Dim sql As String
         UpdateCUTHD = False
-        sql = "select * from TB_CUTHD where CUTmcnk = '" & SqlKey(i_mcnk) & "'"
+        sql = "select * from TB_CUTHD where CUTmcnk = ?"
         If i_mode = 200 Then
-            sql = sql & " and CUTmtlk = '" & SqlKey(gl_CUTmtlk) & "' and CUTthnk = " & VB.Trim(Str(Val(gl_CUTthnk & ""))) & " and CUTlascrmk = '" & SqlKey(i_lascrmk) & "'"
+            CuthdRS = OpenLockRS(sql & " and CUTmtlk = ? and CUTthnk = ? and CUTlascrmk = ?", MasinfDB, VB.Trim(i_mcnk), VB.Trim(gl_CUTmtlk), Val(gl_CUTthnk & ""), VB.Trim(i_lascrmk))
         ElseIf VB.Trim(i_mtlk & "") <> "" Or i_mode <> 500 Then
-            sql = sql & " and CUTmtlk = '" & SqlKey(i_mtlk) & "' and CUTthnk = " & VB.Trim(Str(Val(i_thnk & ""))) & " and CUTlascrmk = '" & SqlKey(i_lascrmk) & "'"
+            CuthdRS = OpenLockRS(sql & " and CUTmtlk = ? and CUTthnk = ? and CUTlascrmk = ?", MasinfDB, VB.Trim(i_mcnk), VB.Trim(i_mtlk), Val(i_thnk & ""), VB.Trim(i_lascrmk))
+        Else
+            CuthdRS = OpenLockRS(sql, MasinfDB, VB.Trim(i_mcnk))
         End If
-        CuthdRS = OpenLockRS(sql)
         If CuthdRS Is Nothing Then Exit Function
         If i_mode = 200 And CuthdRS.EOF Then
             CuthdRS.AddNew()
@@ -282,7 +278,7 @@ Module Module2
         On Error Resume Next
         Dim i As Short
         UpdateCDECS = False
-        CdecsRS = OpenLockRS("select * from TB_CDECS where DECmcnk = '" & SqlKey(i_mcnk) & "' and DEClascrmk = '" & SqlKey(i_lascrmk) & "' order by DECshapek")
+        CdecsRS = OpenLockRS("select * from TB_CDECS where DECmcnk = ? and DEClascrmk = ? order by DECshapek", MasinfDB, VB.Trim(i_mcnk), VB.Trim(i_lascrmk))
         If CdecsRS Is Nothing Then Exit Function
         If i_mode = 200 Then
             For i = 1 To 6
@@ -334,7 +330,7 @@ Module Module2
         On Error Resume Next
         Dim i As Short
         UpdateCEDGE = False
-        CedgeRS = OpenLockRS("select * from TB_CEDGE where EGEmcnk = '" & SqlKey(i_mcnk) & "' and EGElascrmk = '" & SqlKey(i_lascrmk) & "' order by EGEenok")
+        CedgeRS = OpenLockRS("select * from TB_CEDGE where EGEmcnk = ? and EGElascrmk = ? order by EGEenok", MasinfDB, VB.Trim(i_mcnk), VB.Trim(i_lascrmk))
         If CedgeRS Is Nothing Then Exit Function
         If i_mode = 200 Then
             For i = 0 To 9
@@ -395,7 +391,7 @@ Module Module2
         On Error Resume Next
         Dim i As Short
         UpdateCPIAS = False
-        CpiasRS = OpenLockRS("select * from TB_CPIAS where PASmcnk = '" & SqlKey(i_mcnk) & "' and PASlascrmk = '" & SqlKey(i_lascrmk) & "' order by PASpnok")
+        CpiasRS = OpenLockRS("select * from TB_CPIAS where PASmcnk = ? and PASlascrmk = ? order by PASpnok", MasinfDB, VB.Trim(i_mcnk), VB.Trim(i_lascrmk))
         If CpiasRS Is Nothing Then Exit Function
         If i_mode = 200 Then
             For i = 0 To 4
@@ -450,7 +446,7 @@ Module Module2
         On Error Resume Next
         Dim rs As RDO.rdoResultset
         UpdateCPINF = False
-        rs = OpenLockRS("select * from TB_CPINF where PNFmcnk = '" & SqlKey(i_mcnk) & "' and PNFlascrmk = '" & SqlKey(i_lascrmk) & "'")
+        rs = OpenLockRS("select * from TB_CPINF where PNFmcnk = ? and PNFlascrmk = ?", MasinfDB, VB.Trim(i_mcnk), VB.Trim(i_lascrmk))
         If rs Is Nothing Then Exit Function
         If i_mode = 500 Then DelRows(rs)
         rs.Close()
@@ -483,7 +479,7 @@ Module Module2
         Dim i, first As Short
         UpdateCPROC = False
         If i_page = 4 Then first = 1 Else first = 0
-        CprocRS = OpenLockRS("select * from TB_CPROC where PROmcnk = '" & SqlKey(i_mcnk) & "' and PROlascrmk = '" & SqlKey(i_lascrmk) & "' order by PROtypk")
+        CprocRS = OpenLockRS("select * from TB_CPROC where PROmcnk = ? and PROlascrmk = ? order by PROtypk", MasinfDB, VB.Trim(i_mcnk), VB.Trim(i_lascrmk))
         If CprocRS Is Nothing Then Exit Function
         If i_mode = 200 Then
             For i = first To 10

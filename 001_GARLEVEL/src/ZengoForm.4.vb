@@ -101,7 +101,7 @@ Partial Friend Class ZengoForm
 	''' Shows the machine's TB_LULPT row in the controls (each text box's column is its name without
 	''' "Txt", with the fourth letter in lower case: LULRn1xTxt shows LULrn1x) and checks
 	''' CheckBox_AS_C1 when TB_TK_SUBPUNCH.Station_type is 1. Returns False when there is no row or
-	''' the query fails. Rows are picked in code, so the SQL carries no values.
+	''' the query fails. Rows match the trimmed name, case included (the checks in code).
 	''' </summary>
 	Function GetCurDBLULPT(ByRef i_mcnk As String) As Boolean
 		On Error Resume Next
@@ -111,7 +111,7 @@ Partial Friend Class ZengoForm
 
 		GetCurDBLULPT = False
 
-		LulptRS = MasinfDB.OpenResultset("select * from TB_LULPT", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly)
+		LulptRS = OpenQuery(MasinfDB, "select * from TB_LULPT where trim(LULmcnk) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
 		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 		Else
 			ErrArgCnt = 0
@@ -136,7 +136,7 @@ Partial Friend Class ZengoForm
 		LulptRS.Close()
 
 		CheckBox_AS_C1.Checked = False
-		wRS = MasinfDB.OpenResultset("select Mac_name, Station_type from TB_TK_SUBPUNCH", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly)
+		wRS = OpenQuery(MasinfDB, "select Mac_name, Station_type from TB_TK_SUBPUNCH where trim(Mac_name) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
 		Do Until wRS.EOF
 			If Trim(wRS.rdoColumns("Mac_name").Value & "") = Trim(i_mcnk) Then
 				CheckBox_AS_C1.Checked = (MyVal(wRS.rdoColumns("Station_type").Value & "") = 1)

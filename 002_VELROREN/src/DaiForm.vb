@@ -30,7 +30,7 @@ Partial Friend Class DaiForm
 		w_rszx = VB6.GetItemData(MainForm.CmbPNHrszx, MainForm.CmbPNHrszx.SelectedIndex)
 		
 		DaiList.Items.Clear()
-		w_rs = MasinfDB.OpenResultset("select DICtnmk, DICdnmk from TB_DAICT", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly)
+		w_rs = OpenQuery(MasinfDB, "select DICtnmk, DICdnmk from TB_DAICT where trim(DICtnmk) = ?", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, TnmkLbl.Text)
 		If Not RdoOk() Then Exit Sub
 		Do While Not w_rs.EOF
 			If VB.Trim(w_rs.rdoColumns("DICtnmk").Value & Space(1)) = TnmkLbl.Text Then w_linked.Add(VB.Trim(w_rs.rdoColumns("DICdnmk").Value & Space(1)))
@@ -38,7 +38,7 @@ Partial Friend Class DaiForm
 		Loop
 		w_rs.Close()
 		
-		w_rs = MasinfDB.OpenResultset("select DIFdnmk, DIFshapex, DIFrszx from TB_DAIIF order by DIFdnmk", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly)
+		w_rs = OpenQuery(MasinfDB, "select DIFdnmk, DIFshapex, DIFrszx from TB_DAIIF where ifnull(DIFshapex, 0) = ? and ifnull(DIFrszx, 0) = ? order by DIFdnmk", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, w_shapex, w_rszx)
 		If Not RdoOk() Then Exit Sub
 		Do While Not w_rs.EOF
 			If VB.Val(w_rs.rdoColumns("DIFshapex").Value & "") = w_shapex And VB.Val(w_rs.rdoColumns("DIFrszx").Value & "") = w_rszx Then
@@ -61,7 +61,7 @@ Partial Friend Class DaiForm
 		Dim w_idx As Integer
 		Dim w_ok As Boolean
 		
-		w_rs = MasinfDB.OpenResultset("select * from TB_DAICT", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
+		w_rs = OpenQuery(MasinfDB, "select * from TB_DAICT where trim(DICtnmk) = ?", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock, TnmkLbl.Text)
 		If Not RdoOk() Then Exit Sub
 		w_ok = True
 		Do While w_ok And Not w_rs.EOF

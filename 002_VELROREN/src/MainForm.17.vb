@@ -122,7 +122,7 @@ Partial Friend Class MainForm
 		
 		w_tnmk = VB.Trim(LblPNHtnmk.Text)
 		For Each w_tbl In New String() {"TB_TOLCR", "TB_TOLIF"}
-			w_rs = MasinfDB.OpenResultset("select TLItnmx from " & w_tbl, RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly)
+			w_rs = OpenQuery(MasinfDB, "select TLItnmx from " & w_tbl & " where trim(TLItnmx) = ?", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, w_tnmk)
 			If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			Else
 				ErrArgCnt = 0

@@ -127,8 +127,16 @@ Namespace RDO
         End Property
 
         Public Function OpenResultset(ByVal Name As String, Optional ByVal Type As ResultsetTypeConstants = ResultsetTypeConstants.rdOpenForwardOnly, Optional ByVal LockType As LockTypeConstants = LockTypeConstants.rdConcurReadOnly) As rdoResultset
+            Return Open(Name, {}, LockType)
+        End Function
+
+        Public Function CreateQuery(ByVal Name As String, ByVal SqlString As String) As rdoQuery
+            Return New rdoQuery(Me, SqlString)
+        End Function
+
+        Friend Function Open(ByVal sql As String, ByVal values As Object(), ByVal LockType As LockTypeConstants) As rdoResultset
             Dim rs As rdoResultset = Nothing
-            Eng.rdoErrors.Run(Sub() rs = New rdoResultset(Me, Regex.Replace(Name, "\s*\(nolock\)", "", RegexOptions.IgnoreCase), LockType = LockTypeConstants.rdConcurLock))
+            Eng.rdoErrors.Run(Sub() rs = New rdoResultset(Me, Regex.Replace(sql, "\s*\(nolock\)", "", RegexOptions.IgnoreCase), values, LockType = LockTypeConstants.rdConcurLock))
             Return rs
         End Function
 
@@ -180,6 +188,27 @@ Namespace RDO
         End Function
     End Class
 
+    ' A query whose ? markers (outside quoted literals) take rdoParameters(0..n-1).Value when it is opened.
+    Public Class rdoQuery
+        Private ReadOnly cn As rdoConnection
+        Private ReadOnly sql As String
+        Public ReadOnly Property rdoParameters As rdoParameter()
+
+        Friend Sub New(ByVal conn As rdoConnection, ByVal text As String)
+            cn = conn
+            sql = text
+            rdoParameters = Regex.Replace(text, "'[^']*'", "").Where(Function(ch) ch = "?"c).Select(Function(ch) New rdoParameter).ToArray()
+        End Sub
+
+        Public Function OpenResultset(Optional ByVal Type As ResultsetTypeConstants = ResultsetTypeConstants.rdOpenForwardOnly, Optional ByVal LockType As LockTypeConstants = LockTypeConstants.rdConcurReadOnly) As rdoResultset
+            Return cn.Open(sql, rdoParameters.Select(Function(p) p.Value).ToArray(), LockType)
+        End Function
+    End Class
+
+    Public Class rdoParameter
+        Public Property Value As Object
+    End Class
+
     Public Class rdoResultset
         Private ReadOnly cn As rdoConnection
         Private ReadOnly sql As String
@@ -202,12 +231,12 @@ Namespace RDO
         End Property
 
         ' All rows are fetched at once; an updatable set opened inside a transaction locks them with FOR UPDATE until it ends.
-        Friend Sub New(ByVal conn As rdoConnection, ByVal text As String, ByVal canUpdate As Boolean)
+        Friend Sub New(ByVal conn As rdoConnection, ByVal text As String, ByVal values As Object(), ByVal canUpdate As Boolean)
             cn = conn
             sql = text
             updatable = canUpdate
             rdoColumns = New rdoColumns(Me)
-            Using c As OdbcCommand = cn.Command(If(canUpdate AndAlso cn.InTransaction, text & " FOR UPDATE", text), {}), r As OdbcDataReader = c.ExecuteReader()
+            Using c As OdbcCommand = cn.Command(If(canUpdate AndAlso cn.InTransaction, text & " FOR UPDATE", text), values), r As OdbcDataReader = c.ExecuteReader()
                 For i As Integer = 0 To r.FieldCount - 1
                     names.Add(r.GetName(i))
                     types.Add(r.GetFieldType(i))
