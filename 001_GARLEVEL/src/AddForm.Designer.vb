@@ -47,6 +47,7 @@
 		Me.Label2.Text = "機械："
 		Me.DefLst.Location = New System.Drawing.Point(16, 128)
 		Me.DefLst.Name = "DefLst"
+		Me.DefLst.Sorted = True
 		Me.DefLst.Size = New System.Drawing.Size(225, 160)
 		Me.DefLst.TabIndex = 2
 		Me.OkBtn.Location = New System.Drawing.Point(264, 32)

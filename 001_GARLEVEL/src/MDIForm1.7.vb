@@ -202,6 +202,7 @@ Friend Partial Class MDIForm1
             Toolbar1.Buttons(CShort(4)).Enabled = B_Del.Enabled
             Toolbar1.Buttons(CShort(6)).Enabled = B_Copy.Enabled
             ' 2004.11.25 start
+            w_node = TreeView_window.SelectedNode
             If w_node Is Nothing Then
                 ' ルートノードが選択されているとき("工作機械選択")は何もしない
             Else

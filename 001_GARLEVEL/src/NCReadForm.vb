@@ -311,7 +311,8 @@ ErrorHandler:
 SYORISTOP:
         MasinfDB.RollbackTrans()
         '切断条件の構成要素を削除する
-        ChkFlg = MDIForm1.DelProcs(SelectMcnk)
+        ChkFlg = MDIForm1.DelCUTHDFamily(SelectMcnk)
+        If ChkFlg Then MasinfDB.CommitTrans() Else MasinfDB.RollbackTrans()
         MasinfDB.QueryTimeout = 15
         Me.Enabled = True
         CloseAllDB()

@@ -4,6 +4,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
     Friend Module PathText
         ' Full path with the platform's separator and no trailing one (except at a root).
         Function Full(ByVal p As String) As String
+            If p Like "[A-Za-z]:*" Then p = "\" & p.Substring(2).TrimStart("\"c, "/"c) ' a drive ("C:") is this file system's root
             p = IO.Path.GetFullPath(p.Replace("\"c, IO.Path.DirectorySeparatorChar))
             Return If(p.Length > IO.Path.GetPathRoot(p).Length, p.TrimEnd(IO.Path.DirectorySeparatorChar), p)
         End Function
