@@ -236,28 +236,29 @@ L1:
 	
 	Public Sub UnloadAllSubForms()
 		
-        ' A failure closing one form must not stop the remaining forms from closing.
+        ' A failure closing one form must not stop the remaining forms from closing. A form not loaded
+        ' is left alone (reading its default instance would create it), as Unload left it in VB6.
         On Error Resume Next
 
-        Call MacmtForm.Close()
-        Call LibraForm.Close()
-        Call LashdForm.Close()
-        Call HassinkiForm.Close()
-        Call NCForm.Close()
-        Call ClumpForm.Close()
-        Call WshotForm.Close()
-        Call TakeOutForm.Close()
-        Call PadInfForm.Close()
-        Call RailInfForm.Close()
-        Call SensorInfForm.Close()
-        Call SubPunchInfForm.Close()
-        Call TapinForm.Close()
-        Call HoldrForm.Close()
-        Call TrnptForm.Close()
-        Call ZengoForm.Close()
-        Call SetudanForm.Close()
-        Call SetuChildrenForm.Close()
-        Call OVSForm.Close()
+        If MacmtForm IsNot Nothing Then MacmtForm.Close()
+        If LibraForm IsNot Nothing Then LibraForm.Close()
+        If LashdForm IsNot Nothing Then LashdForm.Close()
+        If HassinkiForm IsNot Nothing Then HassinkiForm.Close()
+        If NCForm IsNot Nothing Then NCForm.Close()
+        If ClumpForm IsNot Nothing Then ClumpForm.Close()
+        If WshotForm IsNot Nothing Then WshotForm.Close()
+        If TakeOutForm IsNot Nothing Then TakeOutForm.Close()
+        If PadInfForm IsNot Nothing Then PadInfForm.Close()
+        If RailInfForm IsNot Nothing Then RailInfForm.Close()
+        If SensorInfForm IsNot Nothing Then SensorInfForm.Close()
+        If SubPunchInfForm IsNot Nothing Then SubPunchInfForm.Close()
+        If TapinForm IsNot Nothing Then TapinForm.Close()
+        If HoldrForm IsNot Nothing Then HoldrForm.Close()
+        If TrnptForm IsNot Nothing Then TrnptForm.Close()
+        If ZengoForm IsNot Nothing Then ZengoForm.Close()
+        If SetudanForm IsNot Nothing Then SetudanForm.Close()
+        If SetuChildrenForm IsNot Nothing Then SetuChildrenForm.Close()
+        If OVSForm IsNot Nothing Then OVSForm.Close()
 
     End Sub
 	
