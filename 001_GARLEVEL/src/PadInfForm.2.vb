@@ -16,12 +16,15 @@ Partial Friend Class PadInfForm
 	End Sub
 
 	''' <summary>
-	''' Checks the pad of the current tab before PadApplyBtn saves the group.
+	''' Checks every pad (tab) of the shown group before PadApplyBtn saves them all.
 	''' </summary>
 	Public Function ChkTabProc() As Boolean
+		Dim p As Short
 		ChkTabProc = True
-		If Group_nameCmb.SelectedIndex < 0 Or TabStrip1.SelectedItem Is Nothing Then Exit Function
-		ChkTabProc = ChkPad(Compatibility.VB6.GetItemData(Group_nameCmb, Group_nameCmb.SelectedIndex), TabStrip1.SelectedItem.Index)
+		If Group_nameCmb.SelectedIndex < 0 Then Exit Function
+		For p = 1 To TabStrip1.Tabs.Count
+			If Not ChkPad(Compatibility.VB6.GetItemData(Group_nameCmb, Group_nameCmb.SelectedIndex), p) Then Return False
+		Next p
 	End Function
 
 	''' <summary>

@@ -303,6 +303,7 @@ Partial Friend Class TakeOutForm
         ' This section has no detail button, so only the frame is disabled.
         If Ret = 0 Then
             Call SetEnableFalse(FormatChkFrm)
+            Call SetEnableFalse(FormatChkFrm_LC)
         End If
 
         'サブパンチ計測 - Enable = False
