@@ -1,7 +1,9 @@
 ' The take-out page and its pad, rail, sensor and sub-punch dialogs (issue 11).
 Public Class TakeOutTests
     ' A pattern layout of machine TK, whose presence takes the extra kind off the kind combo.
-    Private Shared ReadOnly Layout As String = IO.Path.Combine(Environment.GetEnvironmentVariable("DB_DIR"), "run", "DATA", "PATLAYOUT", "EMPATLAYOUT", "TK.xml")
+    Private Shared Function Layout() As String
+        Return IO.Path.Combine(ParentComputerRoot.Replace("\", "/"), "DATA/PATLAYOUT/EMPATLAYOUT/TK.xml")
+    End Function
 
     ' Machine TK (kind 11) with a row in every take-out table: rails 1-2, groups A (3 pads) and B (2 pads), sensors 1-2, a sub-punch.
     Private Shared Function Machine(Optional kind As Integer = 11) As MDIForm1
