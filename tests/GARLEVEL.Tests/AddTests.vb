@@ -13,7 +13,7 @@ Public Class AddTests
         Return Sub(d)
                    Dim a = DirectCast(d, AddForm)
                    seen.Add(a.Text & "|" & a.Maker_Cmb.Visible & "|" & a.Maker_Cmb.Text)
-                   Typing.Type(a.McnkTxt, name)
+                   Type(a.McnkTxt, name)
                    a.DefLst.SelectedItem = "TEST.def"
                    a.OkBtn.PerformClick()
                End Sub

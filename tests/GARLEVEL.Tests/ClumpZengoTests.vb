@@ -1,13 +1,5 @@
 ' The clamp page (issue 10) and the front/rear device page (issue 12).
 Public Class ClumpZengoTests
-    Private Shared Function Pages() As Global.GARLEVEL.My.MyProject.MyForms
-        Return Global.GARLEVEL.My.MyProject.Forms
-    End Function
-
-    Private Shared Function Value(sql As String) As Decimal
-        Return CDec(Db.Scalar(sql))
-    End Function
-
     <Fact>
     Public Sub ClampPageStoresASlotSwitchedOnWithItsPositionAndASlotSwitchedOffAsUnused()
         Ui.Run(Sub()
@@ -23,7 +15,7 @@ Public Class ClumpZengoTests
                    f.B_Chg.PerformClick()
                    p.ClumpChk(1).CheckState = CheckState.Checked
                    Assert.True(p.CLPPsxxTxt(1).Enabled)
-                   Typing.Type(p.CLPPsxxTxt(1), "650.5")
+                   Type(p.CLPPsxxTxt(1), "650.5")
                    f.OkBtn.PerformClick()
                    Assert.Equal(100, CInt(EditMode))
                    Assert.Equal(650.5D, Value("select CLPpsxx from TB_CLUMP where CLPmcnk = 'APE' and CLPpnok = 2"))
@@ -46,7 +38,7 @@ Public Class ClumpZengoTests
                    Db.Exec("insert into TB_CLUMP (CLPmcnk, CLPpnok, CLPpsxx) values ('APE', 1, 300)")
                    Click("APE", ID_ITEM_CLUMP_INF)
                    f.B_Chg.PerformClick()
-                   Typing.Type(Pages.ClumpForm.CLPPsxxTxt(0), "999")
+                   Type(Pages.ClumpForm.CLPPsxxTxt(0), "999")
                    f.CancelBtn.PerformClick()
                    Assert.Equal(300D, Value("select CLPpsxx from TB_CLUMP where CLPpnok = 1"))
                    Assert.Equal("300.00", Pages.ClumpForm.CLPPsxxTxt(0).Text)
@@ -74,14 +66,14 @@ Public Class ClumpZengoTests
                    Assert.True(p.CheckBox_AS_C1.Checked)
                    Dim f = Main()
                    f.B_Chg.PerformClick()
-                   Typing.Type(p.LULRn3xTxt, "4.5")
+                   Type(p.LULRn3xTxt, "4.5")
                    p.LULBbtxCmb.SelectedIndex = 5
                    f.OkBtn.PerformClick()
                    Assert.Equal(100, CInt(EditMode))
                    Assert.Equal({4.5D, 5D, 11D, 1.5D, 7D, 2.25D, 9.5D}, {"rn3x", "bbtx", "m1cx", "m2nx", "rm3x", "rn1x", "rx5x"}.Select(Function(c) Value("select LUL" & c & " from TB_LULPT")).ToArray())
                    Assert.Equal(1, CInt(Db.Scalar("select Station_type from TB_TK_SUBPUNCH")))
                    f.B_Chg.PerformClick()
-                   Typing.Type(Pages.ZengoForm.LULRx5xTxt, "3")
+                   Type(Pages.ZengoForm.LULRx5xTxt, "3")
                    f.CancelBtn.PerformClick()
                    Assert.Equal(9.5D, Value("select LULrx5x from TB_LULPT"))
                    Assert.Equal("9.50", Pages.ZengoForm.LULRx5xTxt.Text)
@@ -104,7 +96,7 @@ Public Class ClumpZengoTests
                        box.Text = "1234.567"
                        Assert.Equal(neighbour.Text, box.Text)
                        TB_LULPT_Touched = False
-                       Typing.Type(box, "5")
+                       Type(box, "5")
                        Assert.True(TB_LULPT_Touched, box.Name)
                        Dim enter As New KeyPressEventArgs(ChrW(13))
                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {enter})
@@ -116,12 +108,3 @@ Public Class ClumpZengoTests
                End Sub)
     End Sub
 End Class
-
-' Typing as the user does (also used by AddTests): the first key goes through the box's KeyPress handlers, then the text is set.
-Friend Module Typing
-    Friend Sub Type(box As Control, text As String)
-        Dim e As New KeyPressEventArgs(text(0))
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
-        If Not e.Handled Then box.Text = text
-    End Sub
-End Module

@@ -75,4 +75,20 @@ Friend Module MainWindow
             .Invoke(Main().TreeView_window, {New TreeNodeMouseClickEventArgs(n, MouseButtons.Left, 1, 0, 0)})
         Ui.Pump()
     End Sub
+
+    ''' <summary>The program's form instances (default instances are per thread: call on the UI thread).</summary>
+    Friend Function Pages() As Global.GARLEVEL.My.MyProject.MyForms
+        Return Global.GARLEVEL.My.MyProject.Forms
+    End Function
+
+    ''' <summary>Types text into a box as the user does: the key goes through the box's KeyPress handler, then the text is set.</summary>
+    Friend Sub Type(box As Control, text As String)
+        Dim e As New KeyPressEventArgs(text(0))
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
+        If Not e.Handled Then box.Text = text
+    End Sub
+
+    Friend Function Value(sql As String) As Decimal
+        Return CDec(Db.Scalar(sql))
+    End Function
 End Module

@@ -1,17 +1,5 @@
 ' The machine setting pages of issue 9, part A: machine master, laser head, oval-hole sensor, LIBRA, NC parameters, L_SHA.
 Public Class PagesATests
-    ' The program's page instances (default instances are per thread: call on the UI thread).
-    Private Shared Function Pages() As Global.GARLEVEL.My.MyProject.MyForms
-        Return Global.GARLEVEL.My.MyProject.Forms
-    End Function
-
-    ' Types text into a box as the user does: the key goes through the box's KeyPress handler, then the text is set.
-    Private Shared Sub Type(box As Control, text As String)
-        Dim e As New KeyPressEventArgs(text(0))
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
-        If Not e.Handled Then box.Text = text
-    End Sub
-
     ' Change, the edit, OK: back in display mode with message 30002 for the machine in the status bar.
     Private Shared Sub ChangeAndOk(machine As String, edit As Action)
         Dim f = Main()

@@ -12,14 +12,6 @@ Public Class PagesBTests
         Next
     End Sub
 
-    Private Shared Function Forms() As Global.GARLEVEL.My.MyProject.MyForms
-        Return Global.GARLEVEL.My.MyProject.Forms
-    End Function
-
-    Private Shared Function Value(sql As String) As Decimal
-        Return CDec(Db.Scalar(sql))
-    End Function
-
     ' Change, the edit, OK: back in display mode with the saved message, or the test fails.
     Private Shared Sub ChangeAndSave(f As MDIForm1, edit As Action)
         f.B_Chg.PerformClick()
@@ -36,12 +28,12 @@ Public Class PagesBTests
                    Dim f = Fresh("APE", 11, 40)
                    Db.Exec("insert into TB_HOLDR values ('APE', 1, 0, 100, 50, 400, 0), ('APE', 2, 1, 100, 50, 800, 0), ('APE', -3, 0, 100, 50, 1200, 0)")
                    Click("APE", ID_ITEM_HOLDR_INF)
-                   Assert.Equal("800.00", Forms().HoldrForm.HLDPsxxTxt(1).Text)
-                   Assert.Equal(1, Forms().HoldrForm.HLDTypxCmb(1).SelectedIndex)
-                   Assert.False(Forms().HoldrForm.HLDPsxxTxt(2).Enabled)
-                   ChangeAndSave(f, Sub() Type(Forms().HoldrForm.HLDPsxxTxt(1), "850.5"))
+                   Assert.Equal("800.00", Pages().HoldrForm.HLDPsxxTxt(1).Text)
+                   Assert.Equal(1, Pages().HoldrForm.HLDTypxCmb(1).SelectedIndex)
+                   Assert.False(Pages().HoldrForm.HLDPsxxTxt(2).Enabled)
+                   ChangeAndSave(f, Sub() Type(Pages().HoldrForm.HLDPsxxTxt(1), "850.5"))
                    Assert.Equal(850.5D, Value("select HLDpsxx from TB_HOLDR where HLDmcnk = 'APE' and HLDhnok = 2"))
-                   Assert.Equal("850.50", Forms().HoldrForm.HLDPsxxTxt(1).Text)
+                   Assert.Equal("850.50", Pages().HoldrForm.HLDPsxxTxt(1).Text)
                End Sub)
     End Sub
 
@@ -51,13 +43,13 @@ Public Class PagesBTests
                    Dim f = Fresh("LIB", 7, 0)
                    Db.Exec("insert into TB_HOLDR values ('LIB', 1, 0, 100, 0, 400, 0), ('LIB', 2, 0, 100, 0, 800, 0), ('LIB', 3, 0, 100, 0, 1200, 0)")
                    Click("LIB", ID_ITEM_REPOCYL_INF)
-                   Assert.False(Forms().HoldrForm.HLDTypxCmb(0).Visible)
+                   Assert.False(Pages().HoldrForm.HLDTypxCmb(0).Visible)
                    f.B_Chg.PerformClick()
-                   Forms().HoldrForm.HoldrChk(1).CheckState = CheckState.Unchecked
+                   Pages().HoldrForm.HoldrChk(1).CheckState = CheckState.Unchecked
                    f.OkBtn.PerformClick()
                    Assert.Equal(800D, Value("select HLDpsxx from TB_HOLDR where HLDmcnk = 'LIB' and HLDhnok = -2"))
                    Assert.Equal(0, CInt(Db.Scalar("select count(*) from TB_HOLDR where HLDmcnk = 'LIB' and HLDhnok = 2")))
-                   Assert.False(Forms().HoldrForm.HLDSzxxTxt(1).Enabled)
+                   Assert.False(Pages().HoldrForm.HLDSzxxTxt(1).Enabled)
                End Sub)
     End Sub
 
@@ -67,11 +59,11 @@ Public Class PagesBTests
                    Dim f = Fresh("APE", 11, 40)
                    Db.Exec("insert into TB_WSHOT (WSTmcnk, WSTwnok, WSTszxx, WSTpsxx, Open_Direction) values ('APE', 1, 50, 500, 0), ('APE', 2, 50, 1000, 2)")
                    Click("APE", ID_ITEM_WSHOT_INF)
-                   Assert.Equal("1000.00", Forms().WshotForm.WSTPsxxTxt(1).Text)
-                   Assert.Equal(2, Forms().WshotForm.WSTOpenCmb(1).SelectedIndex)
+                   Assert.Equal("1000.00", Pages().WshotForm.WSTPsxxTxt(1).Text)
+                   Assert.Equal(2, Pages().WshotForm.WSTOpenCmb(1).SelectedIndex)
                    ChangeAndSave(f, Sub()
-                                        Type(Forms().WshotForm.WSTSzxxTxt(1), "75")
-                                        Forms().WshotForm.WSTOpenCmb(1).SelectedIndex = 3
+                                        Type(Pages().WshotForm.WSTSzxxTxt(1), "75")
+                                        Pages().WshotForm.WSTOpenCmb(1).SelectedIndex = 3
                                     End Sub)
                    Assert.Equal(75D, Value("select WSTszxx from TB_WSHOT where WSTmcnk = 'APE' and WSTwnok = 2"))
                    Assert.Equal(3, CInt(Db.Scalar("select Open_Direction from TB_WSHOT where WSTmcnk = 'APE' and WSTwnok = 2")))
@@ -86,9 +78,9 @@ Public Class PagesBTests
                        Db.Exec("insert into TB_TAPIN (TAPmcnk, TAPtnok, TAPsizx, TAPdzlx, TAPdzrx, TAPdzxx) values ('APE', ?, 5, 3, 4, 8)", If(i < 4, i, -i))
                    Next
                    Click("APE", ID_ITEM_TAPIN_INF)
-                   Assert.Equal("3.00", Forms().TapinForm.TAPDzlxTxt(2).Text)
-                   Assert.False(Forms().TapinForm.TAPDzlxTxt(3).Enabled)
-                   ChangeAndSave(f, Sub() Type(Forms().TapinForm.TAPDzlxTxt(2), "7"))
+                   Assert.Equal("3.00", Pages().TapinForm.TAPDzlxTxt(2).Text)
+                   Assert.False(Pages().TapinForm.TAPDzlxTxt(3).Enabled)
+                   ChangeAndSave(f, Sub() Type(Pages().TapinForm.TAPDzlxTxt(2), "7"))
                    Assert.Equal(7D, Value("select TAPdzlx from TB_TAPIN where TAPmcnk = 'APE' and TAPtnok = 3"))
                    Assert.Equal(14D, Value("select TAPdzxx from TB_TAPIN where TAPmcnk = 'APE' and TAPtnok = 3"))
                    Assert.Equal(8D, Value("select TAPdzxx from TB_TAPIN where TAPmcnk = 'APE' and TAPtnok = 1"))
@@ -100,12 +92,12 @@ Public Class PagesBTests
         Ui.Run(Sub()
                    Dim f = Fresh("APE", 11, 40)
                    Click("APE", ID_ITEM_HASSINKI_INF)
-                   Assert.True(Forms().HassinkiForm.NonDataLbl.Visible)
-                   Assert.False(Forms().HassinkiForm.BasePicPLPRM.Visible)
+                   Assert.True(Pages().HassinkiForm.NonDataLbl.Visible)
+                   Assert.False(Pages().HassinkiForm.BasePicPLPRM.Visible)
                    Array.Clear(gl_TAPtnok, 0, gl_TAPtnok.Length) ' no slot read yet, as right after start-up
                    Click("APE", ID_ITEM_TAPIN_INF)
-                   Assert.True(Forms().TapinForm.NonDataLbl.Visible)
-                   Assert.False(Forms().TapinForm.BasePicTapin.Visible)
+                   Assert.True(Pages().TapinForm.NonDataLbl.Visible)
+                   Assert.False(Pages().TapinForm.BasePicTapin.Visible)
                    f.B_Chg.PerformClick()
                    Assert.Equal(300, EditMode)
                    f.CancelBtn.PerformClick()
@@ -119,11 +111,11 @@ Public Class PagesBTests
                    Dim f = Fresh("APE", 11, 40)
                    Db.Exec("insert into TB_TRNPT (TRNmcnk, TRNflgx, TRNcutx, TRNchkx) values ('APE', 0, 100, 1)")
                    Click("APE", ID_ITEM_TRNPT_INF)
-                   Assert.Equal("100.00", Forms().TrnptForm.TRNCutxTxt.Text)
-                   Assert.True(Forms().TrnptForm.TRNChkxOpt(1).Checked)
+                   Assert.Equal("100.00", Pages().TrnptForm.TRNCutxTxt.Text)
+                   Assert.True(Pages().TrnptForm.TRNChkxOpt(1).Checked)
                    ChangeAndSave(f, Sub()
-                                        Forms().TrnptForm.TRNFlgxOpt(1).Checked = True
-                                        Type(Forms().TrnptForm.TRNCutxTxt, "123.45")
+                                        Pages().TrnptForm.TRNFlgxOpt(1).Checked = True
+                                        Type(Pages().TrnptForm.TRNCutxTxt, "123.45")
                                     End Sub)
                    Assert.Equal(1, CInt(Db.Scalar("select TRNflgx from TB_TRNPT where TRNmcnk = 'APE'")))
                    Assert.Equal(123.45D, Value("select TRNcutx from TB_TRNPT where TRNmcnk = 'APE'"))
@@ -137,14 +129,14 @@ Public Class PagesBTests
                    Dim f = Fresh("APE", 11, 40)
                    Db.Exec("insert into TB_PLPRM (PLPmcnk, PLPplnx, PLPplsx, PLPfqmaxx) values ('APE', 'Standard', 1, 2000)")
                    Click("APE", ID_ITEM_HASSINKI_INF)
-                   Assert.Equal("2000", Forms().HassinkiForm.PLPFqmaxxTxt.Text)
-                   Assert.Equal(1, Forms().HassinkiForm.PLPPlsxCmb.SelectedIndex)
-                   Type(Forms().HassinkiForm.PLPFqmaxxTxt, "9") ' before Change the box takes no keys
-                   Assert.Equal("2000", Forms().HassinkiForm.PLPFqmaxxTxt.Text)
+                   Assert.Equal("2000", Pages().HassinkiForm.PLPFqmaxxTxt.Text)
+                   Assert.Equal(1, Pages().HassinkiForm.PLPPlsxCmb.SelectedIndex)
+                   Type(Pages().HassinkiForm.PLPFqmaxxTxt, "9") ' before Change the box takes no keys
+                   Assert.Equal("2000", Pages().HassinkiForm.PLPFqmaxxTxt.Text)
                    Assert.False(TB_PLPRM_Touched)
                    ChangeAndSave(f, Sub()
-                                        Type(Forms().HassinkiForm.PLPFqmaxxTxt, "5000")
-                                        Forms().HassinkiForm.PLPPlsxCmb.SelectedIndex = 2
+                                        Type(Pages().HassinkiForm.PLPFqmaxxTxt, "5000")
+                                        Pages().HassinkiForm.PLPPlsxCmb.SelectedIndex = 2
                                     End Sub)
                    Assert.Equal(5000, CInt(Db.Scalar("select PLPfqmaxx from TB_PLPRM where PLPmcnk = 'APE'")))
                    Assert.Equal(2, CInt(Db.Scalar("select PLPplsx from TB_PLPRM where PLPmcnk = 'APE'")))
@@ -158,8 +150,8 @@ Public Class PagesBTests
                    Db.Exec("insert into TB_PLPRM (PLPmcnk, PLPplnx, PLPplsx, PLPfqminx, PLPfqmaxx) values ('APE', 'Standard', 1, 100, 2000)")
                    Click("APE", ID_ITEM_HASSINKI_INF)
                    f.B_Chg.PerformClick()
-                   Type(Forms().HassinkiForm.PLPFqmaxxTxt, "3000")
-                   Type(Forms().HassinkiForm.PLPFqminxTxt, "40000")
+                   Type(Pages().HassinkiForm.PLPFqmaxxTxt, "3000")
+                   Type(Pages().HassinkiForm.PLPFqminxTxt, "40000")
                    f.OkBtn.PerformClick()
                    Assert.Contains(MyLoadResString(hLib, 33024).Substring(2), Ui.LastMessage())
                    Assert.Equal(300, EditMode)
@@ -168,7 +160,7 @@ Public Class PagesBTests
                    f.CancelBtn.PerformClick()
                    Assert.Equal(100, EditMode)
                    Assert.Equal(100, CInt(Db.Scalar("select PLPfqminx from TB_PLPRM where PLPmcnk = 'APE'")))
-                   Assert.Equal("100", Forms().HassinkiForm.PLPFqminxTxt.Text)
+                   Assert.Equal("100", Pages().HassinkiForm.PLPFqminxTxt.Text)
                End Sub)
     End Sub
 

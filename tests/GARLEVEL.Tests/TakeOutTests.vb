@@ -26,13 +26,6 @@ Public Class TakeOutTests
         Return Global.GARLEVEL.My.MyProject.Forms.TakeOutForm
     End Function
 
-    ' Types text into a box as the user does: the key goes through the box's KeyPress handler, then the text is set.
-    Private Shared Sub Type(box As Control, text As String)
-        Dim e As New KeyPressEventArgs(text(0))
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
-        If Not e.Handled Then box.Text = text
-    End Sub
-
     ' Opens a dialog with its button on the page and drives it with the given steps.
     Private Shared Sub Dialog(Of T As Form)(button As Button, steps As Action(Of T))
         Ui.Replies.Enqueue(New Action(Of Form)(Sub(d) steps(DirectCast(d, T))))
@@ -46,10 +39,6 @@ Public Class TakeOutTests
         Ui.Pump()
         Assert.Equal(100, CInt(EditMode))
     End Sub
-
-    Private Shared Function Value(sql As String) As Decimal
-        Return CDec(Db.Scalar(sql))
-    End Function
 
     <Fact>
     Public Sub PageShowsTheRowsAndOkStoresTheEditedSections()
