@@ -131,7 +131,7 @@ Partial Friend Class MDIForm1
                     Else
                         ' A match sets DspNum to -1, and the selection is made after the loop.
                         If Trim(SelectMcnk) = Trim(MACHINE.Value) Then
-                            Node3 = Node2
+                            Node3 = Node1
                             DspNum = -1
                         End If
                     End If
@@ -290,9 +290,9 @@ Partial Friend Class MDIForm1
 		
 		MacmtRS.Close()
 
-        ' Setting SelectedNode raises the tree's selection events for the first top-level node.
+        ' Setting SelectedNode raises the tree's selection events for the selected machine's node.
         If DspNum = -1 Then
-            TreeView_window.SelectedNode = TreeView_window.Nodes.Item(0)
+            TreeView_window.SelectedNode = Node3
         End If
 
     End Sub
