@@ -8,13 +8,13 @@ Public Class AddTests
             "[TB_CUTHD]", "CUTmcnk=*", "CUTmtlk=SPC", "CUTthnk=1.5", "CUTlascrmk=T1", "[TB_CPROC]", "PROmcnk=*", "PROlascrmk=T1", "PROtypk=1", "PROspdx=1200"))
     End Sub
 
-    ' The Add dialog's reply: the name typed, TEST.def picked, OK; its caption and maker list are noted in seen.
-    Private Shared Function AddAs(name As String, seen As List(Of String)) As Action(Of Form)
+    ' The Add dialog's reply: the name typed, the definition picked, OK; its caption and maker list are noted in seen.
+    Private Shared Function AddAs(name As String, seen As List(Of String), Optional def As String = "TEST.def") As Action(Of Form)
         Return Sub(d)
                    Dim a = DirectCast(d, AddForm)
                    seen.Add(a.Text & "|" & a.Maker_Cmb.Visible & "|" & a.Maker_Cmb.Text)
                    Type(a.McnkTxt, name)
-                   a.DefLst.SelectedItem = "TEST.def"
+                   a.DefLst.SelectedItem = def
                    a.OkBtn.PerformClick()
                End Sub
     End Function
@@ -47,6 +47,20 @@ Public Class AddTests
                    Next
                    Click("MD1", ID_ITEM_NC_INF)
                    Assert.True(Global.GARLEVEL.My.MyProject.Forms.NCForm.Visible)
+                   ' The shipped definition: its take-out dialogs open, and its condition stores an edit in a process row beyond the first.
+                   Ui.Replies.Enqueue(AddAs("STD", seen, "STANDARD-11.def"))
+                   f.B_Add_FENVILIN.PerformClick()
+                   Click("STD", ID_ITEM_TAKEOUT_INF)
+                   Dim t = Pages().TakeOutForm
+                   Assert.True(t.PadInfBtn.Enabled And t.RailInfBtn.Enabled And t.SensorBtn.Enabled And t.SubPunchInfBtn.Enabled)
+                   Click("STD", ID_ITEM_SETUDAN_INF)
+                   Pages().SetudanForm.ChgBtn.PerformClick()
+                   Ui.Pump()
+                   Pages().SetuChildrenForm.SSTab1.SelectedIndex = 1
+                   Type(Pages().SetuChildrenForm.K4OutxTxt(3), "777")
+                   f.OkBtn.PerformClick()
+                   Ui.Pump()
+                   Assert.Equal(1, CInt(Db.Scalar("select count(*) from TB_CPROC where PROmcnk = 'STD' and PROtypk = 3 and PROoutx = 777")))
                End Sub)
     End Sub
 
