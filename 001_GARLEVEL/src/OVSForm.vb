@@ -100,7 +100,7 @@ Friend Class OVSForm
 	Private Sub InstallPos_X_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_InstallPos_X.TextChanged
 		' Setting Text from code, as the load does, also runs this handler, so the touched flag is
 		' set then too.
-		Call Input2Num(Txt_InstallPos_X, 4, gl_keta, 0)
+		Call Input2Num(Txt_InstallPos_X, 4, GetUnderKetaByMctx(SelectMcnKind), 0)
 		TB_OVSLASHD_Touched = True
 	End Sub
 	
@@ -124,7 +124,7 @@ Friend Class OVSForm
 	End Sub
 	
 	Private Sub Txt_InstallPos_Y_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_InstallPos_Y.TextChanged
-		Call Input2Num(Txt_InstallPos_Y, 4, gl_keta, 0)
+		Call Input2Num(Txt_InstallPos_Y, 4, GetUnderKetaByMctx(SelectMcnKind), 0)
 		TB_OVSLASHD_Touched = True
 	End Sub
 	
@@ -146,7 +146,7 @@ Friend Class OVSForm
 	End Sub
 	
 	Private Sub Txt_DetHoleSizeMin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_DetHoleSize_Min.TextChanged
-		Call Input2Num(Txt_DetHoleSize_Min, 4, gl_keta, 0)
+		Call Input2Num(Txt_DetHoleSize_Min, 4, GetUnderKetaByMctx(SelectMcnKind), 0)
 		TB_OVSLASHD_Touched = True
 	End Sub
 	
@@ -173,7 +173,7 @@ Friend Class OVSForm
 	End Sub
 	
 	Private Sub Txt_DetHoleSizeMax_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_DetHoleSize_Max.TextChanged
-		Call Input2Num(Txt_DetHoleSize_Max, 4, gl_keta, 0)
+		Call Input2Num(Txt_DetHoleSize_Max, 4, GetUnderKetaByMctx(SelectMcnKind), 0)
 		TB_OVSLASHD_Touched = True
 	End Sub
 	

@@ -61,12 +61,13 @@ Public Class PagesATests
     Public Sub OvalHoleSensorPageStoresTheEditedPosition()
         Ui.Run(Sub()
                    Fresh("LAS", 30, 40)
-                   Db.Exec("insert into TB_LASHD (LASmcnk, LASaxix, LASovpxx) values ('LAS', 1.5, 3)")
+                   Db.Exec("insert into TB_LASHD (LASmcnk, LASaxix, LASovpxx) values ('LAS', 1.5, 12.125)")
                    Click("LAS", ID_ITEM_LASHDOVS_INF)
                    Dim p = Pages.OVSForm
-                   Assert.Equal("3.00", p.Txt_InstallPos_X.Text)
-                   ChangeAndOk("LAS", Sub() Type(p.Txt_InstallPos_X, "7.5"))
-                   Assert.Equal(7.5D, CDec(Db.Scalar("select LASovpxx from TB_LASHD")))
+                   Assert.Equal("12.125", p.Txt_InstallPos_X.Text) ' a laser machine's third decimal
+                   ChangeAndOk("LAS", Sub() Type(p.Txt_InstallPos_Y, "7.5"))
+                   Assert.Equal(7.5D, CDec(Db.Scalar("select LASovpyx from TB_LASHD")))
+                   Assert.Equal(12.125D, CDec(Db.Scalar("select LASovpxx from TB_LASHD")))
                    Assert.Equal(1.5D, CDec(Db.Scalar("select LASaxix from TB_LASHD")))
                End Sub)
     End Sub
