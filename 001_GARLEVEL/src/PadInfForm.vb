@@ -141,6 +141,10 @@ Partial Friend Class PadInfForm
 			Exit Function
 		End If
 		
+        ' The sentinels start inverted, so the first record of any group sets both Row_max and
+        ' Row_min.
+        Row_max = -999
+        Row_min = 999
         ' The loop runs over table indexes taken from the first and last combo ItemData. This
         ' relies on CreGroup_nameCmb having filled the combo as 1 to TB_TK_GROUP_INFTblCnt in
         ' order.
@@ -169,10 +173,6 @@ Partial Friend Class PadInfForm
             ReDim Preserve TB_TK_GROUP_INFTbl(i).TK_ADPAD_INFTbl(TB_TK_GROUP_INFTbl(i).Pad_number)
 
             Row_cnt = 0
-            ' The sentinels start inverted, so the first record always sets both Row_max and
-            ' Row_min.
-            Row_max = -999
-            Row_min = 999
             Do Until rs.EOF
                 Row_cnt = Row_cnt + 1
 
@@ -194,6 +194,7 @@ Partial Friend Class PadInfForm
                 rs.MoveNext()
             Loop 
             rs.Close()
+        Next i
 
             '行によるパット位置の修正　テーブル作成
             PadByRowTblCnt = Row_max - Row_min + 1
@@ -204,8 +205,6 @@ Partial Friend Class PadInfForm
                 PadByRowTbl(sBuf).Compensation_x = 0
                 PadByRowTbl(sBuf).Compensation_y = 0
             Next RowCnt
-
-        Next i
 	End Function
 	
     Function UpdateTB_TK_ADPAD_INF(ByRef i_mode As Short, ByRef i_mcnk As String, ByRef i_gname As String) As Boolean

@@ -106,6 +106,20 @@ Public Class TakeOutTests
     End Sub
 
     <Fact>
+    Public Sub PadRowComboListsTheRowsOfEveryGroup()
+        Ui.Run(Sub()
+                   Machine()
+                   Db.Exec("update TB_TK_ADPAD_INF set Row = 3 where Group_name = 'A' and Col = 2")
+                   Dim rows As String() = Nothing
+                   Dialog(Of PadInfForm)(Page().PadInfBtn, Sub(d)
+                                                               rows = d.PadByRowCmb.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
+                                                               d.BackBtn.PerformClick()
+                                                           End Sub)
+                   Assert.Equal({"1", "2", "3"}, rows)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RailDialogOkWritesTheEditedRail()
         Ui.Run(Sub()
                    Machine()
