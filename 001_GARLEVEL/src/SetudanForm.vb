@@ -1676,6 +1676,7 @@ LOOP_ERR:
 		If BtnStatus = True Then
 			System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 			CreBothLists()
+			SetBtnEnabled()
 		End If
 		System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 		Exit Sub
