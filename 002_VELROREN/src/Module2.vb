@@ -261,6 +261,7 @@ Module Module2
         ' Concatenating with a space before trimming turns a Nothing argument into "" instead of
         ' failing in Trim.
         st_usesx = Trim(i_usesx & Space(1))
+        i_return = ""
         For i = 1 To UsesxTblCnt
             If Trim(UsesxTbl(i).key) = st_usesx Then
                 i_return = Trim(UsesxTbl(i).Data)

@@ -37,6 +37,16 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyUseColumnShowsNothing()
+        Ui.Run(Sub()
+                   Dim f = Fresh("P", "P001", 1, 1, 10)
+                   Db.Exec("update TB_PUNCH set PNHuses2x = '1', PNHuses3x = ''")
+                   f.PNHAllDspBtn.PerformClick()
+                   Assert.Equal({"Normal", "Special", "", "Normal"}, Enumerable.Range(7, 4).Select(Function(c) f.PNHGrid.get_TextMatrix(1, c)))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddingAPunchWritesItToTheTableAndTheGrid()
         Ui.Run(Sub()
                    Dim f = Fresh("P", "P001", 1, 1, 10)
