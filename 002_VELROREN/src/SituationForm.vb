@@ -145,9 +145,9 @@ Partial Friend Class SituationForm
 		Loop 
 		TolifRS.Close()
 		
-		If first = True Then
+		If Me.Grid1.Rows > 1 Then
 		Else
-			' With no history rows added, the grid is cut to the header plus one data row.
+			' With no row at all, one empty data row is added below the header.
 			Me.Grid1.Rows = 2
 		End If
 		

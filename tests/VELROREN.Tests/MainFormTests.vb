@@ -47,6 +47,21 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub SettingStatusWithoutHistoryListsEveryCurrentRow()
+        Ui.Run(Sub()
+                   Dim f = Fresh("P", "P001", 1, 1, 10)
+                   Db.Exec("insert into TB_TOLCR values ('P001', 'M1', '1'), ('P001', 'M2', '2')")
+                   Dim rows As String() = Nothing
+                   Ui.Replies.Enqueue(New Action(Of Form)(Sub(d)
+                                                              rows = Column(DirectCast(d, SituationForm).Grid1, 0)
+                                                              d.Close()
+                                                          End Sub))
+                   f.SituationBtn.PerformClick()
+                   Assert.Equal({"M1", "M2"}, rows)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddingAPunchWritesItToTheTableAndTheGrid()
         Ui.Run(Sub()
                    Dim f = Fresh("P", "P001", 1, 1, 10)
