@@ -18,6 +18,9 @@ Partial Friend Class MainForm
 		For Each key As String In New String() {"", "ADD", "CHG", "DEL", "", "PRT"}
 			Toolbar1.Buttons.Add(key, key)
 		Next
+		' So were the grids' column counts (21 and 9), read on End even when the grids were never set up.
+		PNHGrid.Cols = 21
+		DIFGrid.Cols = 9
 	End Sub
 	
 	'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
