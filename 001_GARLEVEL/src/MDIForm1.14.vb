@@ -40,8 +40,10 @@ Partial Friend Class MDIForm1
 		
 		Dim Check_OK As Boolean
         DspNum = 0
-        ' The tree is rebuilt from scratch on each call.
+        ' The tree is rebuilt from scratch on each call. Under Mono, clearing a selected machine that
+        ' is expanded raises AfterCollapse; its mark would make the next real click be skipped.
         TreeView_window.Nodes.Clear()
+        bTreeHeadclick = False
 		Do Until MacmtRS.EOF
 			' The fixed-length holder pads or cuts to 20 characters, so every key built from
 			' MACHINE has a name part of the same width. For example, "M1" is stored as "M1" plus

@@ -93,6 +93,21 @@ Public Class CopyDeleteTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AfterARebuildWithAMachineExpandedOneClickSelectsTheMachineDeleteNames()
+        Ui.Run(Sub()
+                   Dim f = Fresh("M1", 11, 40, "M2", 11, 40)
+                   Click("M1")
+                   Node("M1").Expand()
+                   Click("M1") ' on the plus sign: the program skips it
+                   f.B_Redisplay.PerformClick()
+                   Click("M2")
+                   Ui.Replies.Enqueue(DialogResult.No)
+                   f.B_Del.PerformClick()
+                   Assert.Contains(Text(30036, "M2"), Ui.LastMessage())
+               End Sub)
+    End Sub
+
     ' Machine "M1" (kind 11, NC type 40) with one row in every table and a DATA\MJC file, selected in the tree.
     Private Shared Function Machine() As MDIForm1
         Dim f = Fresh("M1", 11, 40)
