@@ -319,9 +319,6 @@ Error_Renamed:
     '*********************************************************************************
 
     Public Sub B_Redisplay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles B_Redisplay.Click
-        Dim wk_index As Integer
-        Dim Treenode As System.Windows.Forms.TreeNode
-
         StatusBar1.Panels(1).Text = ""
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
@@ -329,22 +326,10 @@ Error_Renamed:
         ' 全子画面アンロード
         UnloadAllSubForms()
 
-        ' 選択項目取得
-        Treenode = TreeView_window.SelectedNode
-        ' 表示項目本体のインデックス取得
-        If Treenode Is Nothing Then
-            CreTreeView1()
-        Else
-            ' Climbs to the top-level node, because only a root index can be matched after the
-            ' tree is rebuilt. That index must still exist in the new tree.
-            Do Until Treenode.Parent Is Nothing
-                Treenode = Treenode.Parent
-            Loop
-            wk_index = Treenode.Index
-            CreTreeView1()
-            TreeView_window.SelectedNode = TreeView_window.Nodes(wk_index)
-            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
-        End If
+        ' The rebuilt tree selects the node of the machine SelectMcnk names, the one Change, Copy
+        ' and Delete act on.
+        CreTreeView1()
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 
     End Sub
 

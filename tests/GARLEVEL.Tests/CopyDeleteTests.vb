@@ -108,6 +108,17 @@ Public Class CopyDeleteTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AfterCopyToANameThatSortsFirstTheHighlightedMachineIsTheOneDeleteNames()
+        Ui.Run(Sub()
+                   Dim f = Machine()
+                   Copy(f, "A0")
+                   Ui.Replies.Enqueue(DialogResult.No)
+                   f.B_Del.PerformClick()
+                   Assert.Contains(Text(30036, f.TreeView_window.SelectedNode.Text), Ui.LastMessage())
+               End Sub)
+    End Sub
+
     ' Machine "M1" (kind 11, NC type 40) with one row in every table and a DATA\MJC file, selected in the tree.
     Private Shared Function Machine() As MDIForm1
         Dim f = Fresh("M1", 11, 40)
