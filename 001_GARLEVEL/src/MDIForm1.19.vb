@@ -696,22 +696,22 @@ ERROR_SKIP:
             M_Display.Enabled = True
             M_Help.Enabled = True
             B_Add.Enabled = UserCanAddFlg
-            ' ***** Start Upd 2017/02/22 2-2-7-③ *****
-            wval = "COMMON"
-            wrk_key = "SystemInformation"
-            keyword = "Language"
-            BRIREVANRegQueryValueEx(wval, wrk_key, keyword, lang_val)
-            ' Only a language value starting with "Japanese" leaves the PDL add item as it is. Any
-            ' other value, including an empty one, disables it.
-            If VB.Left(Trim(lang_val), Len("Japanese")) = "Japanese" Then '日本語の場合
-            Else                                                          '日本語以外の場合
-                B_Add_PDL.Enabled = False
-            End If
-            ' ***** End Upd 2017/02/22 2-2-7-③ *****
             B_Chg.Enabled = False
             B_Copy.Enabled = UserCanCpyFlg
             B_Del.Enabled = UserCanDelFlg
         End If
+        ' ***** Start Upd 2017/02/22 2-2-7-③ *****
+        wval = "COMMON"
+        wrk_key = "SystemInformation"
+        keyword = "Language"
+        BRIREVANRegQueryValueEx(wval, wrk_key, keyword, lang_val)
+        ' Only a language value starting with "Japanese" leaves the PDL add item as it is. Any
+        ' other value, including an empty one, disables it, whether or not the tree is empty.
+        If VB.Left(Trim(lang_val), Len("Japanese")) = "Japanese" Then '日本語の場合
+        Else                                                          '日本語以外の場合
+            B_Add_PDL.Enabled = False
+        End If
+        ' ***** End Upd 2017/02/22 2-2-7-③ *****
 
         '----------------------------------------------------------------------------------------------
         'ボタンバーの状態を設定する

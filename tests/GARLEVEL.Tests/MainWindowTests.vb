@@ -39,6 +39,23 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyStartUnderEnglishLeavesAddPdlOff()
+        Ui.Run(Sub()
+                   Dim f = Fresh()
+                   Dim reg = Environment.GetEnvironmentVariable("WINREG_FILE"), saved = IO.File.ReadAllText(reg)
+                   Try
+                       IO.File.WriteAllText(reg, Text.RegularExpressions.Regex.Replace(saved, "Language=.*", "Language=English"))
+                       f.B_Add_PDL.Enabled = True ' as in a new process
+                       GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+                       Assert.Equal(0, f.TreeView_window.Nodes.Count)
+                       Assert.False(f.B_Add_PDL.Enabled)
+                   Finally
+                       IO.File.WriteAllText(reg, saved)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StartUpCheckShowsTheDriversMessageWhenTheDatabaseRefuses()
         Ui.Run(Sub()
                    Dim f = Main()
