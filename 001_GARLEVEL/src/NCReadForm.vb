@@ -8,6 +8,7 @@ Friend Class NCReadForm
 
     Private Const FILE_SIZE_AMNC As Integer = 127200
 
+    ' ByVal, not ByRef: Mono cannot marshal a Declare's ByRef String (an ANSI BSTR) and fails the call.
     Private Declare Function BrirevanJkf_FS16 Lib "BrirevanJkf.dll" (ByVal lpszJkfFileName As String) As Short
     Private Declare Function BrirevanJkf_AMNC Lib "BrirevanJkf.dll" (ByVal lpszJkfFileName As String) As Short
     Private Declare Function BrirevanJkf_AMNC_F Lib "BrirevanJkf.dll" (ByVal lpszJkfFileName As String) As Short
