@@ -274,7 +274,7 @@ Partial Friend Class MDIForm1
 				If WshotForm.WshotChk(index).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 					adrs = Math.Abs(MyVal(gl_WSTwnok(index))) - 1
 					idx = gl_WShotChk(index)
-					If adrs >= 0 Then Call WshotForm.SetEnabled(adrs, idx)
+					Call WshotForm.SetEnabled(adrs, idx)
 				End If
 			Next 
 			For index = 0 To 1
@@ -289,7 +289,7 @@ Partial Friend Class MDIForm1
 				If TapinForm.TapinChk(index).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 					adrs = Math.Abs(MyVal(gl_TAPtnok(index))) - 1
 					idx = gl_TapinChk(index)
-					If adrs >= 0 Then Call TapinForm.SetEnabled(adrs, idx)
+					Call TapinForm.SetEnabled(adrs, idx)
 				End If
 			Next 
 			For index = 0 To 7
@@ -308,7 +308,7 @@ Partial Friend Class MDIForm1
 				If HoldrForm.HoldrChk(index).CheckState = System.Windows.Forms.CheckState.Unchecked Then
 					adrs = Math.Abs(MyVal(gl_HLDhnok(index))) - 1
 					idx = gl_HoldrChk(index)
-					If adrs >= 0 Then Call HoldrForm.SetEnabled(adrs, idx)
+					Call HoldrForm.SetEnabled(adrs, idx)
 				End If
 			Next 
 			For index = 0 To 2

@@ -70,7 +70,7 @@ Module Module2
     Public gl_DECshapek(6), gl_DECtype1x(6), gl_DECtype2x(6), gl_DECtype3x(6), gl_DECtype4x(6), gl_DECtype5x(6) As String
     Public gl_EGEanlx(9), gl_EGEdutx(9), gl_EGEenok(9), gl_EGEfrqx(9), gl_EGEgkdx(9), gl_EGEgpsx(9), gl_EGEoutx(9) As String
     Public gl_EGErdsx(9), gl_EGErdtx(9), gl_EGErfqx(9), gl_EGErspx(9), gl_EGEtimx(9) As String
-    Public gl_HLDhnok(2), gl_HLDpsxx(2), gl_HLDpsyx(2), gl_HLDszxx(2), gl_HLDszyx(2), gl_HLDtypx(2) As String
+    Public gl_HLDpsxx(2), gl_HLDpsyx(2), gl_HLDszxx(2), gl_HLDszyx(2), gl_HLDtypx(2) As String
     Public gl_PASdutix(4), gl_PASdutpx(4), gl_PASfcusx(4), gl_PASfrqix(4), gl_PASfrqpx(4), gl_PASgsgsx(4) As String
     Public gl_PASgskdx(4), gl_PASgspsx(4), gl_PASofstx(4), gl_PASoutx(4), gl_PASpatmx(4), gl_PASpictx(4) As String
     Public gl_PASpltpx(4), gl_PASpnok(4), gl_PASstnmx(4), gl_PASsttmx(4) As String
@@ -79,9 +79,13 @@ Module Module2
     Public gl_PROoutx(10), gl_PROpierce(10), gl_PROpnox(10), gl_PROptmx(10), gl_PROptpx(10), gl_PROspdx(10) As String
     Public gl_PROtypk(10) As String
     Public gl_TAPdzlx(7), gl_TAPdzrx(7), gl_TAPdzxx(7), gl_TAPdzyx(7), gl_TAPemcx(7), gl_TAPpsxx(7), gl_TAPpsyx(7) As String
-    Public gl_TAPsizx(7), gl_TAPsmcx(7), gl_TAPtnok(7) As String
+    Public gl_TAPsizx(7), gl_TAPsmcx(7) As String
     Public gl_WSTdexx(1), gl_WSTdeyx(1), gl_WSTdpxx(1), gl_WSTdpyx(1), gl_WSTdtix(1), gl_WSTemcx(1), gl_WSTopen(1) As String
-    Public gl_WSTpsxx(1), gl_WSTpsyx(1), gl_WSTsmcx(1), gl_WSTszxx(1), gl_WSTszyx(1), gl_WSTwnok(1) As String
+    Public gl_WSTpsxx(1), gl_WSTpsyx(1), gl_WSTsmcx(1), gl_WSTszxx(1), gl_WSTszyx(1) As String
+    ' Slot numbers: unused (-1, -2, ...) until a page reads its rows, as GetCurDBCLUMP sets gl_CLPpnok.
+    Public gl_HLDhnok() As String = {"-1", "-2", "-3"}
+    Public gl_TAPtnok() As String = {"-1", "-2", "-3", "-4", "-5", "-6", "-7", "-8"}
+    Public gl_WSTwnok() As String = {"-1", "-2"}
     Public gl_CLPChkCmb(7) As Short
     Public gl_ClumpChk(7), gl_HoldrChk(2), gl_TapinChk(7), gl_WShotChk(1) As Boolean
     ' Set by a page's edit handlers; DBProcs writes only the touched tables, ClearAllDBTouchedFlg clears them.

@@ -94,7 +94,7 @@ Public Class PagesBTests
                    Click("APE", ID_ITEM_HASSINKI_INF)
                    Assert.True(Pages().HassinkiForm.NonDataLbl.Visible)
                    Assert.False(Pages().HassinkiForm.BasePicPLPRM.Visible)
-                   Array.Clear(gl_TAPtnok, 0, gl_TAPtnok.Length) ' no slot read yet, as right after start-up
+                   GetType(Module2).TypeInitializer.Invoke(Nothing, Nothing) ' the slot globals as start-up leaves them: no slot read yet
                    Click("APE", ID_ITEM_TAPIN_INF)
                    Assert.True(Pages().TapinForm.NonDataLbl.Visible)
                    Assert.False(Pages().TapinForm.BasePicTapin.Visible)
