@@ -165,19 +165,22 @@ Friend Class AddForm
 	''' </summary>
 	Public Function ChkDuplicated(ByVal i_mcnk As String) As Boolean
 		Dim rs As RDO.rdoResultset
-		Try
-			rs = OpenQuery(MasinfDB, "select MACmcnk from TB_MACMT where trim(MACmcnk) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
-			ChkDuplicated = False
-			Do Until rs.EOF
-				If StrComp(Trim(rs.rdoColumns("MACmcnk").Value & ""), Trim(i_mcnk), CompareMethod.Text) = 0 Then ChkDuplicated = True
-				rs.MoveNext()
-			Loop
-			rs.Close()
-		Catch ex As Exception
+		On Error Resume Next
+		ChkDuplicated = True
+		rs = OpenQuery(MasinfDB, "select MACmcnk from TB_MACMT where trim(MACmcnk) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
+		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = OtherErr0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = OtherErr1 Then
+			'処理を継続
+		Else
 			ErrArgCnt = 0
-			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
-			ChkDuplicated = True
-		End Try
+			Call DspErrMsg(ConnectFaildMSG, ErrArgCnt, ErrArgTbl)
+			Exit Function
+		End If
+		ChkDuplicated = False
+		Do Until rs.EOF
+			If StrComp(Trim(rs.rdoColumns("MACmcnk").Value & ""), Trim(i_mcnk), CompareMethod.Text) = 0 Then ChkDuplicated = True
+			rs.MoveNext()
+		Loop
+		rs.Close()
 	End Function
 
 	''' <summary>
@@ -209,29 +212,30 @@ Friend Class AddForm
 		Dim ls_line As String
 		Dim ls_val As String
 		Dim p As Integer
-		Try
-			For Each ls_line In System.IO.File.ReadAllLines(i_file)
-				ls_line = Trim(ls_line)
-				If ls_line.StartsWith("[") And ls_line.EndsWith("]") Then
-					If rs IsNot Nothing Then rs.Update() : rs.Close() : rs = Nothing
-					ls_line = Trim(Mid(ls_line, 2, Len(ls_line) - 2))
-					If (InStr(i_tables, " " & UCase(ls_line) & " ") > 0) = i_pick Then
-						rs = MasinfDB.OpenResultset("select * from " & ls_line & " where 1 = 0", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
-						rs.AddNew()
-					End If
-				ElseIf rs IsNot Nothing And ls_line <> "" And Not ls_line.StartsWith(";") Then
-					p = InStr(ls_line, "=")
-					ls_val = Trim(Mid(ls_line, p + 1))
-					rs.rdoColumns(Trim(ls_line.Substring(0, p - 1))).Value = IIf(ls_val = "*", Trim(i_mcnk), IIf(ls_val = "", DBNull.Value, ls_val))
+		On Error GoTo DB_PROC_ERR
+		For Each ls_line In System.IO.File.ReadAllLines(i_file)
+			ls_line = Trim(ls_line)
+			If ls_line.StartsWith("[") And ls_line.EndsWith("]") Then
+				If rs IsNot Nothing Then rs.Update() : rs.Close() : rs = Nothing
+				ls_line = Trim(Mid(ls_line, 2, Len(ls_line) - 2))
+				If (InStr(i_tables, " " & UCase(ls_line) & " ") > 0) = i_pick Then
+					rs = MasinfDB.OpenResultset("select * from " & ls_line & " where 1 = 0", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
+					rs.AddNew()
 				End If
-			Next
-			If rs IsNot Nothing Then rs.Update() : rs.Close()
-			AddDefRows = True
-		Catch ex As Exception
-			ErrArgCnt = 1
-			ErrArgTbl(0) = ex.Message
-			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
-			AddDefRows = False
-		End Try
+			ElseIf rs IsNot Nothing And ls_line <> "" And Not ls_line.StartsWith(";") Then
+				p = InStr(ls_line, "=")
+				ls_val = Trim(Mid(ls_line, p + 1))
+				rs.rdoColumns(Trim(ls_line.Substring(0, p - 1))).Value = IIf(ls_val = "*", Trim(i_mcnk), IIf(ls_val = "", DBNull.Value, ls_val))
+			End If
+		Next
+		If rs IsNot Nothing Then rs.Update() : rs.Close()
+		AddDefRows = True
+		Exit Function
+
+' A file that cannot be read, an unknown table or column, or a row the database refuses lands here.
+DB_PROC_ERR:
+		ErrArgCnt = 0
+		Call DspErrMsg(ConnectFaildMSG, ErrArgCnt, ErrArgTbl)
+		AddDefRows = False
 	End Function
 End Class
