@@ -78,8 +78,8 @@ Public Class BRIREVANLaserMaterialChg
         Dim lvItem As ListViewItem
         ' Every row is written back, not only the rows whose material was changed.
         For Each lvItem In ListView_SltptLst.Items
-            ' The first column picks the record, the second column becomes its new CUTmtlk, and
-            ' the thickness is passed as text.
+            ' The first column and the thickness (passed as text) pick the record, and the second
+            ' column becomes its new CUTmtlk.
             UpdateCUTHD(SelectMcnk, lvItem.Text, lvItem.SubItems(2).Text, lvItem.SubItems(1).Text)
         Next
     End Sub

@@ -1312,8 +1312,8 @@ LOOP_ERR:
 			ErrArgTbl(1) = Trim(lascrmk)
 			hEizi = GetErrMsg((30070), ErrLevel, ErrArgCnt, ErrArgTbl)
 			
-			' Clearing the selection makes the EtcNCSetBtn check below disable it, since the
-			' deleted row is gone from the list.
+			' Clearing the selection makes SetBtnEnabled below select the first row left and enable
+			' the buttons for it, or disable them when the list is empty.
 			SelectSetudanLascrmk = ""
 			
 			SetUpBothLists()
