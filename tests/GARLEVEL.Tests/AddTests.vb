@@ -31,7 +31,6 @@ Public Class AddTests
                    f.B_Add_FENVILIN.PerformClick()
                    Assert.Equal(MyLoadResString(hLib, 30001).Substring(2).Replace("&P0", "OWN1"), f.StatusBar1.Panels(1).Text)
                    Assert.Equal("OWN1", f.TreeView_window.SelectedNode.Text) ' the rebuilt tree selects the machine the program now acts on
-                   f.B_Add_PDL.Enabled = True ' as a Japanese-language installation has it (registry Language)
                    Ui.Replies.Enqueue(AddAs("PDL1", seen))
                    f.B_Add_PDL.PerformClick()
                    Ui.Replies.Enqueue(AddAs("MD1", seen))

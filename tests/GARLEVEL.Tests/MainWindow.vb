@@ -10,7 +10,10 @@ Friend Module MainWindow
         Dim f = Global.GARLEVEL.My.MyProject.Forms.MDIForm1
         If Not Started Then
             Started = True
+            Dim reg = Environment.GetEnvironmentVariable("WINREG_FILE"), saved = IO.File.ReadAllText(reg)
+            IO.File.WriteAllText(reg, saved.Replace("Language=English", "Language=Japanese")) ' as a Japanese-language installation starts: Load keeps the PDL add item
             f.Show()
+            IO.File.WriteAllText(reg, saved)
             Ui.Pump()
         End If
         Return f

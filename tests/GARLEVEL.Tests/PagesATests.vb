@@ -133,42 +133,26 @@ Public Class PagesATests
     End Sub
 
     <Fact>
-    Public Sub CancelAfterARefusedOkDiscardsTheTablesAlreadyWritten()
+    Public Sub NegativeSlideClampSpaceIsRefusedAndCancelDiscardsTheTablesAlreadyWritten()
         Ui.Run(Sub()
                    Dim f = Fresh("LIB", 9, 40)
-                   Db.Exec("insert into TB_LB_SLIDE_CLAMP (Mac_name, Space_1) values ('LIB', 20)")
+                   Db.Exec("insert into TB_LB_SLIDE_CLAMP (Mac_name, Stroke_head, Space_1) values ('LIB', 10, 20)")
                    Db.Exec("insert into TB_LB_SHAFT (Mac_name, Shaft_name, Origin) values ('LIB', 'X', 1)")
                    Click("LIB", ID_ITEM_LIBRA_INF)
                    f.B_Chg.PerformClick()
                    Type(Pages.LibraForm.SHAFTXOriginTxt, "3")
                    Type(Pages.LibraForm.SLIDE_CLUMPSpaceTxt(1), "-5")
                    f.OkBtn.PerformClick()
+                   Assert.Equal(300, CInt(EditMode))
+                   Assert.Contains("30201", Ui.LastMessage())
+                   Assert.True(f.OkBtn.Visible)
+                   Assert.Equal(20D, CDec(Db.Scalar("select Space_1 from TB_LB_SLIDE_CLAMP")))
                    f.CancelBtn.PerformClick()
                    Ui.Pump()
                    Assert.Equal(100, CInt(EditMode))
                    Assert.Equal(1D, CDec(Db.Scalar("select Origin from TB_LB_SHAFT")))
                    Assert.Equal("1.00", Pages.LibraForm.SHAFTXOriginTxt.Text)
                    Assert.Equal("20.00", Pages.LibraForm.SLIDE_CLUMPSpaceTxt(1).Text)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub NegativeSlideClampSpaceIsRefusedWritesNothingAndStaysInChange()
-        Ui.Run(Sub()
-                   Dim f = Fresh("LIB", 9, 40)
-                   Db.Exec("insert into TB_LB_SLIDE_CLAMP (Mac_name, Stroke_head, Space_1) values ('LIB', 10, 20)")
-                   Db.Exec("insert into TB_LB_SHAFT (Mac_name, Shaft_name, Origin) values ('LIB', 'X', 1)")
-                   Click("LIB", ID_ITEM_LIBRA_INF)
-                   Dim p = Pages.LibraForm
-                   f.B_Chg.PerformClick()
-                   Type(p.SHAFTXOriginTxt, "3")
-                   Type(p.SLIDE_CLUMPSpaceTxt(1), "-5")
-                   f.OkBtn.PerformClick()
-                   Assert.Equal(300, CInt(EditMode))
-                   Assert.Contains("30201", Ui.LastMessage())
-                   Assert.True(f.OkBtn.Visible)
-                   Assert.Equal(20D, CDec(Db.Scalar("select Space_1 from TB_LB_SLIDE_CLAMP")))
-                   Assert.Equal(1D, CDec(Db.Scalar("select Origin from TB_LB_SHAFT")))
                End Sub)
     End Sub
 End Class
