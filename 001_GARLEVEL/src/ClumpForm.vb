@@ -1,8 +1,9 @@
 ''' <summary>
 ''' Edits the eight clamp slots of TB_CLUMP, slot j in column j. The values live in the gl_CLP*
 ''' arrays (indexed by slot) between loading and saving; TB_CLUMP_Touched is set on any user edit.
-''' The sign of CLPpnok is the slot's use flag, and gl_CLPChkCmb (TB_MACHINE_OPTION kind 6
-''' Mcode_1..8) mirrors the slot's check box, 1 in use and 0 unused.
+''' The sign of CLPpnok is the slot's use flag. gl_CLPChkCmb (TB_MACHINE_OPTION kind 6
+''' Mcode_1..8) is the list position of the slot's check combo, and SetGamenToGlobalCLUMP stores
+''' 0 (no check) as an unused slot, so the combo and the check box switch each other.
 ''' </summary>
 Friend Class ClumpForm
 	Inherits System.Windows.Forms.Form
@@ -19,12 +20,13 @@ Friend Class ClumpForm
 		For i = 15 To 19
 			Label1(i).Text = MyLoadResString(hLib, 606)
 		Next i
+		Label1(25).Text = MyLoadResString(hLib, 616)
 		NonDataLbl.Text = MyLoadResString(hLib, 5)
 	End Sub
 
 	''' <summary>
-	''' Enables or disables every input of one slot, but not its check box, so the slot can be
-	''' switched back on.
+	''' Enables or disables every input of one slot, but not its check box or check combo, so the
+	''' slot can be switched back on.
 	''' </summary>
 	Public Sub SetEnabled(ByRef i_idx As Short, ByRef i_enabled As Boolean)
 		CLPCltxCmb(i_idx).Enabled = i_enabled
@@ -63,7 +65,8 @@ Friend Class ClumpForm
 	End Sub
 
 	''' <summary>
-	''' Fills the type combos from the INI list CLUMPcltx and the sub-origin combos from CLUMPspox.
+	''' Fills the type combos from the INI list CLUMPcltx, the sub-origin combos from CLUMPspox and
+	''' the check combos from CLUMPchk.
 	''' Item k holds table entry k + 1, and the stored value is the list position.
 	''' </summary>
 	Sub CreCmbsCLUMP()
@@ -78,13 +81,17 @@ Friend Class ClumpForm
 			For j = 1 To CLUMPspoxTblCnt
 				CLPSpoxCmb(i).Items.Add(CLUMPspoxTbl(j).Data)
 			Next j
+			CLPChkCmb(i).Items.Clear()
+			For j = 1 To CLUMPchkTblCnt
+				CLPChkCmb(i).Items.Add(CLUMPchkTbl(j).Data)
+			Next j
 		Next i
 	End Sub
 
 	''' <summary>
 	''' Reads the machine's TB_CLUMP rows into the slot globals. Slots without a row are set unused
-	''' and blank. Returns False when there is no row or the query fails. Rows match the trimmed
-	''' name, case included (the check in code).
+	''' and blank. The check settings come from the machine's TB_MACHINE_OPTION kind 6 row; without
+	''' one, a slot in use gets 1. Returns False when there is no row or a query fails.
 	''' </summary>
 	Function GetCurDBCLUMP(ByRef i_mcnk As String) As Boolean
 		On Error Resume Next
@@ -98,28 +105,46 @@ Friend Class ClumpForm
 			gl_CLPcoxx(j) = "" : gl_CLPcoyx(j) = "" : gl_CLPssxx(j) = "" : gl_CLPssyx(j) = "" : gl_CLPdzxx(j) = "" : gl_CLPdzyx(j) = ""
 		Next j
 
-		ClumpRS = OpenQuery(MasinfDB, "select * from TB_CLUMP where trim(CLPmcnk) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
-
-		If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
-		Else
-			ErrArgCnt = 0
-			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+		If Not OpenRSCLUMP("select * from TB_CLUMP where CLPmcnk = ?", i_mcnk) Then
 			GetCurDBCLUMP = False
 			Exit Function
 		End If
 
 		cnt = 0
 		Do Until ClumpRS.EOF
-			If Trim(ClumpRS.rdoColumns("CLPmcnk").Value & "") = Trim(i_mcnk) Then
-				CurRS = ClumpRS
-				Call SetDBToGlobalCLUMP()
-				cnt = cnt + 1
-			End If
+			CurRS = ClumpRS
+			Call SetDBToGlobalCLUMP()
+			cnt = cnt + 1
 			ClumpRS.MoveNext()
 		Loop
 		ClumpRS.Close()
 
+		If Not OpenRSCLUMP("select * from TB_MACHINE_OPTION where Mac_name = ? and Kind = 6", i_mcnk) Then
+			GetCurDBCLUMP = False
+			Exit Function
+		End If
+		If Not ClumpRS.EOF Then
+			For j = 0 To 7
+				gl_CLPChkCmb(j) = MyVal(ClumpRS.rdoColumns("Mcode_" & (j + 1)).Value & "")
+			Next j
+		End If
+		ClumpRS.Close()
+
 		GetCurDBCLUMP = (cnt > 0)
+	End Function
+
+	''' <summary>
+	''' Opens ClumpRS read-only on the query with the machine name; when that fails, shows message
+	''' 32000 and returns False.
+	''' </summary>
+	Function OpenRSCLUMP(ByVal i_sql As String, ByRef i_mcnk As String) As Boolean
+		On Error Resume Next
+		ClumpRS = OpenQuery(MasinfDB, i_sql, RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
+		OpenRSCLUMP = (UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1)
+		If Not OpenRSCLUMP Then
+			ErrArgCnt = 0
+			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+		End If
 	End Function
 
 	''' <summary>
@@ -151,6 +176,8 @@ Friend Class ClumpForm
 	Sub SetGlobalToGamenCLUMP()
 		Dim i As Short
 		For i = 0 To 7
+			' The check combo goes first, since choosing it switches the check box to match.
+			CLPChkCmb(i).SelectedIndex = IIf(gl_CLPChkCmb(i) < 0 Or gl_CLPChkCmb(i) >= CLPChkCmb(i).Items.Count, -1, gl_CLPChkCmb(i))
 			If gl_ClumpChk(i) Then
 				ClumpChk(i).CheckState = System.Windows.Forms.CheckState.Checked
 			Else
@@ -175,8 +202,8 @@ Friend Class ClumpForm
 	End Sub
 
 	''' <summary>
-	''' Checking or unchecking flips the sign of the slot number and the slot's use flag, and
-	''' enables or disables its fields.
+	''' Checking or unchecking flips the sign of the slot number and the slot's use flag, enables or
+	''' disables its fields, and sets the check combo to check or no check when it says otherwise.
 	''' </summary>
 	Private Sub ClumpChk_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ClumpChk.CheckStateChanged
 		Dim Index As Short = ClumpChk.GetIndex(eventSender)
@@ -185,9 +212,20 @@ Friend Class ClumpForm
 		If Not FormLoadFlg Then TB_CLUMP_Touched = True
 
 		gl_CLPpnok(Index) = CStr(IIf(flg, 1, -1) * (Index + 1))
-		gl_CLPChkCmb(Index) = IIf(flg, 1, 0)
+		If flg <> (CLPChkCmb(Index).SelectedIndex > 0) Then CLPChkCmb(Index).SelectedIndex = IIf(flg, 1, 0)
 		gl_ClumpChk(Index) = flg
 		Call SetEnabled(Index, flg)
+	End Sub
+
+	''' <summary>
+	''' The chosen list position is the slot's check setting; no check (0) switches the slot off and
+	''' any other setting switches it on.
+	''' </summary>
+	Private Sub CLPChkCmb_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CLPChkCmb.SelectedIndexChanged
+		Dim Index As Short = CLPChkCmb.GetIndex(eventSender)
+		If Not FormLoadFlg Then TB_CLUMP_Touched = True
+		gl_CLPChkCmb(Index) = CLPChkCmb(Index).SelectedIndex
+		ClumpChk(Index).CheckState = IIf(gl_CLPChkCmb(Index) > 0, System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
 	End Sub
 
 	Private Sub CLPCmb_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CLPCltxCmb.SelectedIndexChanged, CLPSpoxCmb.SelectedIndexChanged

@@ -1,15 +1,17 @@
-' The clamp page (issue 10) and the front/rear device page (issue 12).
+' The clamp page (issues 10, 21) and the front/rear device page (issue 12).
 Public Class ClumpZengoTests
     <Fact>
     Public Sub ClampPageStoresASlotSwitchedOnWithItsPositionAndASlotSwitchedOffAsUnused()
         Ui.Run(Sub()
                    Dim f = Fresh("APE", 11, 40)
                    Db.Exec("insert into TB_CLUMP (CLPmcnk, CLPpnok, CLPcltx, CLPpsxx, CLPspox) values ('APE', 1, 2, 300, 1), ('APE', -2, 0, 600, 0)")
+                   Db.Exec("insert into TB_MACHINE_OPTION (Mac_name, Kind, Mcode_1) values ('APE', 6, 2)")
                    Click("APE", ID_ITEM_CLUMP_INF)
                    Dim p = Pages.ClumpForm
                    Assert.True(p.Visible)
                    Assert.Equal("300.00", p.CLPPsxxTxt(0).Text)
                    Assert.Equal("Auto", p.CLPCltxCmb(0).Text)
+                   Assert.Equal(2, p.CLPChkCmb(0).SelectedIndex)
                    Assert.Equal(CheckState.Unchecked, p.ClumpChk(1).CheckState)
                    Assert.False(p.CLPPsxxTxt(1).Enabled)
                    f.B_Chg.PerformClick()
@@ -20,13 +22,14 @@ Public Class ClumpZengoTests
                    Assert.Equal(100, CInt(EditMode))
                    Assert.Equal(650.5D, Value("select CLPpsxx from TB_CLUMP where CLPmcnk = 'APE' and CLPpnok = 2"))
                    Assert.Equal(0, CInt(Db.Scalar("select count(*) from TB_CLUMP where CLPpnok = -2")))
-                   Assert.Equal(1, CInt(Db.Scalar("select Mcode_2 from TB_MACHINE_OPTION where Mac_name = 'APE' and Kind = 6")))
+                   Assert.Equal("2,1", Db.Scalar("select concat(Mcode_1, ',', Mcode_2) from TB_MACHINE_OPTION where Mac_name = 'APE' and Kind = 6"))
                    f.B_Chg.PerformClick()
                    Pages.ClumpForm.ClumpChk(0).CheckState = CheckState.Unchecked
+                   Pages.ClumpForm.CLPChkCmb(1).SelectedIndex = 0
                    f.OkBtn.PerformClick()
                    Assert.Equal(300D, Value("select CLPpsxx from TB_CLUMP where CLPmcnk = 'APE' and CLPpnok = -1"))
-                   Assert.Equal(0, CInt(Db.Scalar("select count(*) from TB_CLUMP where CLPpnok = 1")))
-                   Assert.Equal(0, CInt(Db.Scalar("select Mcode_1 from TB_MACHINE_OPTION where Mac_name = 'APE' and Kind = 6")))
+                   Assert.Equal(0, CInt(Db.Scalar("select count(*) from TB_CLUMP where CLPpnok > 0")))
+                   Assert.Equal("0,0", Db.Scalar("select concat(Mcode_1, ',', Mcode_2) from TB_MACHINE_OPTION where Mac_name = 'APE' and Kind = 6"))
                    Assert.False(Pages.ClumpForm.CLPPsxxTxt(0).Enabled)
                End Sub)
     End Sub
