@@ -101,7 +101,7 @@ Partial Friend Class ZengoForm
 	''' Shows the machine's TB_LULPT row in the controls (each text box's column is its name without
 	''' "Txt", with the fourth letter in lower case: LULRn1xTxt shows LULrn1x) and checks
 	''' CheckBox_AS_C1 when TB_TK_SUBPUNCH.Station_type is 1. Returns False when there is no row or
-	''' the query fails. Rows match the trimmed name, case included (the checks in code).
+	''' the query fails.
 	''' </summary>
 	Function GetCurDBLULPT(ByRef i_mcnk As String) As Boolean
 		On Error Resume Next
@@ -111,39 +111,29 @@ Partial Friend Class ZengoForm
 
 		GetCurDBLULPT = False
 
-		LulptRS = OpenQuery(MasinfDB, "select * from TB_LULPT where trim(LULmcnk) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
+		LulptRS = OpenQuery(MasinfDB, "select * from TB_LULPT where LULmcnk = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
 		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 		Else
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			Exit Function
 		End If
-		Do Until LulptRS.EOF
-			If Trim(LulptRS.rdoColumns("LULmcnk").Value & "") = Trim(i_mcnk) Then
-				GetCurDBLULPT = True
-				idx = MyVal(LulptRS.rdoColumns("LULbbtx").Value & "")
-				LULBbtxCmb.SelectedIndex = IIf(idx >= 0 And idx < LULBbtxCmb.Items.Count, idx, -1)
-				For Each ctl In New System.Windows.Forms.TextBox() {LULM1cxTxt, LULM2cxTxt, LULM3cxTxt, LULM4cxTxt, LULM5cxTxt, LULM6cxTxt, LULM7cxTxt, LULM8cxTxt, LULM9cxTxt, LULMacxTxt, LULRm1xTxt, LULRm2xTxt, LULRm3xTxt, LULRm4xTxt, LULRm5xTxt}
-					ctl.Text = DecimalFormat(LulptRS.rdoColumns("LUL" & LCase(Mid(ctl.Name, 4, 1)) & Mid(ctl.Name, 5, 3)), 3, 0)
-				Next
-				For Each ctl In New System.Windows.Forms.TextBox() {LULM2nxTxt, LULM3nxTxt, LULM4nxTxt, LULM5nxTxt, LULM6nxTxt, LULM7nxTxt, LULM8nxTxt, LULM9nxTxt, LULManxTxt, LULM2xxTxt, LULM3xxTxt, LULM4xxTxt, LULM5xxTxt, LULM6xxTxt, LULM7xxTxt, LULM8xxTxt, LULM9xxTxt, LULMaxxTxt, LULRn1xTxt, LULRn2xTxt, LULRn3xTxt, LULRn4xTxt, LULRn5xTxt, LULRx1xTxt, LULRx2xTxt, LULRx3xTxt, LULRx4xTxt, LULRx5xTxt}
-					ctl.Text = DecimalFormat(LulptRS.rdoColumns("LUL" & LCase(Mid(ctl.Name, 4, 1)) & Mid(ctl.Name, 5, 3)), 3, gl_keta)
-				Next
-				Exit Do
-			End If
-			LulptRS.MoveNext()
-		Loop
+		If Not LulptRS.EOF Then
+			GetCurDBLULPT = True
+			idx = MyVal(LulptRS.rdoColumns("LULbbtx").Value & "")
+			LULBbtxCmb.SelectedIndex = IIf(idx >= 0 And idx < LULBbtxCmb.Items.Count, idx, -1)
+			For Each ctl In New System.Windows.Forms.TextBox() {LULM1cxTxt, LULM2cxTxt, LULM3cxTxt, LULM4cxTxt, LULM5cxTxt, LULM6cxTxt, LULM7cxTxt, LULM8cxTxt, LULM9cxTxt, LULMacxTxt, LULRm1xTxt, LULRm2xTxt, LULRm3xTxt, LULRm4xTxt, LULRm5xTxt}
+				ctl.Text = DecimalFormat(LulptRS.rdoColumns("LUL" & LCase(Mid(ctl.Name, 4, 1)) & Mid(ctl.Name, 5, 3)), 3, 0)
+			Next
+			For Each ctl In New System.Windows.Forms.TextBox() {LULM2nxTxt, LULM3nxTxt, LULM4nxTxt, LULM5nxTxt, LULM6nxTxt, LULM7nxTxt, LULM8nxTxt, LULM9nxTxt, LULManxTxt, LULM2xxTxt, LULM3xxTxt, LULM4xxTxt, LULM5xxTxt, LULM6xxTxt, LULM7xxTxt, LULM8xxTxt, LULM9xxTxt, LULMaxxTxt, LULRn1xTxt, LULRn2xTxt, LULRn3xTxt, LULRn4xTxt, LULRn5xTxt, LULRx1xTxt, LULRx2xTxt, LULRx3xTxt, LULRx4xTxt, LULRx5xTxt}
+				ctl.Text = DecimalFormat(LulptRS.rdoColumns("LUL" & LCase(Mid(ctl.Name, 4, 1)) & Mid(ctl.Name, 5, 3)), 3, gl_keta)
+			Next
+		End If
 		LulptRS.Close()
 
 		CheckBox_AS_C1.Checked = False
-		wRS = OpenQuery(MasinfDB, "select Mac_name, Station_type from TB_TK_SUBPUNCH where trim(Mac_name) = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
-		Do Until wRS.EOF
-			If Trim(wRS.rdoColumns("Mac_name").Value & "") = Trim(i_mcnk) Then
-				CheckBox_AS_C1.Checked = (MyVal(wRS.rdoColumns("Station_type").Value & "") = 1)
-				Exit Do
-			End If
-			wRS.MoveNext()
-		Loop
+		wRS = OpenQuery(MasinfDB, "select Station_type from TB_TK_SUBPUNCH where Mac_name = ?", RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly, Trim(i_mcnk))
+		If Not wRS.EOF Then CheckBox_AS_C1.Checked = (MyVal(wRS.rdoColumns("Station_type").Value & "") = 1)
 		wRS.Close()
 	End Function
 End Class

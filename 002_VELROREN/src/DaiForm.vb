@@ -30,21 +30,19 @@ Partial Friend Class DaiForm
 		w_rszx = VB6.GetItemData(MainForm.CmbPNHrszx, MainForm.CmbPNHrszx.SelectedIndex)
 		
 		DaiList.Items.Clear()
-		w_rs = OpenQuery(MasinfDB, "select DICtnmk, DICdnmk from TB_DAICT where trim(DICtnmk) = ?", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, TnmkLbl.Text)
+		w_rs = OpenQuery(MasinfDB, "select DICdnmk from TB_DAICT where DICtnmk = ?", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, TnmkLbl.Text)
 		If Not RdoOk() Then Exit Sub
 		Do While Not w_rs.EOF
-			If VB.Trim(w_rs.rdoColumns("DICtnmk").Value & Space(1)) = TnmkLbl.Text Then w_linked.Add(VB.Trim(w_rs.rdoColumns("DICdnmk").Value & Space(1)))
+			w_linked.Add(VB.Trim(w_rs.rdoColumns("DICdnmk").Value & Space(1)))
 			w_rs.MoveNext()
 		Loop
 		w_rs.Close()
 		
-		w_rs = OpenQuery(MasinfDB, "select DIFdnmk, DIFshapex, DIFrszx from TB_DAIIF where ifnull(DIFshapex, 0) = ? and ifnull(DIFrszx, 0) = ? order by DIFdnmk", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, w_shapex, w_rszx)
+		w_rs = OpenQuery(MasinfDB, "select DIFdnmk from TB_DAIIF where DIFshapex = ? and DIFrszx = ? order by DIFdnmk", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, w_shapex, w_rszx)
 		If Not RdoOk() Then Exit Sub
 		Do While Not w_rs.EOF
-			If VB.Val(w_rs.rdoColumns("DIFshapex").Value & "") = w_shapex And VB.Val(w_rs.rdoColumns("DIFrszx").Value & "") = w_rszx Then
-				w_dnmk = VB.Trim(w_rs.rdoColumns("DIFdnmk").Value & Space(1))
-				DaiList.Items.Add(w_dnmk, w_linked.Contains(w_dnmk))
-			End If
+			w_dnmk = VB.Trim(w_rs.rdoColumns("DIFdnmk").Value & Space(1))
+			DaiList.Items.Add(w_dnmk, w_linked.Contains(w_dnmk))
 			w_rs.MoveNext()
 		Loop
 		w_rs.Close()
@@ -61,20 +59,18 @@ Partial Friend Class DaiForm
 		Dim w_idx As Integer
 		Dim w_ok As Boolean
 		
-		w_rs = OpenQuery(MasinfDB, "select * from TB_DAICT where trim(DICtnmk) = ?", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock, TnmkLbl.Text)
+		w_rs = OpenQuery(MasinfDB, "select * from TB_DAICT where DICtnmk = ?", RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock, TnmkLbl.Text)
 		If Not RdoOk() Then Exit Sub
 		w_ok = True
 		Do While w_ok And Not w_rs.EOF
-			If VB.Trim(w_rs.rdoColumns("DICtnmk").Value & Space(1)) = TnmkLbl.Text Then
-				w_dnmk = VB.Trim(w_rs.rdoColumns("DICdnmk").Value & Space(1))
-				w_idx = DaiList.Items.IndexOf(w_dnmk)
-				If w_idx < 0 Then
-				ElseIf DaiList.GetItemChecked(w_idx) Then
-					w_kept.Add(w_dnmk)
-				Else
-					w_rs.Delete()
-					w_ok = RdoOk()
-				End If
+			w_dnmk = VB.Trim(w_rs.rdoColumns("DICdnmk").Value & Space(1))
+			w_idx = DaiList.Items.IndexOf(w_dnmk)
+			If w_idx < 0 Then
+			ElseIf DaiList.GetItemChecked(w_idx) Then
+				w_kept.Add(w_dnmk)
+			Else
+				w_rs.Delete()
+				w_ok = RdoOk()
 			End If
 			w_rs.MoveNext()
 		Loop

@@ -122,7 +122,7 @@ Partial Friend Class MainForm
 		
 		w_tnmk = VB.Trim(LblPNHtnmk.Text)
 		For Each w_tbl In New String() {"TB_TOLCR", "TB_TOLIF"}
-			w_rs = OpenQuery(MasinfDB, "select TLItnmx from " & w_tbl & " where trim(TLItnmx) = ?", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, w_tnmk)
+			w_rs = OpenQuery(MasinfDB, "select TLItnmx from " & w_tbl & " where TLItnmx = ?", RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly, w_tnmk)
 			If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			Else
 				ErrArgCnt = 0
@@ -130,13 +130,7 @@ Partial Friend Class MainForm
 				PNHChkAndReplaceProc = 0
 				Exit Function
 			End If
-			Do While Not w_rs.EOF
-				If VB.Trim(w_rs.rdoColumns("TLItnmx").Value & Space(1)) = w_tnmk Then
-					PNHChkAndReplaceProc = -9
-					Exit Do
-				End If
-				w_rs.MoveNext()
-			Loop
+			If Not w_rs.EOF Then PNHChkAndReplaceProc = -9
 			w_rs.Close()
 			If PNHChkAndReplaceProc = -9 Then Exit Function
 		Next
