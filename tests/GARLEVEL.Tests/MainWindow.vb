@@ -10,14 +10,22 @@ Friend Module MainWindow
         Dim f = Global.GARLEVEL.My.MyProject.Forms.MDIForm1
         If Not Started Then
             Started = True
-            Dim reg = Environment.GetEnvironmentVariable("WINREG_FILE"), saved = IO.File.ReadAllText(reg)
-            IO.File.WriteAllText(reg, saved.Replace("Language=English", "Language=Japanese")) ' as a Japanese-language installation starts: Load keeps the PDL add item
-            f.Show()
-            IO.File.WriteAllText(reg, saved)
+            WithLanguage("Japanese", AddressOf f.Show) ' as a Japanese-language installation starts: Load keeps the PDL add item
             Ui.Pump()
         End If
         Return f
     End Function
+
+    ''' <summary>Runs body with registry Language set to lang in the file the program reads, then puts the file back.</summary>
+    Friend Sub WithLanguage(lang As String, body As Action)
+        Dim reg = Environment.GetEnvironmentVariable("WINREG_FILE"), saved = IO.File.ReadAllText(reg)
+        IO.File.WriteAllText(reg, Text.RegularExpressions.Regex.Replace(saved, "Language=.*", "Language=" & lang))
+        Try
+            body()
+        Finally
+            IO.File.WriteAllText(reg, saved)
+        End Try
+    End Sub
 
     ''' <summary>Back to display mode on an empty database, then the given machines (name, kind, NC type; 0 = no TB_NCPRM row) and the tree rebuilt.</summary>
     Friend Function Fresh(ParamArray machines() As Object) As MDIForm1

@@ -42,16 +42,12 @@ Public Class MainWindowTests
     Public Sub AnEmptyStartUnderEnglishLeavesAddPdlOff()
         Ui.Run(Sub()
                    Dim f = Fresh()
-                   Dim reg = Environment.GetEnvironmentVariable("WINREG_FILE"), saved = IO.File.ReadAllText(reg)
-                   Try
-                       IO.File.WriteAllText(reg, Text.RegularExpressions.Regex.Replace(saved, "Language=.*", "Language=English"))
-                       f.B_Add_PDL.Enabled = True ' as in a new process
-                       GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
-                       Assert.Equal(0, f.TreeView_window.Nodes.Count)
-                       Assert.False(f.B_Add_PDL.Enabled)
-                   Finally
-                       IO.File.WriteAllText(reg, saved)
-                   End Try
+                   f.B_Add_PDL.Enabled = True ' as in a new process
+                   WithLanguage("English", Sub() GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty}))
+                   Dim pdl = f.B_Add_PDL.Enabled
+                   f.B_Add_PDL.Enabled = True ' back as MainWindow.Main's Japanese start left it, for the other tests
+                   Assert.Equal(0, f.TreeView_window.Nodes.Count)
+                   Assert.False(pdl)
                End Sub)
     End Sub
 
