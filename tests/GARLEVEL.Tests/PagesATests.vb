@@ -148,6 +148,7 @@ Public Class PagesATests
                    Assert.Contains("30201", Ui.LastMessage())
                    Assert.True(f.OkBtn.Visible)
                    Assert.Equal(20D, CDec(Db.Scalar("select Space_1 from TB_LB_SLIDE_CLAMP")))
+                   Assert.Equal(1D, CDec(Db.Scalar("select Origin from TB_LB_SHAFT")))
                    f.CancelBtn.PerformClick()
                    Ui.Pump()
                    Assert.Equal(100, CInt(EditMode))
