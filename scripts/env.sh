@@ -1,5 +1,6 @@
 # Sourced: `source scripts/env.sh`. Sets the environment the programs and tests run with, and writes
-# the registry file (read by the advapi32 stand-in) for the run folder run/; `winreg DIR` rewrites it for DIR.
+# the registry file (read by the advapi32 stand-in) for the run folder run/ when it is missing (`winreg DIR`
+# writes it for DIR); values the user edits there stay, as a registry's do.
 ROOT=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
 # A large nursery makes collections, and so the finalizer thread's font deletes, rare while forms are built
 # (libgdiplus may crash when fonts are deleted on that thread while the UI thread creates others).
@@ -11,6 +12,7 @@ if [ -n "${DB_PORT:-}" ]; then  # another instance (scripts/db.sh): the same DSN
 fi
 winreg() {
   local dir key
+  [ -e "$WINREG_FILE" ] && return
   dir=$(realpath -m "$1")
   mkdir -p "$(dirname "$WINREG_FILE")"
   for key in CYDABEXNetwork GaldaVia; do

@@ -8,7 +8,7 @@ projects="GARLEVEL VELROREN"
 case "${1:-}" in GARLEVEL|VELROREN) projects=$1; shift ;; esac
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 run=$(mktemp -d /tmp/testrun.XXXXXX)/run  # not under a hidden folder: the folder dialog does not list those
-cp -r run "$run"; mkdir -p "$run/Temp"; winreg "$run"
+cp -r run "$run"; mkdir -p "$run/Temp"; WINREG_FILE=$run/../winreg.ini; winreg "$run"  # its own registry file
 passed=0; failed=0; rc=0
 for t in $projects; do
   (cd "tests/$t.Tests/bin/Debug/net48" && xvfb-run -a mono "$runner" "$t.Tests.dll" -noshadow -parallel none "$@" 2>&1) | tee "$run/../$t.log"

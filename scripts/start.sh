@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts one program: `bash scripts/start.sh GARLEVEL` or `bash scripts/start.sh VELROREN`.
-# Builds it when needed, starts the database with its schema, writes the settings for the run folder run/,
+# Builds it when needed, starts the database with its schema, writes the settings for the run folder run/ when missing,
 # and runs it under Mono on the user's display (under Xvfb when there is none).
 set -euo pipefail
 cd "$(dirname "$0")/.."
