@@ -220,13 +220,13 @@ Partial Friend Class MDIForm1
 
 
     Private Sub TreeView_window_AfterCollapse(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView_window.AfterCollapse
-        ' Marks the next NodeMouseClick as coming from an expand or collapse, so it is skipped and
-        ' does not reload the screen.
-        bTreeHeadclick = True
+        ' Marks the next NodeMouseClick as coming from an expand or collapse made with the mouse, so
+        ' it is skipped and does not reload the screen. One made with a key is followed by no click.
+        bTreeHeadclick = (System.Windows.Forms.Control.MouseButtons <> System.Windows.Forms.MouseButtons.None)
     End Sub
 
     Private Sub TreeView_window_AfterExpand(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView_window.AfterExpand
-        bTreeHeadclick = True
+        bTreeHeadclick = (System.Windows.Forms.Control.MouseButtons <> System.Windows.Forms.MouseButtons.None)
     End Sub
 
     Private Sub TreeView_window_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TreeView_window.DoubleClick
@@ -239,7 +239,7 @@ Partial Friend Class MDIForm1
         Dim MachKindW As String
         Dim iWork As Integer
 
-        ' Consumes the flag, so exactly one click after an expand or collapse is ignored.
+        ' Consumes the flag, so the click that made an expand or collapse with the mouse is ignored.
         If bTreeHeadclick = True Then
             bTreeHeadclick = False
             Exit Sub

@@ -98,13 +98,23 @@ Public Class CopyDeleteTests
         Ui.Run(Sub()
                    Dim f = Fresh("M1", 11, 40, "M2", 11, 40)
                    Click("M1")
-                   Node("M1").Expand()
+                   MouseToggle(Node("M1"))
                    Click("M1") ' on the plus sign: the program skips it
                    f.B_Redisplay.PerformClick()
                    Click("M2")
-                   Ui.Replies.Enqueue(DialogResult.No)
-                   f.B_Del.PerformClick()
-                   Assert.Contains(Text(30036, "M2"), Ui.LastMessage())
+                   Assert.Contains(Text(30036, "M2"), DeleteQuestion(f))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AfterAnExpandWithTheKeyboardOneClickSelectsTheMachineDeleteNames()
+        Ui.Run(Sub()
+                   Dim f = Fresh("M1", 11, 40, "M2", 11, 40)
+                   Click("M1")
+                   GetType(TreeView).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TreeView_window, {New KeyEventArgs(Keys.Right)})
+                   Assert.True(Node("M1").IsExpanded)
+                   Click("M2")
+                   Assert.Contains(Text(30036, "M2"), DeleteQuestion(f))
                End Sub)
     End Sub
 
@@ -146,6 +156,13 @@ Public Class CopyDeleteTests
             End Sub))
         f.B_Copy.PerformClick()
         Return listed
+    End Function
+
+    ' Delete on the selected machine, answered No: the question it asked.
+    Private Shared Function DeleteQuestion(f As MDIForm1) As String
+        Ui.Replies.Enqueue(DialogResult.No)
+        f.B_Del.PerformClick()
+        Return Ui.LastMessage()
     End Function
 
     Private Shared Function Text(id As Integer, ParamArray args() As String) As String

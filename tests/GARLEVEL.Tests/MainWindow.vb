@@ -75,11 +75,19 @@ Friend Module MainWindow
             a = a.Parent
         End While
         For Each a In path
-            If Not a.IsExpanded Then a.Expand() : MouseClick(a)
+            If Not a.IsExpanded Then MouseToggle(a) : MouseClick(a)
         Next
         MouseClick(n)
         Return n
     End Function
+
+    ''' <summary>Opens or closes a node as a click on its plus or minus sign does: with the left button down (Mono's X11 driver holds it in MouseState).</summary>
+    Friend Sub MouseToggle(n As TreeNode)
+        Dim state = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("MouseState", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        state.SetValue(Nothing, MouseButtons.Left)
+        n.Toggle()
+        state.SetValue(Nothing, MouseButtons.None)
+    End Sub
 
     Private Sub MouseClick(n As TreeNode)
         GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
