@@ -327,8 +327,11 @@ Error_Renamed:
         UnloadAllSubForms()
 
         ' The rebuilt tree selects the node of the machine SelectMcnk names, the one Change, Copy
-        ' and Delete act on.
+        ' and Delete act on. With the pages closed, the menus and toolbar are left as a click on
+        ' that machine leaves them, not as the closed page left them.
+        CurFormName = ITEM_NONE
         CreTreeView1()
+        If TreeView_window.SelectedNode IsNot Nothing Then TreeView_window_NodeMouseClick(TreeView_window, New System.Windows.Forms.TreeNodeMouseClickEventArgs(TreeView_window.SelectedNode, System.Windows.Forms.MouseButtons.Left, 1, 0, 0))
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 
     End Sub

@@ -129,6 +129,27 @@ Public Class CopyDeleteTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AfterARedisplayFromAnOpenPageTheMenusAreTheMachinesAndAddCreatesAMachine()
+        Ui.Run(Sub()
+                   Dim f = Fresh("LAS", 30, 40)
+                   Dim menus = Function() {f.B_Chg.Enabled, f.B_Del.Enabled, f.B_Copy.Enabled, f.Toolbar1.Buttons(3).Enabled, f.Toolbar1.Buttons(4).Enabled, f.Toolbar1.Buttons(6).Enabled}
+                   Click("LAS")
+                   Dim machine = menus()
+                   Click("LAS", ID_ITEM_SETUDAN_INF)
+                   f.B_Redisplay.PerformClick()
+                   Assert.Equal(machine, menus())
+                   Ui.Replies.Enqueue(New Action(Of Form)(Sub(d)
+                                                              Dim a = DirectCast(d, AddForm)
+                                                              Type(a.McnkTxt, "NEW")
+                                                              a.DefLst.SelectedItem = "STANDARD-11.def"
+                                                              a.OkBtn.PerformClick()
+                                                          End Sub))
+                   f.B_Add_FENVILIN.PerformClick()
+                   Assert.Equal(1, CInt(Db.Scalar("select count(*) from TB_MACMT where MACmcnk = 'NEW'")))
+               End Sub)
+    End Sub
+
     ' Machine "M1" (kind 11, NC type 40) with one row in every table and a DATA\MJC file, selected in the tree.
     Private Shared Function Machine() As MDIForm1
         Dim f = Fresh("M1", 11, 40)
