@@ -102,7 +102,7 @@ Public Class ClumpZengoTests
                        Type(box, "5")
                        Assert.True(TB_LULPT_Touched, box.Name)
                        Dim enter As New KeyPressEventArgs(ChrW(13))
-                       GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {enter})
+                       Raise(box, "OnKeyPress", enter)
                        Assert.True(enter.Handled, box.Name)
                    Next
                    Main().CancelBtn.PerformClick()

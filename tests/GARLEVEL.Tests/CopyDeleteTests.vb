@@ -111,7 +111,7 @@ Public Class CopyDeleteTests
         Ui.Run(Sub()
                    Dim f = Fresh("M1", 11, 40, "M2", 11, 40)
                    Click("M1")
-                   GetType(TreeView).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TreeView_window, {New KeyEventArgs(Keys.Right)})
+                   Raise(f.TreeView_window, "OnKeyDown", New KeyEventArgs(Keys.Right))
                    Assert.True(Node("M1").IsExpanded)
                    Click("M2")
                    Assert.Contains(Text(30036, "M2"), DeleteQuestion(f))
@@ -168,7 +168,7 @@ Public Class CopyDeleteTests
         Ui.Replies.Enqueue(New Action(Of Form)(
             Sub(d)
                 Dim c = DirectCast(d, CopyForm)
-                GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                Raise(c, "OnActivated", EventArgs.Empty)
                 listed = c.McnkLst.Items.Cast(Of String)().ToArray()
                 For Each n In names
                     If c.Visible Then c.CopyToMcnkTxt.Text = n : c.OkBtn.PerformClick()

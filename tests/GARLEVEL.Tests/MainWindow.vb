@@ -90,9 +90,7 @@ Friend Module MainWindow
     End Sub
 
     Private Sub MouseClick(n As TreeNode)
-        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(Main().TreeView_window, {New TreeNodeMouseClickEventArgs(n, MouseButtons.Left, 1, 0, 0)})
-        Ui.Pump()
+        Raise(Main().TreeView_window, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(n, MouseButtons.Left, 1, 0, 0))
     End Sub
 
     ''' <summary>The program's form instances (default instances are per thread: call on the UI thread).</summary>
@@ -103,7 +101,7 @@ Friend Module MainWindow
     ''' <summary>Types text into a box as the user does: the key goes through the box's KeyPress handler, then the text is set.</summary>
     Friend Sub Type(box As Control, text As String)
         Dim e As New KeyPressEventArgs(text(0))
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
+        Raise(box, "OnKeyPress", e)
         If Not e.Handled Then box.Text = text
     End Sub
 

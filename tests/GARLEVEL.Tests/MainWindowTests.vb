@@ -43,7 +43,7 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Dim f = Fresh()
                    f.B_Add_PDL.Enabled = True ' as in a new process
-                   WithLanguage("English", Sub() GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty}))
+                   WithLanguage("English", Sub() Raise(f, "OnLoad", EventArgs.Empty))
                    Dim pdl = f.B_Add_PDL.Enabled
                    f.B_Add_PDL.Enabled = True ' back as MainWindow.Main's Japanese start left it, for the other tests
                    Assert.Equal(0, f.TreeView_window.Nodes.Count)

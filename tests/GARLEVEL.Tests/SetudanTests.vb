@@ -23,13 +23,13 @@ Public Class SetudanTests
     ' Types text into a box as the user does (the box's KeyPress handler marks its table touched).
     Private Shared Sub Type(box As TextBox, text As String)
         box.Text = text
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(text(0))})
+        Raise(box, "OnKeyPress", New KeyPressEventArgs(text(0)))
     End Sub
 
     ' Clicks the row of a list (the list raises Click, the page's handler then ItemClick).
     Private Shared Sub Pick(list As ListView, text As String)
         list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text).Selected = True
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+        Raise(list, "OnClick", EventArgs.Empty)
     End Sub
 
     Private Shared Function Texts(list As ListView) As String()

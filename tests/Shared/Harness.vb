@@ -63,6 +63,12 @@ Friend Module Ui
         Next
     End Sub
 
+    ''' <summary>Calls a control's protected On* method, as Windows raises the event.</summary>
+    Friend Sub Raise(c As Control, name As String, e As EventArgs)
+        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+        Pump()
+    End Sub
+
     ''' <summary>The text of the last message box.</summary>
     Friend Function LastMessage() As String
         Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
