@@ -345,16 +345,12 @@ Public Class BRIREVANLaserMaterialChg
         On Error Resume Next
         UpdateCUTHD = False
 
-        If (Trim(i_lascrmk) = "") Then
-            strSQLSTR = "select * from TB_CUTHD where CUTmcnk = '" & Replace(Trim(i_mcnk), "'", "''") & "'"
-        Else
-            strSQLSTR = "select * from TB_CUTHD where CUTmcnk = '" & Replace(Trim(i_mcnk), "'", "''") & "'"
-            strSQLSTR = strSQLSTR + " and CUTlascrmk = '" & Replace(Trim(i_mtlk), "'", "''") & "'"
-            strSQLSTR = strSQLSTR + " and CUTthnk = ?"
-        End If
+        strSQLSTR = "select * from TB_CUTHD where CUTmcnk = '" & Replace(Trim(i_mcnk), "'", "''") & "'"
+        strSQLSTR = strSQLSTR + " and CUTlascrmk = '" & Replace(Trim(i_mtlk), "'", "''") & "'"
+        strSQLSTR = strSQLSTR + " and CUTthnk = ?"
         ' A dynamic resultset with lock concurrency is opened so that the record can be edited.
         qy = MasinfDB.CreateQuery("", strSQLSTR)
-        If (Trim(i_lascrmk) <> "") Then qy.rdoParameters(0).Value = mthn
+        qy.rdoParameters(0).Value = mthn
         CuthdRS = qy.OpenResultset(RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
@@ -371,9 +367,16 @@ Public Class BRIREVANLaserMaterialChg
         End If
 
         ' 更新処理
+        Err.Clear()
         CuthdRS.Edit()
         CuthdRS.rdoColumns("CUTmtlk").Value = Trim(i_lascrmk)
         CuthdRS.Update()
+        If (Err.Number <> 0) Then
+            MessageBox.Show(Err.Description)
+            CuthdRS.Close()
+            UpdateCUTHD = False
+            Exit Function
+        End If
         CuthdRS.BatchUpdate()
 
         ' レコードセットのクローズ
@@ -414,6 +417,7 @@ Public Class BRIREVANLaserMaterialChg
                                           it.Bounds)
         Next
         brush2.Dispose()
+        brush1.Dispose()
     End Sub
 
     Private Sub ListView_SltptLst_DrawSubItem(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.DrawListViewSubItemEventArgs) Handles ListView_SltptLst.DrawSubItem
