@@ -6,8 +6,8 @@ Partial Friend Class CopyForm
 	Inherits System.Windows.Forms.Form
 	
 	''' <summary>
-	''' Copies every TB_WSHOT row of i_from_mcnk to i_to_mcnk. Returns False only when a resultset
-	''' fails to open; a source machine with no rows returns True.
+	''' Copies every TB_WSHOT row of i_from_mcnk to i_to_mcnk. Returns False when a resultset
+	''' fails to open or a row cannot be inserted; a source machine with no rows returns True.
 	''' </summary>
 	Public Function CopyWSHOT(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
 		
@@ -54,11 +54,13 @@ Partial Friend Class CopyForm
 		Else
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+			lw_RS1.Close()
 			CopyWSHOT = False
 			Exit Function
 		End If
 		
 		Do Until lw_RS1.EOF
+			Err.Clear()
 			lw_RS2.AddNew()
 			' Only the machine key takes the new value. A column added to TB_WSHOT is not copied
 			' unless it is listed here.
@@ -78,6 +80,15 @@ Partial Friend Class CopyForm
 			lw_RS2.rdoColumns("Open_Direction").Value = lw_RS1.rdoColumns("Open_Direction").Value
 			
 			lw_RS2.Update()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				lw_RS2.CancelUpdate()
+				lw_RS2.Close()
+				lw_RS1.Close()
+				CopyWSHOT = False
+				Exit Function
+			End If
 			
 			lw_RS1.MoveNext()
 		Loop 

@@ -336,6 +336,11 @@ Namespace RDO
         Public Sub BatchUpdate()
         End Sub
 
+        ' Drops the row begun by AddNew or Edit.
+        Public Sub CancelUpdate()
+            buf = Nothing
+        End Sub
+
         Public Sub Close()
             rows = New List(Of Object())
             buf = Nothing
