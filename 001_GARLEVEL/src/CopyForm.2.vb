@@ -7,14 +7,14 @@ Partial Friend Class CopyForm
 	
     ''' <summary>
     ''' Copies every TB_CPIAS row whose PASmcnk equals the trimmed source code into new rows under
-    ''' the trimmed target code. It returns False only when one of the two result sets fails to
-    ''' open, and True when the source has no rows. Rows already stored under the target code are
+    ''' the trimmed target code. It returns False when one of the two result sets fails to open or
+    ''' a row cannot be written, and True when the source has no rows. Rows already stored under the target code are
     ''' left in place, and the copies are added beside them.
     ''' </summary>
     Public Function CopyCPIAS(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
         ' Under On Error Resume Next a failing statement is skipped and the next line runs. Errors
-        ' raised by AddNew, Update or a column assignment inside the loop therefore leave the
-        ' result at True.
+        ' raised by AddNew, Update or a column assignment inside the loop are checked through Err,
+        ' and the row is cancelled and the result set to False.
         On Error Resume Next
         Dim i_rtrn_value As Boolean
         Dim i_rdo_resultset1 As RDO.rdoResultset
@@ -67,6 +67,7 @@ Partial Friend Class CopyForm
             Module1.ErrArgCnt = 0
             Module1.DspErrMsg(32000, Module1.ErrArgCnt, Module1.ErrArgTbl)
             i_rtrn_value = False
+            i_rdo_resultset1.Close()
             CopyCPIAS = i_rtrn_value
             Exit Function
         End If
@@ -74,6 +75,7 @@ Partial Friend Class CopyForm
         ' The source cursor is forward-only, so each row is read once, in the order the server
         ' returns it.
         Do Until i_rdo_resultset1.EOF = True
+            Err.Clear()
             i_rdo_resultset2.AddNew()
             ' Only the machine column is changed. Every other value is copied as it stands, nulls
             ' included.
@@ -99,10 +101,17 @@ Partial Friend Class CopyForm
             i_rdo_resultset2.rdoColumns("PASpstpx").Value = i_rdo_resultset1.rdoColumns("PASpstpx").Value
             ' Each row is written as soon as it is built. No transaction is started here, so rows
             ' already updated remain if a later row fails.
-            i_rdo_resultset2.Update()
+            If Err.Number = 0 Then i_rdo_resultset2.Update()
+            If Err.Number <> 0 Then
+                i_rdo_resultset2.CancelUpdate()
+                Module1.ErrArgCnt = 0
+                Module1.DspErrMsg(32000, Module1.ErrArgCnt, Module1.ErrArgTbl)
+                i_rtrn_value = False
+                Exit Do
+            End If
             i_rdo_resultset1.MoveNext()
         Loop
-        ' Both result sets are closed only after the loop has reached EOF on the source.
+        ' Both result sets are closed after the loop, at EOF on the source or at a failed row.
         i_rdo_resultset2.Close()
         i_rdo_resultset1.Close()
         CopyCPIAS = i_rtrn_value
@@ -110,7 +119,7 @@ Partial Friend Class CopyForm
 
     ''' <summary>
     ''' Does the same as CopyCPIAS for TB_CPINF, matching on PNFmcnk, with the same result rules:
-    ''' False only when an open fails, and True when the source has no rows.
+    ''' False when an open or a row write fails, and True when the source has no rows.
     ''' </summary>
     Public Function CopyCPINF(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
         On Error Resume Next
@@ -154,6 +163,7 @@ Partial Friend Class CopyForm
             Module1.ErrArgCnt = 0
             Module1.DspErrMsg(32000, Module1.ErrArgCnt, Module1.ErrArgTbl)
             i_rtrn_value = False
+            i_rdo_resultset1.Close()
             CopyCPINF = i_rtrn_value
             Exit Function
         End If
@@ -161,6 +171,7 @@ Partial Friend Class CopyForm
         ' Every column except PNFmcnk is copied unchanged. A new column in TB_CPINF must be added
         ' to this list.
         Do Until i_rdo_resultset1.EOF = True
+            Err.Clear()
             i_rdo_resultset2.AddNew()
             i_rdo_resultset2.rdoColumns("PNFmcnk").Value = Trim(i_to_mcnk)
             i_rdo_resultset2.rdoColumns("PNFlascrmk").Value = i_rdo_resultset1.rdoColumns("PNFlascrmk").Value
@@ -169,7 +180,14 @@ Partial Friend Class CopyForm
             i_rdo_resultset2.rdoColumns("PNFbaddflgx").Value = i_rdo_resultset1.rdoColumns("PNFbaddflgx").Value
             i_rdo_resultset2.rdoColumns("PNFbaddressx").Value = i_rdo_resultset1.rdoColumns("PNFbaddressx").Value
             i_rdo_resultset2.rdoColumns("PNFa99x").Value = i_rdo_resultset1.rdoColumns("PNFa99x").Value
-            i_rdo_resultset2.Update()
+            If Err.Number = 0 Then i_rdo_resultset2.Update()
+            If Err.Number <> 0 Then
+                i_rdo_resultset2.CancelUpdate()
+                Module1.ErrArgCnt = 0
+                Module1.DspErrMsg(32000, Module1.ErrArgCnt, Module1.ErrArgTbl)
+                i_rtrn_value = False
+                Exit Do
+            End If
             i_rdo_resultset1.MoveNext()
         Loop
         i_rdo_resultset2.Close()
@@ -223,6 +241,7 @@ Partial Friend Class CopyForm
             Module1.ErrArgCnt = 0
             Module1.DspErrMsg(32000, Module1.ErrArgCnt, Module1.ErrArgTbl)
             i_rtrn_value = False
+            i_rdo_resultset1.Close()
             CopyCPROC = i_rtrn_value
             Exit Function
         End If
@@ -230,6 +249,7 @@ Partial Friend Class CopyForm
         ' PROmcnk takes the trimmed target code, and the remaining listed columns are copied as
         ' read. Any column left out of this list is not carried over.
         Do Until i_rdo_resultset1.EOF = True
+            Err.Clear()
             i_rdo_resultset2.AddNew()
             i_rdo_resultset2.rdoColumns("PROmcnk").Value = Trim(i_to_mcnk)
             i_rdo_resultset2.rdoColumns("PROlascrmk").Value = i_rdo_resultset1.rdoColumns("PROlascrmk").Value
@@ -251,7 +271,14 @@ Partial Friend Class CopyForm
             i_rdo_resultset2.rdoColumns("PROpnox").Value = i_rdo_resultset1.rdoColumns("PROpnox").Value
             i_rdo_resultset2.rdoColumns("PROptpx").Value = i_rdo_resultset1.rdoColumns("PROptpx").Value
             i_rdo_resultset2.rdoColumns("PROhdcx").Value = i_rdo_resultset1.rdoColumns("PROhdcx").Value
-            i_rdo_resultset2.Update()
+            If Err.Number = 0 Then i_rdo_resultset2.Update()
+            If Err.Number <> 0 Then
+                i_rdo_resultset2.CancelUpdate()
+                Module1.ErrArgCnt = 0
+                Module1.DspErrMsg(32000, Module1.ErrArgCnt, Module1.ErrArgTbl)
+                i_rtrn_value = False
+                Exit Do
+            End If
             i_rdo_resultset1.MoveNext()
         Loop
         i_rdo_resultset2.Close()
@@ -304,6 +331,7 @@ Partial Friend Class CopyForm
             Module1.ErrArgCnt = 0
             Module1.DspErrMsg(32000, Module1.ErrArgCnt, Module1.ErrArgTbl)
             i_rtrn_value = False
+            i_rdo_resultset1.Close()
             CopyCUTHD = i_rtrn_value
             Exit Function
         End If
@@ -311,6 +339,7 @@ Partial Friend Class CopyForm
         ' Only CUTmcnk is replaced. CUTmtlk, CUTthnk and CUTtohk are copied as they stand along
         ' with the other listed columns.
         Do Until i_rdo_resultset1.EOF = True
+            Err.Clear()
             i_rdo_resultset2.AddNew()
             i_rdo_resultset2.rdoColumns("CUTmcnk").Value = Trim(i_to_mcnk)
             i_rdo_resultset2.rdoColumns("CUTmtlk").Value = i_rdo_resultset1.rdoColumns("CUTmtlk").Value
@@ -322,7 +351,14 @@ Partial Friend Class CopyForm
             i_rdo_resultset2.rdoColumns("CUTpiasnox").Value = i_rdo_resultset1.rdoColumns("CUTpiasnox").Value
             i_rdo_resultset2.rdoColumns("CUTapproachx").Value = i_rdo_resultset1.rdoColumns("CUTapproachx").Value
             i_rdo_resultset2.rdoColumns("CUTmanuconnox").Value = i_rdo_resultset1.rdoColumns("CUTmanuconnox").Value
-            i_rdo_resultset2.Update()
+            If Err.Number = 0 Then i_rdo_resultset2.Update()
+            If Err.Number <> 0 Then
+                i_rdo_resultset2.CancelUpdate()
+                Module1.ErrArgCnt = 0
+                Module1.DspErrMsg(32000, Module1.ErrArgCnt, Module1.ErrArgTbl)
+                i_rtrn_value = False
+                Exit Do
+            End If
             i_rdo_resultset1.MoveNext()
         Loop
         i_rdo_resultset2.Close()
