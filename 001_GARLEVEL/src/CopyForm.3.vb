@@ -5,13 +5,13 @@ Partial Friend Class CopyForm
 
     ''' <summary>
     ''' Appends a copy of every TB_TK_ADPAD_INF row of machine i_from_mcnk under machine i_to_mcnk.
-    ''' Returns False only when opening either resultset reports a failure, and an empty source
-    ''' counts as success. Rows already stored under the target name are left in place, because this
-    ''' function only adds rows.
+    ''' Returns False when opening either resultset reports a failure or a row cannot be copied,
+    ''' and an empty source counts as success. Rows already stored under the target name are left
+    ''' in place, because this function only adds rows.
     ''' </summary>
     Function CopyTB_TK_ADPAD_INF(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
         ' Any failing statement is skipped and execution carries on. Failures therefore show up
-        ' only through the SQLRetcode checks after each OpenResultset.
+        ' only through the SQLRetcode checks after each OpenResultset and the Err check in the loop.
         On Error Resume Next
         ' This is the default result, so every exit path not set to False reports success.
         CopyTB_TK_ADPAD_INF = True
@@ -54,10 +54,12 @@ Partial Friend Class CopyForm
                 ErrArgCnt = 0
                 DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
                 CopyTB_TK_ADPAD_INF = False
+                Local_Rst.Close()
                 Exit Function
         End Select
         ' Each source row gets one AddNew/Update pair, so the number of rows added equals the
         ' number of source rows.
+        Err.Clear()
         Do While Not Local_Rst.EOF
             Local_Rst2.AddNew()
             ' Only the machine name differs from the source row, and it is trimmed: a target of "
@@ -74,14 +76,20 @@ Partial Friend Class CopyForm
             Local_Rst2.rdoColumns.Item("Position_y").Value = Local_Rst.rdoColumns.Item("Position_y").Value
             Local_Rst2.Update()
             Local_Rst.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyTB_TK_ADPAD_INF = False
+                Exit Do
+            End If
         Loop
         Local_Rst2.Close()
         Local_Rst.Close()
     End Function
     ''' <summary>
     ''' This follows the same steps as CopyTB_TK_ADPAD_INF for TB_TK_PAD_RAIL_REL, copying Col, Row
-    ''' and Rail_number under the target name. An empty source returns True, and a failed open
-    ''' returns False.
+    ''' and Rail_number under the target name. An empty source returns True, and a failed open or
+    ''' row copy returns False.
     ''' </summary>
     Function CopyTB_TK_PAD_RAIL_REL(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
         On Error Resume Next
@@ -116,8 +124,10 @@ Partial Friend Class CopyForm
                 ErrArgCnt = 0
                 DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
                 CopyTB_TK_PAD_RAIL_REL = False
+                Local_Rst.Close()
                 Exit Function
         End Select
+        Err.Clear()
         Do While Not Local_Rst.EOF
             Local_Rst2.AddNew()
             Local_Rst2.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -126,6 +136,12 @@ Partial Friend Class CopyForm
             Local_Rst2.rdoColumns.Item("Rail_number").Value = Local_Rst.rdoColumns.Item("Rail_number").Value
             Local_Rst2.Update()
             Local_Rst.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyTB_TK_PAD_RAIL_REL = False
+                Exit Do
+            End If
         Loop
         Local_Rst2.Close()
         Local_Rst.Close()
@@ -167,8 +183,10 @@ Partial Friend Class CopyForm
                 ErrArgCnt = 0
                 DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
                 CopyTB_TK_SENSOR_RAIL_REL = False
+                Local_Rst.Close()
                 Exit Function
         End Select
+        Err.Clear()
         Do While Not Local_Rst.EOF
             Local_Rst2.AddNew()
             Local_Rst2.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -176,6 +194,12 @@ Partial Friend Class CopyForm
             Local_Rst2.rdoColumns.Item("Rail_number").Value = Local_Rst.rdoColumns.Item("Rail_number").Value
             Local_Rst2.Update()
             Local_Rst.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyTB_TK_SENSOR_RAIL_REL = False
+                Exit Do
+            End If
         Loop
         Local_Rst2.Close()
         Local_Rst.Close()
@@ -217,8 +241,10 @@ Partial Friend Class CopyForm
                 ErrArgCnt = 0
                 DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
                 CopyTB_TK_FORMAT_CHK = False
+                Local_Rst.Close()
                 Exit Function
         End Select
+        Err.Clear()
         Do While Not Local_Rst.EOF
             Local_Rst2.AddNew()
             Local_Rst2.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -235,6 +261,12 @@ Partial Friend Class CopyForm
             Local_Rst2.rdoColumns.Item("Add_a_max").Value = Local_Rst.rdoColumns.Item("Add_a_max").Value
             Local_Rst2.Update()
             Local_Rst.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyTB_TK_FORMAT_CHK = False
+                Exit Do
+            End If
         Loop
         Local_Rst2.Close()
         Local_Rst.Close()
@@ -276,8 +308,10 @@ Partial Friend Class CopyForm
                 ErrArgCnt = 0
                 DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
                 CopyTB_TK_MOVEMENT_RANGE = False
+                Local_Rst.Close()
                 Exit Function
         End Select
+        Err.Clear()
         Do While Not Local_Rst.EOF
             Local_Rst2.AddNew()
             Local_Rst2.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -293,6 +327,12 @@ Partial Friend Class CopyForm
             Local_Rst2.rdoColumns.Item("RTR_Y_Max").Value = Local_Rst.rdoColumns.Item("RTR_Y_Max").Value
             Local_Rst2.Update()
             Local_Rst.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyTB_TK_MOVEMENT_RANGE = False
+                Exit Do
+            End If
         Loop
         Local_Rst2.Close()
         Local_Rst.Close()
