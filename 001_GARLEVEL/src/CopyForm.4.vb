@@ -5,7 +5,7 @@ Partial Friend Class CopyForm
 	
 	Function CopyLASHD(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
 		' With On Error Resume Next a failing statement is skipped, so query failures are caught
-		' only by the rdoErrors checks below.
+		' only by the rdoErrors checks below and row failures by the Err checks in the loop.
 		On Error Resume Next
 		
 		CopyLASHD = True
@@ -50,9 +50,11 @@ Partial Friend Class CopyForm
             ErrArgCnt = 0
             Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
             CopyLASHD = False
+            rs.Close()
             Exit Function
         End If
 
+        Err.Clear()
         While Not rs.EOF
 
             rs_TB_LASHD.AddNew()
@@ -102,11 +104,24 @@ Partial Friend Class CopyForm
             rs_TB_LASHD.rdoColumns("LAScamerayx").Value = rs.rdoColumns("LAScamerayx").Value
 
             ' Each Update inserts one row at once, so rows written before a later failure remain.
+            If Err.Number <> 0 Then
+                rs_TB_LASHD.CancelUpdate()
+                ErrArgCnt = 0
+                Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyLASHD = False
+                Exit While
+            End If
             rs_TB_LASHD.Update()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyLASHD = False
+                Exit While
+            End If
             rs.MoveNext()
         End While
 
-        ' CopyLASHD keeps the True set at the start, since nothing in the loop changes it.
+        ' CopyLASHD keeps the True set at the start unless a column copy or Update failed in the loop.
         rs_TB_LASHD.Close()
 
         rs.Close()
