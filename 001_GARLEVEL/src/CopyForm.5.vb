@@ -6,12 +6,12 @@ Partial Friend Class CopyForm
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Copies every TB_LULPT row stored under the source machine number to new rows under the
-    ''' target number. It returns True when there is nothing to copy, and False only if a resultset
-    ''' cannot be opened.
+    ''' target number. It returns True when there is nothing to copy, and False if a resultset
+    ''' cannot be opened or a row cannot be copied.
     ''' </summary>
     Function CopyLULPT(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
-        ' Any runtime error moves on to the next statement, so a failed column copy or Update
-        ' leaves the return value at True.
+        ' Any runtime error moves on to the next statement; a failed column copy or Update
+        ' shows message 32000 after the loop and sets the return value to False.
         On Error Resume Next
 
         CopyLULPT = True
@@ -59,12 +59,14 @@ Partial Friend Class CopyForm
             ErrArgCnt = 0
             DspErr = 32000
             Call DspErrMsg(DspErr, ErrArgCnt, ErrArgTbl)
+            LULPT.Close()
             CopyLULPT = False
             Exit Function
         End If
 
         ' Nothing here removes or checks rows already stored under the target number. New rows are
         ' added alongside any that exist.
+        Err.Clear()
         Do While LULPT.EOF = False
             LULPT2.AddNew()
 
@@ -129,6 +131,12 @@ Partial Friend Class CopyForm
             LULPT2.Update()
             LULPT.MoveNext()
         Loop
+        If Err.Number <> 0 Then
+            ErrArgCnt = 0
+            DspErr = 32000
+            Call DspErrMsg(DspErr, ErrArgCnt, ErrArgTbl)
+            CopyLULPT = False
+        End If
 
         LULPT2.Close()
         LULPT.Close()
@@ -136,8 +144,8 @@ Partial Friend Class CopyForm
     End Function
     ''' <summary>
     ''' Copies every TB_MACAL row stored under the source machine number to new rows under the
-    ''' target number. The return rules are the same as CopyLULPT: True when empty, False only when
-    ''' a resultset cannot be opened.
+    ''' target number. The return rules are the same as CopyLULPT: True when empty, False when
+    ''' a resultset cannot be opened or a row cannot be copied.
     ''' </summary>
     Function CopyMACAL(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
         On Error Resume Next
@@ -183,12 +191,14 @@ Partial Friend Class CopyForm
             ErrArgCnt = 0
             DspErr = 32000
             Call DspErrMsg(DspErr, ErrArgCnt, ErrArgTbl)
+            MACAL.Close()
             CopyMACAL = False
             Exit Function
         End If
 
         ' Rows already stored under the target number are left in place, and each source row adds
         ' one more.
+        Err.Clear()
         Do While MACAL.EOF = False
             MACAL2.AddNew()
             ' CALfnok is copied unchanged, so the target gets the same set of CALfnok values as
@@ -213,6 +223,12 @@ Partial Friend Class CopyForm
             MACAL2.Update()
             MACAL.MoveNext()
         Loop
+        If Err.Number <> 0 Then
+            ErrArgCnt = 0
+            DspErr = 32000
+            Call DspErrMsg(DspErr, ErrArgCnt, ErrArgTbl)
+            CopyMACAL = False
+        End If
 
         MACAL2.Close()
         MACAL.Close()
