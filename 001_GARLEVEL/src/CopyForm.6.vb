@@ -2,8 +2,8 @@ Partial Friend Class CopyForm
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Copies every TB_MATIM row of machine i_from_mcnk into new rows keyed by i_to_mcnk. It
-    ''' returns False only when one of the two resultsets fails to open, after showing message
-    ''' 32000.
+    ''' returns False when one of the two resultsets fails to open or a row cannot be written,
+    ''' after showing message 32000.
     ''' </summary>
     Public Function CopyMATIM(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean 'copy produced 
         'MATIM entries
@@ -13,10 +13,10 @@ Partial Friend Class CopyForm
         Dim stMatim_table As String
         Dim stmcnk As String
 
-        ' Runtime errors do not stop the function. Failures are detected only by the rdoErrors
-        ' checks after each OpenResultset.
+        ' Runtime errors do not stop the function. Failures are detected by the rdoErrors
+        ' checks after each OpenResultset and by the Err check after each Update.
         On Error Resume Next
-        ' The result stays True unless an open check sets it to False.
+        ' The result stays True unless an open or update check sets it to False.
         CopyMATIM = True
 
         stMatim_table = "TB_MATIM"
@@ -56,9 +56,11 @@ Partial Friend Class CopyForm
         Else
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            ModelMatim.Close()
             CopyMATIM = False
             Exit Function
         End If
+        Err.Clear()
 
         While ModelMatim.EOF = False
 
@@ -118,6 +120,14 @@ Partial Friend Class CopyForm
 
             ' Update writes the pending row. It has to run before MoveNext and the next AddNew.
             MatimRS.Update()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                MatimRS.Close()
+                ModelMatim.Close()
+                CopyMATIM = False
+                Exit Function
+            End If
 
             ModelMatim.MoveNext()
         End While
@@ -171,9 +181,11 @@ Partial Friend Class CopyForm
         Else
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            ModelNCPRM.Close()
             CopyNCPRM = False
             Exit Function
         End If
+        Err.Clear()
 
         While ModelNCPRM.EOF = False
 
@@ -209,6 +221,14 @@ Partial Friend Class CopyForm
             NCPRMRS("NCPshaft_typex").Value = ModelNCPRM("NCPshaft_typex").Value
             ' The row must be written before moving to the next model row.
             NCPRMRS.Update()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                NCPRMRS.Close()
+                ModelNCPRM.Close()
+                CopyNCPRM = False
+                Exit Function
+            End If
 
             ModelNCPRM.MoveNext()
         End While
