@@ -6,13 +6,14 @@ Partial Friend Class CopyForm
 	Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Copies every TB_NCTIM row keyed by i_from_mcnk into new rows keyed by i_to_mcnk. Both keys
-    ''' are trimmed, and neither ByRef argument is modified. It returns False only when opening a
-    ''' resultset reports an error; having no source rows counts as success.
+    ''' are trimmed, and neither ByRef argument is modified. It returns False when opening a
+    ''' resultset reports an error or a row cannot be copied; having no source rows counts as
+    ''' success.
     ''' </summary>
     Public Function CopyNCTIM(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
 
         ' Statements that fail do not raise here, so the result depends only on the rdoErrors
-        ' checks after each OpenResultset.
+        ' checks after each OpenResultset and the Err check in the loop.
         On Error Resume Next
         Dim Rs1 As RDO.rdoResultset
         Dim Sql As String
@@ -53,11 +54,13 @@ Partial Friend Class CopyForm
         Else
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            Rs1.Close()
             CopyNCTIM = False
             Exit Function
         End If
         ' Each source row gives exactly one new row, so a machine with three rows in this table
         ' gets three rows under the new key.
+        Err.Clear()
         Do While Not Rs1.EOF
             SortRs.AddNew()
             ' Only the machine key is replaced; every other listed column keeps the source value.
@@ -87,6 +90,12 @@ Partial Friend Class CopyForm
 
             SortRs.Update()
             Rs1.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyNCTIM = False
+                Exit Do
+            End If
         Loop
         SortRs.Close()
         Rs1.Close()
@@ -132,11 +141,13 @@ Partial Friend Class CopyForm
         Else
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            Rs1.Close()
             CopyPLPRM = False
             Exit Function
         End If
 
 
+        Err.Clear()
         Do While Not Rs1.EOF
             SortRs.AddNew()
             ' The new key goes in PLPmcnk, and the nine parameter columns are copied unchanged.
@@ -152,6 +163,12 @@ Partial Friend Class CopyForm
             SortRs.rdoColumns("PLPdtmaxx").Value = Rs1.rdoColumns("PLPdtmaxx").Value
             SortRs.Update()
             Rs1.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyPLPRM = False
+                Exit Do
+            End If
         Loop
         SortRs.Close()
         Rs1.Close()
@@ -198,11 +215,13 @@ Partial Friend Class CopyForm
         Else
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            Rs1.Close()
             CopyPLTIM = False
             Exit Function
         End If
 
 
+        Err.Clear()
         Do While Not Rs1.EOF
             SortRs.AddNew()
             ' The new key goes in PLTmcnk, and the five timing columns are copied unchanged.
@@ -214,6 +233,12 @@ Partial Friend Class CopyForm
             SortRs.rdoColumns("PLTshtsx").Value = Rs1.rdoColumns("PLTshtsx").Value
             SortRs.Update()
             Rs1.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyPLTIM = False
+                Exit Do
+            End If
         Loop
         SortRs.Close()
         Rs1.Close()
@@ -436,6 +461,7 @@ Partial Friend Class CopyForm
         Else
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            PRCDB.Close()
             CopyREFMCN = False
             Exit Function
         End If
@@ -454,6 +480,8 @@ Partial Friend Class CopyForm
         Else
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            Rs1.Close()
+            PRCDB.Close()
             CopyREFMCN = False
             Exit Function
         End If
