@@ -6,12 +6,13 @@ Partial Friend Class CopyForm
 	
 	''' <summary>
 	''' Copies every TB_MACHINE_OPTION row whose Mac_name matches i_from_mcnk into new rows under
-	''' i_to_mcnk. It returns False only when opening a resultset reports an error, and True
-	''' otherwise, including when there is nothing to copy.
+	''' i_to_mcnk. It returns False when opening a resultset reports an error or a row cannot be
+	''' copied, and True otherwise, including when there is nothing to copy.
 	''' </summary>
 	Public Function CopyTB_MACHINE_OPTION(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
 		' With Resume Next, a failing statement does not stop the function. Only the retcode
-		' checks after each OpenResultset can turn a failure into a False result.
+		' checks after each OpenResultset and the Err check in the loop can turn a failure into a
+		' False result.
 		On Error Resume Next
 		
 		' Stays True unless one of the error branches below sets it to False.
@@ -65,6 +66,7 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			CopyTB_MACHINE_OPTION = False
+			r_rdoResultset_MACHINE_OPTION.Close()
 			Exit Function
 		End If
 		
@@ -72,6 +74,7 @@ Partial Friend Class CopyForm
 			
 			' Adds one new row per source row. Rows already stored under i_to_mcnk are not removed
 			' first, so each call adds the full set again.
+			Err.Clear()
 			Do Until r_rdoResultset_MACHINE_OPTION.EOF = True
 				
 				'Message of Machine
@@ -103,10 +106,16 @@ Partial Friend Class CopyForm
 				r_rdoResultset_MACHINE_OPTION_to.rdoColumns.Item("Mcode_10").Value = r_rdoResultset_MACHINE_OPTION.rdoColumns.Item("Mcode_10").Value
 				
 				
-				' Each row is written as soon as its columns are set. Rows written before a later
-				' failure stay in the table.
+				' Each row is written as soon as its columns are set. A failure ends the loop; rows written
+				' before it stay in the table.
 				r_rdoResultset_MACHINE_OPTION_to.Update()
 				r_rdoResultset_MACHINE_OPTION.MoveNext()
+				If Err.Number <> 0 Then
+					ErrArgCnt = 0
+					DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+					CopyTB_MACHINE_OPTION = False
+					Exit Do
+				End If
 				
 			Loop 
 			
@@ -164,11 +173,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			CopyMACMT = False
+			r_rdoResultset_TB_MACMT.Close()
 			Exit Function
 		End If
 		
 		With r_rdoResultset_TB_MACMT
 			
+			Err.Clear()
 			Do Until r_rdoResultset_TB_MACMT.EOF = True
 				
 				r_rdoResultset_TB_MACMT_to.AddNew()
@@ -223,6 +234,12 @@ Partial Friend Class CopyForm
 				r_rdoResultset_TB_MACMT_to.Update()
 				
 				r_rdoResultset_TB_MACMT.MoveNext()
+				If Err.Number <> 0 Then
+					ErrArgCnt = 0
+					DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+					CopyMACMT = False
+					Exit Do
+				End If
 			Loop 
 			
 		End With
@@ -277,11 +294,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			CopyRDZON = False
+			r_rdoResultset_RDZON.Close()
 			Exit Function
 		End If
 		
 		With r_rdoResultset_RDZON
 			
+			Err.Clear()
 			Do Until r_rdoResultset_RDZON.EOF = True
 				
 				r_rdoResultset_RDZON_to.AddNew()
@@ -296,6 +315,12 @@ Partial Friend Class CopyForm
 				
 				r_rdoResultset_RDZON_to.Update()
 				r_rdoResultset_RDZON.MoveNext()
+				If Err.Number <> 0 Then
+					ErrArgCnt = 0
+					DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+					CopyRDZON = False
+					Exit Do
+				End If
 			Loop 
 			
 		End With
@@ -349,11 +374,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			CopyTAPIN = False
+			r_rdoResultset_TAPIN.Close()
 			Exit Function
 		End If
 		
 		With r_rdoResultset_TAPIN
 			
+			Err.Clear()
 			Do Until r_rdoResultset_TAPIN.EOF = True
 				
 				r_rdoResultset_TAPIN_to.AddNew()
@@ -376,6 +403,12 @@ Partial Friend Class CopyForm
 				
 				r_rdoResultset_TAPIN_to.Update()
 				r_rdoResultset_TAPIN.MoveNext()
+				If Err.Number <> 0 Then
+					ErrArgCnt = 0
+					DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+					CopyTAPIN = False
+					Exit Do
+				End If
 			Loop 
 			
 		End With
