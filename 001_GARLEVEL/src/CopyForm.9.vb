@@ -3,9 +3,9 @@ Partial Friend Class CopyForm
 	
 	''' <summary>
 	''' Copies every TB_TK_RAIL_CON row whose Mac_name equals the trimmed source code into new rows
-	''' under the trimmed target code. Neither argument is assigned here. The result is False only
-	''' when one of the two resultset opens reports an error. Finding no source rows still returns
-	''' True.
+	''' under the trimmed target code. Neither argument is assigned here. The result is False when
+	''' one of the two resultset opens reports an error or a row cannot be copied. Finding no
+	''' source rows still returns True.
 	''' </summary>
 	Public Function CopyTB_TK_RAIL_CON(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
 		Dim sqlstr As String
@@ -16,7 +16,7 @@ Partial Friend Class CopyForm
 		Dim key_name As String
 		
 		' Because errors are resumed, a failing call does not stop the function. Each open is
-		' therefore judged by the first rdoErrors entry rather than by an exception.
+		' therefore judged by the first rdoErrors entry rather than by an exception, each row by Err.
 		On Error Resume Next
 		
 		CopyTB_TK_RAIL_CON = True
@@ -53,12 +53,14 @@ Partial Friend Class CopyForm
 		Else
 			ErrArgCnt = 0
 			Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+			Rs_TB_TK_RAIL_CON.Close()
 			CopyTB_TK_RAIL_CON = False
 			Exit Function
 		End If
 		
 		' Each new row takes the target code as its key and the listed columns from the current
 		' source row. Columns not named here are not set by this code.
+		Err.Clear()
 		Do While Not Rs_TB_TK_RAIL_CON.EOF
 			i_TB_TK_RAIL_CON.AddNew()
 			i_TB_TK_RAIL_CON.rdoColumns("mac_name").Value = Trim(i_to_mcnk)
@@ -69,9 +71,15 @@ Partial Friend Class CopyForm
 			i_TB_TK_RAIL_CON.rdoColumns("Final_cut_dev").Value = Rs_TB_TK_RAIL_CON.rdoColumns("Final_cut_dev").Value
 			i_TB_TK_RAIL_CON.Update()
 			Rs_TB_TK_RAIL_CON.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				CopyTB_TK_RAIL_CON = False
+				Exit Do
+			End If
 		Loop 
 		
-		' When the loop ends, the result is still the True set at the start.
+		' When the loop ends without a failed row, the result is still the True set at the start.
 		i_TB_TK_RAIL_CON.Close()
 		Rs_TB_TK_RAIL_CON.Close()
 	End Function
@@ -118,10 +126,12 @@ Partial Friend Class CopyForm
 		Else
 			ErrArgCnt = 0
 			Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+			Rs_TB_TK_RAIL_INF.Close()
 			CopyTB_TK_RAIL_INF = False
 			Exit Function
 		End If
 		
+		Err.Clear()
 		Do While Not Rs_TB_TK_RAIL_INF.EOF
 			i_TB_TK_RAIL_INF.AddNew()
 			i_TB_TK_RAIL_INF.rdoColumns("mac_name").Value = Trim(i_to_mcnk)
@@ -135,6 +145,12 @@ Partial Friend Class CopyForm
 			i_TB_TK_RAIL_INF.rdoColumns("Size_y3").Value = Rs_TB_TK_RAIL_INF.rdoColumns("Size_y3").Value
 			i_TB_TK_RAIL_INF.Update()
 			Rs_TB_TK_RAIL_INF.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				CopyTB_TK_RAIL_INF = False
+				Exit Do
+			End If
 		Loop 
 		
 		i_TB_TK_RAIL_INF.Close()
@@ -181,10 +197,12 @@ Partial Friend Class CopyForm
 		Else
 			ErrArgCnt = 0
 			Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+			Rs_TB_TKOUT.Close()
 			CopyTKOUT = False
 			Exit Function
 		End If
 		
+		Err.Clear()
 		Do While Not Rs_TB_TKOUT.EOF
 			i_TB_TKOUT.AddNew()
 			' Only the key column takes a new value. Every other listed TKO column is copied as
@@ -220,6 +238,12 @@ Partial Friend Class CopyForm
 			i_TB_TKOUT.rdoColumns("TKOvywx").Value = Rs_TB_TKOUT.rdoColumns("TKOvywx").Value
 			i_TB_TKOUT.Update()
 			Rs_TB_TKOUT.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				CopyTKOUT = False
+				Exit Do
+			End If
 		Loop 
 		
 		i_TB_TKOUT.Close()
@@ -266,10 +290,12 @@ Partial Friend Class CopyForm
 		Else
 			ErrArgCnt = 0
 			Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+			Rs_TB_TRNPT.Close()
 			CopyTRNPT = False
 			Exit Function
 		End If
 		
+		Err.Clear()
 		Do While Not Rs_TB_TRNPT.EOF
 			i_TB_TRNPT.AddNew()
 			' Only the key column takes a new value. Every other listed TRN column is copied as
@@ -295,6 +321,12 @@ Partial Friend Class CopyForm
 			i_TB_TRNPT.rdoColumns("TRNpipx").Value = Rs_TB_TRNPT.rdoColumns("TRNpipx").Value
 			i_TB_TRNPT.Update()
 			Rs_TB_TRNPT.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				CopyTRNPT = False
+				Exit Do
+			End If
 		Loop 
 		
 		i_TB_TRNPT.Close()
