@@ -140,7 +140,7 @@ Partial Friend Class CopyForm
     ' Copies every TB_CDECS row whose DECmcnk equals the trimmed i_from_mcnk into a new row keyed
     ' by the trimmed i_to_mcnk. Rows that already exist under the target name are neither checked
     ' nor removed here. With Resume Next, a runtime error moves on to the next statement, so
-    ' failures surface only through the two SQLRetcode checks.
+    ' failures surface through the two SQLRetcode checks and the Err check in the copy loop.
     On Error Resume Next
     Dim cddecs_rs As RDO.rdoResultset
     Dim cddecs_tbl As String
@@ -149,8 +149,8 @@ Partial Friend Class CopyForm
     Dim cddecs2_rs As RDO.rdoResultset
 
 
-    ' The result starts as True. Only a failed open below sets it to False, so errors inside the
-    ' copy loop leave it True.
+    ' The result starts as True. A failed open below or an error inside the copy loop sets it to
+    ' False.
     CopyCDECS = True
 
     cddecs_tbl = "TB_CDECS"
@@ -190,9 +190,11 @@ Partial Friend Class CopyForm
       ErrArgCnt = 0
       Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
       CopyCDECS = False
+      cddecs_rs.Close()
       Exit Function
     End If
 
+    Err.Clear()
     Do Until cddecs_rs.EOF = True
 
       cddecs2_rs.AddNew()
@@ -219,6 +221,13 @@ Partial Friend Class CopyForm
 
       cddecs_rs.MoveNext()     'moves to the next record in the resultset
 
+      If Err.Number <> 0 Then
+        ErrArgCnt = 0
+        Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+        CopyCDECS = False
+        Exit Do
+      End If
+
     Loop
 
     ' The write resultset is closed before the read one, once every source row has been appended.
@@ -231,8 +240,8 @@ Partial Friend Class CopyForm
   '複写ＣＥＤＧＥマスタの複写
   Function CopyCEDGE(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
 
-    ' Same steps as CopyCDECS, applied to TB_CEDGE keyed by EGEmcnk. It returns False only when a
-    ' resultset cannot be opened.
+    ' Same steps as CopyCDECS, applied to TB_CEDGE keyed by EGEmcnk. It returns False when a
+    ' resultset cannot be opened or a row cannot be copied.
     On Error Resume Next
     Dim cedge_rs As RDO.rdoResultset
     Dim cedge_tbl As String
@@ -271,9 +280,11 @@ Partial Friend Class CopyForm
       ErrArgCnt = 0
       Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
       CopyCEDGE = False
+      cedge_rs.Close()
       Exit Function
     End If
 
+    Err.Clear()
     Do Until cedge_rs.EOF = True
 
       cedge2_rs.AddNew()
@@ -298,6 +309,12 @@ Partial Friend Class CopyForm
       cedge2_rs.Update()
 
       cedge_rs.MoveNext()     'moves to the next record in the resultset
+      If Err.Number <> 0 Then
+        ErrArgCnt = 0
+        Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+        CopyCEDGE = False
+        Exit Do
+      End If
 
     Loop
 
@@ -349,9 +366,11 @@ Partial Friend Class CopyForm
       ErrArgCnt = 0
       Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
       CopyCLUMP = False
+      clump_rs.Close()
       Exit Function
     End If
 
+    Err.Clear()
     Do Until clump_rs.EOF = True
 
       clump2_rs.AddNew()
@@ -377,6 +396,12 @@ Partial Friend Class CopyForm
 
       clump2_rs.Update()
       clump_rs.MoveNext()     'moves to the next record in the resultset
+      If Err.Number <> 0 Then
+        ErrArgCnt = 0
+        Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+        CopyCLUMP = False
+        Exit Do
+      End If
 
     Loop
 
