@@ -8,13 +8,12 @@ Partial Friend Class CopyForm
 	
 	''' <summary>
 	''' Copies every TB_LB_MACHINE row of the source machine to the target machine name. Returns
-	''' False only when opening a resultset reports an error. The functions below follow the same
+	''' False when opening a resultset reports an error or a row cannot be copied. The functions below follow the same
 	''' steps and give the same results.
 	''' </summary>
 	Function CopyTB_LB_MACHINE(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
-		' With On Error Resume Next, runtime errors in AddNew, Update or a column lookup neither
-		' stop the loop nor change the result. Only the SQLRetcode checks can make this function
-		' return False.
+		' With On Error Resume Next, runtime errors in AddNew, Update or a column lookup do not
+		' stop the row; after each row Err is checked, and a failed row ends the copy with False.
 		On Error Resume Next
 		Dim cpy_Col As Boolean
 		cpy_Col = True
@@ -65,6 +64,7 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			i_rdc = 32000
 			DspErrMsg(i_rdc, ErrArgCnt, ErrArgTbl)
+			Master_Rs.Close()
 			cpy_Col = False
 			CopyTB_LB_MACHINE = cpy_Col
 			Exit Function
@@ -72,6 +72,7 @@ Partial Friend Class CopyForm
 
 		' Existing rows of the target machine are neither checked nor removed, so each run adds
 		' the source rows again.
+		Err.Clear()
 		Do Until Master_Rs.EOF
 			New_Rs.AddNew()
 			' The target name is trimmed like the source name. It is assigned as a column value
@@ -91,6 +92,12 @@ Partial Friend Class CopyForm
 			' forward-only source cannot move back.
 			New_Rs.Update()
 			Master_Rs.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				cpy_Col = False
+				Exit Do
+			End If
 		Loop 
 		
 		New_Rs.Close()
@@ -142,11 +149,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			i_rdc = 32000
 			DspErrMsg(i_rdc, ErrArgCnt, ErrArgTbl)
+			Master_Rs.Close()
 			cpy_Col = False
 			CopyTB_LB_SHAFT = cpy_Col
 			Exit Function
 		End If
 
+		Err.Clear()
 		Do Until Master_Rs.EOF
 			New_Rs.AddNew()
 			New_Rs.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -158,6 +167,12 @@ Partial Friend Class CopyForm
 			
 			New_Rs.Update()
 			Master_Rs.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				cpy_Col = False
+				Exit Do
+			End If
 		Loop 
 		
 		New_Rs.Close()
@@ -209,11 +224,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			i_rdc = 32000
 			DspErrMsg(i_rdc, ErrArgCnt, ErrArgTbl)
+			Master_Rs.Close()
 			cpy_Col = False
 			CopyTB_LB_SLIDE_CLAMP = cpy_Col
 			Exit Function
 		End If
 
+		Err.Clear()
 		Do Until Master_Rs.EOF
 			New_Rs.AddNew()
 			New_Rs.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -224,6 +241,12 @@ Partial Friend Class CopyForm
 			
 			New_Rs.Update()
 			Master_Rs.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				cpy_Col = False
+				Exit Do
+			End If
 		Loop 
 		
 		New_Rs.Close()
@@ -275,11 +298,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			i_rdc = 32000
 			DspErrMsg(i_rdc, ErrArgCnt, ErrArgTbl)
+			Master_Rs.Close()
 			cpy_Col = False
 			CopyTB_LB_UL_INF = cpy_Col
 			Exit Function
 		End If
 
+		Err.Clear()
 		Do Until Master_Rs.EOF
 			New_Rs.AddNew()
 			New_Rs.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -293,6 +318,12 @@ Partial Friend Class CopyForm
 			
 			New_Rs.Update()
 			Master_Rs.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				cpy_Col = False
+				Exit Do
+			End If
 		Loop 
 		
 		New_Rs.Close()
@@ -344,11 +375,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			i_rdc = 32000
 			DspErrMsg(i_rdc, ErrArgCnt, ErrArgTbl)
+			Master_Rs.Close()
 			cpy_Col = False
 			CopyTB_TK_ADPAD_CON = cpy_Col
 			Exit Function
 		End If
 
+		Err.Clear()
 		Do Until Master_Rs.EOF
 			New_Rs.AddNew()
 			New_Rs.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -357,6 +390,12 @@ Partial Friend Class CopyForm
 			
 			New_Rs.Update()
 			Master_Rs.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				cpy_Col = False
+				Exit Do
+			End If
 		Loop 
 		
 		New_Rs.Close()
@@ -408,11 +447,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			i_rdc = 32000
 			DspErrMsg(i_rdc, ErrArgCnt, ErrArgTbl)
+			Master_Rs.Close()
 			cpy_Col = False
 			CopyTB_TK_GROUP_INF = cpy_Col
 			Exit Function
 		End If
 
+		Err.Clear()
 		Do Until Master_Rs.EOF
 			New_Rs.AddNew()
 			New_Rs.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -422,6 +463,12 @@ Partial Friend Class CopyForm
 			
 			New_Rs.Update()
 			Master_Rs.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				cpy_Col = False
+				Exit Do
+			End If
 		Loop 
 		
 		New_Rs.Close()
@@ -473,11 +520,13 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			i_rdc = 32000
 			DspErrMsg(i_rdc, ErrArgCnt, ErrArgTbl)
+			Master_Rs.Close()
 			cpy_Col = False
 			CopyTB_TK_SENSOR_INF = cpy_Col
 			Exit Function
 		End If
 
+		Err.Clear()
 		Do Until Master_Rs.EOF
 			New_Rs.AddNew()
 			New_Rs.rdoColumns.Item("mac_name").Value = Trim(i_to_mcnk)
@@ -489,6 +538,12 @@ Partial Friend Class CopyForm
 			
 			New_Rs.Update()
 			Master_Rs.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				cpy_Col = False
+				Exit Do
+			End If
 		Loop 
 		
 		New_Rs.Close()
