@@ -175,7 +175,7 @@ Friend Class HoldrForm
 	Private Sub HLDTypxCmb_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HLDTypxCmb.SelectedIndexChanged
 		Dim Index As Short = HLDTypxCmb.GetIndex(eventSender)
 		
-		TB_HOLDR_Touched = True
+		If Not FormLoadFlg Then TB_HOLDR_Touched = True
 		
 		' A blank type clears that slot's size and position.
 		If Trim(HLDTypxCmb(Index).Text) = "" Then
@@ -219,6 +219,7 @@ Friend Class HoldrForm
 			ErrArgCnt = 0
 			Call DspErrMsg(ConnectFaildMSG, ErrArgCnt, ErrArgTbl)
 			GetCurDBHOLDR = False
+			HoldrRS.Close()
 			Exit Function
 		End If
 		
@@ -304,7 +305,7 @@ Friend Class HoldrForm
 		
 		Dim flg As Boolean
 		
-		TB_HOLDR_Touched = True
+		If Not FormLoadFlg Then TB_HOLDR_Touched = True
 		
 		If HoldrChk(Index).CheckState = CheckState.Checked Then
             flg = True
