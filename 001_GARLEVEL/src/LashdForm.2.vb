@@ -427,6 +427,7 @@ DBErrHND:
 		ErrArgCnt = 0
 		Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 		GetCurDBLASHD = False
+		LashdRS.Close()
 		Exit Function
 	End Function
 End Class
