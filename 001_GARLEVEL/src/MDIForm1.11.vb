@@ -33,12 +33,12 @@ Partial Friend Class MDIForm1
 		
 		HoldrRS = MasinfDB.OpenResultset(SqlStr, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
 		
-		' Return codes 0 and 1 both count as success. Any other code shows the second error's text
+		' Return codes 0 and 1 both count as success. Any other code shows the first error's text
 		' and ends the call.
 		If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			'OK!
 		Else
-			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
 			UpdateHOLDR = False
 			Exit Function
 		End If
@@ -125,8 +125,8 @@ Partial Friend Class MDIForm1
 		If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			'OK!
 		Else
-			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
-			UpdateCLUMP = True
+			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
+			UpdateCLUMP = False
 			Exit Function
 		End If
 		
