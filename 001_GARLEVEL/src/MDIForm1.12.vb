@@ -54,10 +54,9 @@ Partial Friend Class MDIForm1
     ''' </summary>
     Function DelProcs(ByRef i_mcnk As String) As Boolean
 
-        ' With Resume Next, runtime errors in this function do not jump to ERROR_return. Only a
-        ' False return from a table call leads to the rollback, so each new table step needs its
-        ' own check.
-        On Error Resume Next
+        ' Runtime errors in this function jump to ERROR_return. A False return from a table call
+        ' also leads to the rollback, so each new table step needs its own check.
+        On Error GoTo ERROR_return
 
         DelProcs = True
         ' The timeout is raised for this long batch. Both exits set it back to 15, so any new exit
@@ -235,33 +234,6 @@ Partial Friend Class MDIForm1
             DspErrMsg(30999, ErrArgCnt, ErrArgTbl)
             GoTo ERROR_return
         End If
-        ' Dir returns an empty string when no file matches, and Kill on a missing file raises an
-        ' error, so each file is checked before it is removed. ParentComputerRoot is joined
-        ' directly and must end with a backslash. For example, a root of "C:\ROOT\" and i_mcnk of
-        ' " M01 " give "C:\ROOT\DATA\MJC\M01.mjc".
-        l_SBfile = ParentComputerRoot & "DATA\MJC\" & Trim(i_mcnk) & ".mjc"
-        ' File deletions are not part of the database transaction. If a later table step fails and
-        ' rolls back, these files stay deleted.
-        If Trim(Dir(l_SBfile, FileAttribute.Normal)) <> "" Then Kill(l_SBfile)
-        '-- 01/09/13 stt
-        l_SBfile = ParentComputerRoot & "DATA\IJP\" & Trim(i_mcnk) & ".ijp"
-        If Trim(Dir(l_SBfile, FileAttribute.Normal)) <> "" Then Kill(l_SBfile)
-        '-- End
-        l_SBfile = ParentComputerRoot & "DATA\TIME-PARA\" & Trim(i_mcnk) & ".ini"
-        If Trim(Dir(l_SBfile, FileAttribute.Normal)) <> "" Then Kill(l_SBfile)
-
-        ' The .def, .tim and .vpl files under DATA\OTHMCN\VL are removed only for machine kinds
-        ' 205, 207 and 208.
-        If SelectMcnKind = 205 Or SelectMcnKind = 207 Or SelectMcnKind = 208 Then
-            '-- V.L TIMBER FILE
-            l_REFfile = ParentComputerRoot & "DATA\OTHMCN\VL\" & Trim(i_mcnk) & ".def"
-            If Trim(Dir(l_REFfile, FileAttribute.Normal)) <> "" Then Kill(l_REFfile)
-            l_REFfile = ParentComputerRoot & "DATA\OTHMCN\VL\" & Trim(i_mcnk) & ".tim"
-            If Trim(Dir(l_REFfile, FileAttribute.Normal)) <> "" Then Kill(l_REFfile)
-            l_REFfile = ParentComputerRoot & "DATA\OTHMCN\VL\" & Trim(i_mcnk) & ".vpl"
-            If Trim(Dir(l_REFfile, FileAttribute.Normal)) <> "" Then Kill(l_REFfile)
-        End If
-
         prcflg = UpdateTB_TK_RAIL_CON(500, i_mcnk)
         If Not prcflg Then
             ErrArgCnt = 1
@@ -371,8 +343,6 @@ Partial Friend Class MDIForm1
         End If
         '2012/10/04 Add End        
 
-        MasinfDB.CommitTrans()
-
         '2012/08/16 Add
         prcflg = DelCUTHDFamily(i_mcnk)
         If Not prcflg Then
@@ -381,6 +351,33 @@ Partial Friend Class MDIForm1
         prcflg = DelTB_TK_GROUP_INFFamily(i_mcnk)
         If Not prcflg Then
             GoTo ERROR_return
+        End If
+
+        ' Dir returns an empty string when no file matches, and Kill on a missing file raises an
+        ' error, so each file is checked before it is removed. ParentComputerRoot is joined
+        ' directly and must end with a backslash. For example, a root of "C:\ROOT\" and i_mcnk of
+        ' " M01 " give "C:\ROOT\DATA\MJC\M01.mjc".
+        l_SBfile = ParentComputerRoot & "DATA\MJC\" & Trim(i_mcnk) & ".mjc"
+        ' File deletions are not part of the database transaction, so they run only after every
+        ' table step has succeeded.
+        If Trim(Dir(l_SBfile, FileAttribute.Normal)) <> "" Then Kill(l_SBfile)
+        '-- 01/09/13 stt
+        l_SBfile = ParentComputerRoot & "DATA\IJP\" & Trim(i_mcnk) & ".ijp"
+        If Trim(Dir(l_SBfile, FileAttribute.Normal)) <> "" Then Kill(l_SBfile)
+        '-- End
+        l_SBfile = ParentComputerRoot & "DATA\TIME-PARA\" & Trim(i_mcnk) & ".ini"
+        If Trim(Dir(l_SBfile, FileAttribute.Normal)) <> "" Then Kill(l_SBfile)
+
+        ' The .def, .tim and .vpl files under DATA\OTHMCN\VL are removed only for machine kinds
+        ' 205, 207 and 208.
+        If SelectMcnKind = 205 Or SelectMcnKind = 207 Or SelectMcnKind = 208 Then
+            '-- V.L TIMBER FILE
+            l_REFfile = ParentComputerRoot & "DATA\OTHMCN\VL\" & Trim(i_mcnk) & ".def"
+            If Trim(Dir(l_REFfile, FileAttribute.Normal)) <> "" Then Kill(l_REFfile)
+            l_REFfile = ParentComputerRoot & "DATA\OTHMCN\VL\" & Trim(i_mcnk) & ".tim"
+            If Trim(Dir(l_REFfile, FileAttribute.Normal)) <> "" Then Kill(l_REFfile)
+            l_REFfile = ParentComputerRoot & "DATA\OTHMCN\VL\" & Trim(i_mcnk) & ".vpl"
+            If Trim(Dir(l_REFfile, FileAttribute.Normal)) <> "" Then Kill(l_REFfile)
         End If
 
 Final_return:

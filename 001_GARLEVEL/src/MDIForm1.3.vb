@@ -58,7 +58,7 @@ Partial Friend Class MDIForm1
 		
 		' The transaction begun here is neither committed nor rolled back in this function, so the
 		' caller has to end it after both True and False. A failure before this line returns False
-		' with no transaction open.
+		' with no transaction begun here.
 		MasinfDB.BeginTrans()
 		
 		'切断ヘッダテーブルの全てにおいて

@@ -140,7 +140,7 @@ Namespace RDO
             Return rs
         End Function
 
-        ' BeginTrans while one is open joins it, and the next CommitTrans/RollbackTrans ends it (as ODBC does; DelProcs commits, then begins twice and commits once).
+        ' BeginTrans while one is open joins it, and the next CommitTrans/RollbackTrans ends it (as ODBC does; DelProcs begins, DelCUTHDFamily and DelTB_TK_GROUP_INFFamily begin again inside it, and DelProcs commits once).
         Public Sub BeginTrans()
             Eng.rdoErrors.Run(Sub() If tx Is Nothing Then tx = cn.BeginTransaction())
         End Sub
