@@ -12,8 +12,8 @@ Partial Friend Class MDIForm1
 	'   Comment     : i_mode
 	'==================================================================================
 	Public Function UpdateTB_MACHINE_OPTION(ByRef i_mode As Short, ByRef i_mcnk As String, ByRef i_kind As Short) As Boolean
-		' No error raises here, so the rdoErrors check after opening the resultset is the only
-		' failure test.
+		' No error raises here, so the rdoErrors check after opening the resultset and the Err
+		' check at the end are the failure tests.
 		On Error Resume Next
 		
 		Dim sql_str As String
@@ -52,10 +52,12 @@ Partial Friend Class MDIForm1
 		'   SQLWORK
 		If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 		Else
-			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
-			UpdateTB_MACHINE_OPTION = True
+			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
+			UpdateTB_MACHINE_OPTION_rs.Close()
+			UpdateTB_MACHINE_OPTION = False
 			Exit Function
 		End If
+		Err.Clear()
 		
 		' Mode 200, and any mode other than 300 or 500, changes no rows.
 		If i_mode = 200 Then
@@ -116,6 +118,11 @@ Partial Friend Class MDIForm1
 			
 		End If
 		
+		If Err.Number <> 0 Then
+			UpdateTB_MACHINE_OPTION_rs.Close()
+			Exit Function
+		End If
+		UpdateTB_MACHINE_OPTION_rs.Close()
 		UpdateTB_MACHINE_OPTION = True
 		
 	End Function
