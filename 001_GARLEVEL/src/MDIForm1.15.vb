@@ -61,7 +61,7 @@ Partial Friend Class MDIForm1
         ' shows the driver message and returns False before the timeout is set.
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             ChkDBStartUp = False
             Exit Function
         End If
@@ -95,9 +95,9 @@ ChkDBStartUp_Err:
             chkERR = UpdateMACMT(i_mode, i_mcnk)
             Dim chkERR2 As Short
             chkERR2 = UpdateMACMT2(i_mode, i_mcnk)
-            ' The jump to DBProcs_ERR happens only when both the MACMT and MACMT2 updates return
-            ' 0. If just one of them fails, processing goes on with the other tables.
-            If chkERR = False And chkERR2 = False Then
+            ' The jump to DBProcs_ERR happens when either the MACMT or the MACMT2 update returns
+            ' 0, so a failure of either one stops processing of the other tables.
+            If chkERR = False Or chkERR2 = False Then
                 GoTo DBProcs_ERR
             End If
             ' The D-zone update runs only for machine kinds 19 and below or 201, 202, 203 and 206,
