@@ -49,10 +49,10 @@ Partial Friend Class MDIForm1
 		sql = "select * from TB_CUTHD where CUTmcnk = '" & Replace(Trim(i_mcnk & Space(1)), "'", "''") & "'"
 		CuthdRS = MasinfDB.OpenResultset(sql, RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly)
 		' SQLRetcode 0 or 1 is ODBC success or success with information. Anything else shows the
-		' message of rdoErrors(1) and returns False.
+		' message of rdoErrors(0) and returns False.
 		If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			GoTo Err_Rtn
 		End If
 		
@@ -149,7 +149,7 @@ Err_Rtn:
 		WT_RS = MasinfDB.OpenResultset(sql, RDO.ResultsetTypeConstants.rdOpenForwardOnly, RDO.LockTypeConstants.rdConcurReadOnly)
 		If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			GoTo Err_Rtn
 		End If
 		
@@ -189,10 +189,12 @@ Err_Rtn:
 			ErrArgTbl(0) = "TB_TK_GROUP_INF"
 			Call DspErrMsg(30999, ErrArgCnt, ErrArgTbl)
 		Else
+			WT_RS.Close()
 			Exit Function
 		End If
 		
 Err_Rtn: 
+		If Not WT_RS Is Nothing Then WT_RS.Close()
 		DelTB_TK_GROUP_INFFamily = False
 		
 	End Function
@@ -314,7 +316,7 @@ Err_Rtn:
 		MatimRS = MasinfDB.OpenResultset(sql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
 		If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			UpdateMATIM = False
 			Exit Function
 		End If
@@ -365,7 +367,7 @@ DB_PROC_ERR:
 		
 		If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			UpdateMACAL = False
 			Exit Function
 		End If
@@ -406,7 +408,7 @@ DB_PROC_ERR:
         If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
             'OK
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             AskBeforeDel = False
             Exit Function
         End If
@@ -419,8 +421,9 @@ DB_PROC_ERR:
 
         If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             AskBeforeDel = False
+            HCL_DB.Close()
             Exit Function
         End If
 
@@ -452,7 +455,7 @@ DB_PROC_ERR:
         If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
             'OK
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             AskBeforeDel = False
             Exit Function
         End If
@@ -467,8 +470,10 @@ DB_PROC_ERR:
 
         If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             AskBeforeDel = False
+            NPDIF_RS.Close()
+            HCI_DB.Close()
             Exit Function
         End If
 
@@ -500,6 +505,10 @@ DB_PROC_ERR:
         Exit Function
 
 DB_PROC_ERR:
+        On Error GoTo -1
+        On Error Resume Next
+        NPDIF_RS.Close()
+        HCI_DB.Close()
 
     End Function
 
