@@ -263,7 +263,7 @@ L1:
     End Sub
 	
     ''' <summary>
-    ''' Returns True once the query succeeded, whatever the mode.
+    ''' Returns True once the query and, in mode 500, every delete succeeded.
     ''' </summary>
     Public Function UpdateNCTIM(ByRef i_mode As Short, ByRef i_mcnk As String) As Boolean
 
@@ -295,10 +295,11 @@ L1:
            (RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 1) Then
             'nop
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors.Item(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors.Item(0).Description)
             UpdateNCTIM = False
             Exit Function
         End If
+        Err.Clear()
 
         ' UPDATE RECORD
         If (i_mode = 200) Then
@@ -315,7 +316,9 @@ L1:
             Loop
         End If
 
-        UpdateNCTIM = True
+        If Err.Number = 0 Then
+            UpdateNCTIM = True
+        End If
         Exit Function
 
     End Function
@@ -347,10 +350,11 @@ L1:
            (RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 1) Then
             'nop
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors.Item(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors.Item(0).Description)
             UpdatePLTIM = False
             Exit Function
         End If
+        Err.Clear()
 
         ' UPDATE RECORD
         If (i_mode = 200) Then
@@ -366,7 +370,9 @@ L1:
             Loop
         End If
 
-        UpdatePLTIM = True
+        If Err.Number = 0 Then
+            UpdatePLTIM = True
+        End If
 		Exit Function
 		
 	End Function
@@ -418,11 +424,13 @@ L1:
            (RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 1) Then
             'nop
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors.Item(1).Description)
-            UpdateTB_LB_MACHINE = True
+            MsgBox(RDOrdoEngine_definst.rdoErrors.Item(0).Description)
+            UpdateTB_LB_MACHINE = False
+            rs.Close()
             Exit Function
         End If
 
+        Err.Clear()
         ' UPDATE RECORD
         If (i_mode = 200) Then
             'nop
@@ -431,6 +439,7 @@ L1:
             ' nothing.
             If (rs.EOF) Then
                 UpdateTB_LB_MACHINE = False
+                rs.Close()
                 Exit Function
             End If
 
@@ -465,7 +474,10 @@ L1:
             Loop
         End If
 
-        UpdateTB_LB_MACHINE = True
+        If Err.Number = 0 Then
+            UpdateTB_LB_MACHINE = True
+        End If
+        rs.Close()
         Exit Function
 
     End Function
