@@ -35,7 +35,7 @@ Partial Friend Class MDIForm1
         ' and the function leaves without touching any rows.
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_LB_SHAFT = True
             Exit Function
         End If
@@ -45,6 +45,7 @@ Partial Friend Class MDIForm1
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
             If MasRs.EOF Then
+                MasRs.Close()
                 UpdateTB_LB_SHAFT = False
                 Exit Function
             End If
@@ -90,6 +91,7 @@ Partial Friend Class MDIForm1
                 MasRs.MoveNext()
             Loop
         End If
+        MasRs.Close()
         UpdateTB_LB_SHAFT = True
     End Function
     ''' <summary>
@@ -113,7 +115,7 @@ Partial Friend Class MDIForm1
         MasRs = MasinfDB.OpenResultset(sSql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_LB_SLIDE_CLAMP = True
             Exit Function
         End If
@@ -122,6 +124,7 @@ Partial Friend Class MDIForm1
             ' Only the first row found for the machine is edited. Any further rows keep their
             ' values.
             If MasRs.EOF Then
+                MasRs.Close()
                 UpdateTB_LB_SLIDE_CLAMP = False
                 Exit Function
             End If
@@ -138,6 +141,7 @@ Partial Friend Class MDIForm1
                 MasRs.MoveNext()
             Loop
         End If
+        MasRs.Close()
         UpdateTB_LB_SLIDE_CLAMP = True
     End Function
     ''' <summary>
@@ -161,13 +165,14 @@ Partial Friend Class MDIForm1
         MasRs = MasinfDB.OpenResultset(sSql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_LB_UL_INF = True
             Exit Function
         End If
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
             If MasRs.EOF Then
+                MasRs.Close()
                 UpdateTB_LB_UL_INF = False
                 Exit Function
             End If
@@ -192,6 +197,7 @@ Partial Friend Class MDIForm1
                 MasRs.MoveNext()
             Loop
         End If
+        MasRs.Close()
         UpdateTB_LB_UL_INF = True
     End Function
     ''' <summary>
@@ -216,12 +222,17 @@ Partial Friend Class MDIForm1
         MasRs = MasinfDB.OpenResultset(sSql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_RAIL_CON = True
             Exit Function
         End If
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
+            If MasRs.EOF Then
+                MasRs.Close()
+                UpdateTB_TK_RAIL_CON = False
+                Exit Function
+            End If
             MasRs.Edit()
             ' When SelectMcnKind is 162 the kind is read from the _LC combo, otherwise from the
             ' standard combo. Both store item data, not text.
@@ -268,7 +279,7 @@ Partial Friend Class MDIForm1
         MasRs = MasinfDB.OpenResultset(sSql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_RAIL_INF = True
             Exit Function
         End If
@@ -307,7 +318,7 @@ Partial Friend Class MDIForm1
         MasRs = MasinfDB.OpenResultset(sSql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_ADPAD_CON = True
             Exit Function
         End If
@@ -344,7 +355,7 @@ Partial Friend Class MDIForm1
         MasRs = MasinfDB.OpenResultset(sSql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_GROUP_INF = True
             Exit Function
         End If
