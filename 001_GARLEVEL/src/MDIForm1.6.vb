@@ -34,8 +34,8 @@ Partial Friend Class MDIForm1
         If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
             ' SQLRetcode 0 and 1 are the ODBC success codes, plain and with info. Any other code
-            ' shows the description at index 1 of the error collection and returns at once.
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            ' shows the description at index 0 of the error collection and returns at once.
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_SENSOR_INF = True
             Exit Function
         End If
@@ -77,7 +77,7 @@ Partial Friend Class MDIForm1
         '-- Error DEBUG
         If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_ADPAD_INF = True
             Exit Function
         End If
@@ -115,7 +115,7 @@ Partial Friend Class MDIForm1
         '-- Error DEBUG
         If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_PAD_RAIL_REL = True
             Exit Function
         End If
@@ -153,7 +153,7 @@ Partial Friend Class MDIForm1
         '-- Error DEBUG
         If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_SENSOR_RAIL_REL = True
             Exit Function
         End If
@@ -192,7 +192,7 @@ Partial Friend Class MDIForm1
         '-- Error DEBUG
         If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_FORMAT_CHK = True
             Exit Function
         End If
@@ -261,7 +261,7 @@ Partial Friend Class MDIForm1
         '-- Error DEBUG
         If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_MOVEMENT_RANGE = True
             Exit Function
         End If
@@ -311,7 +311,7 @@ Partial Friend Class MDIForm1
         '-- Error DEBUG
         If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_SUBPUNCH = True
             Exit Function
         End If
@@ -320,6 +320,7 @@ Partial Friend Class MDIForm1
         ElseIf i_mode = 300 Then
             ' With no row for the machine, returns True without writing anything.
             If Rst.EOF Then
+                Rst.Close()
                 UpdateTB_TK_SUBPUNCH = True
                 Exit Function
             End If
