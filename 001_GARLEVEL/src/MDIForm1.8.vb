@@ -41,7 +41,7 @@ Partial Friend Class MDIForm1
         ' False.
         If (UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateWSHOT = False
             Exit Function
         End If
@@ -152,7 +152,7 @@ Partial Friend Class MDIForm1
 
         If (UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTAPIN = False
             Exit Function
         End If
@@ -252,7 +252,7 @@ Partial Friend Class MDIForm1
 
         If (UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTRNPT = False
             Exit Function
         End If
@@ -337,7 +337,7 @@ Partial Friend Class MDIForm1
         PlprmRS = MasinfDB.OpenResultset(l_cmd_str, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
         If (UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdatePLPRM = False
             Exit Function
         End If
