@@ -3,8 +3,8 @@ Option Explicit On
 Partial Friend Class MDIForm1
 	Inherits System.Windows.Forms.Form
     Function UpdateNCPRM(ByRef i_mode As Short, ByRef i_mcnk As String) As Boolean
-        ' Any failing statement below is skipped and the next one runs, so a failed Edit or Update
-        ' does not by itself make the function return False.
+        ' Any failing statement below is skipped and the next one runs; a failed Edit, Update or
+        ' Delete makes the function return False at the end.
         On Error Resume Next
 
         Dim SQLX As String
@@ -32,10 +32,11 @@ Partial Friend Class MDIForm1
         ' message and returns False.
         If UpgradeSupport.RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 1 Then
         Else
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors.Item(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors.Item(0).Description)
             UpdateNCPRM = False
             Exit Function
         End If
+        Err.Clear()
 
         If i_mode = 200 Then
 
@@ -84,7 +85,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
 
-        UpdateNCPRM = True
+        UpdateNCPRM = (Err.Number = 0)
 
         Exit Function
 
