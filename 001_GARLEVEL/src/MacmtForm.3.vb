@@ -388,6 +388,9 @@ Partial Friend Class MacmtForm
 
         'Initialized global variables before getting data from MACHINE_OPTION.
 
+        gl_Excuse_flag = 0
+        gl_Mcode_1 = ""
+        gl_Mcode_2 = ""
         gl_MTPExcuse_flag = 0
         gl_MTPMcode_1 = ""
         gl_MTPMcode_2 = ""
