@@ -118,10 +118,10 @@ Module Module1
         ErrCode = OpenClipboard(i_hwnd)
         ErrCode = EmptyClipboard()
         ErrCode = SetClipboardData(2, h_bmp)      '2=CF_BITMAP
+        If ErrCode = 0 Then ErrCode = DeleteObject(h_bmp)
         ErrCode = CloseClipboard()
 
         MyLoadResPicture = My.Computer.Clipboard.GetImage()
-        ErrCode = DeleteObject(h_bmp)
     End Function
     '
     Public Sub Main()
@@ -142,15 +142,16 @@ Module Module1
         IgnoreEvent = False
         System.Windows.Forms.SendKeys.SendWait("{TAB}")
         ' AppActivate raises an error when no window has this title, and the jump to APP_END then
-        ' ends the program.
+        ' shows the main form. Otherwise the other window is activated and this program ends.
         AppActivate(TitleStr)
         System.Windows.Forms.SendKeys.SendWait("% R")
+        End
 
 APP_END:
-        ' Err.Number is non-zero here only on the error path. The normal path falls through and
-        ' shows the main form.
+        ' Err.Number is non-zero here only on the error path, which clears it and shows the main
+        ' form.
         If Not Err.Number = 0 Then
-            End
+            Err.Clear()
         End If
         On Error GoTo 0
 
@@ -194,7 +195,7 @@ APP_END:
         wk_width = CInt(VB6.PixelsToTwipsX(i_combo.Width) / VB6.TwipsPerPixelX)
         ' For a combo box, the height passed to MoveWindow also covers the drop-down list, so it
         ' grows with Items.Count.
-        selectHeight = CInt((Int(i_form.Font.Height * 1.5) * i_combo.Items.Count + VB6.PixelsToTwipsY(i_combo.Height) + 2) / VB6.TwipsPerPixelY)
+        selectHeight = CInt((VB6.PixelsToTwipsY(Int(i_form.Font.Height * 1.5) * i_combo.Items.Count) + VB6.PixelsToTwipsY(i_combo.Height) + 2) / VB6.TwipsPerPixelY)
         ret = MoveWindow(i_combo.Handle.ToInt32, wk_left, wk_top, wk_width, selectHeight, 1)
     End Sub
 
@@ -462,8 +463,13 @@ APP_END:
         ' File number 1 is fixed. It is closed first so that FileOpen does not fail on a number
         ' that is still open, and any other use of file number 1 is closed here too.
         FileClose(1)
+        Err.Clear()
         FileOpen(1, ASISRootDir & "bin\" & ERR_MSG_FILE, OpenMode.Input, OpenAccess.Read)
         msg = "error occured!"
+        If Err.Number <> 0 Then
+            GetErrMsgFromFile = msg
+            Exit Function
+        End If
         Do While Not EOF(1)
             msg_in_comma = LineInput(1)
             ' Blank lines are skipped.
@@ -540,6 +546,7 @@ NO_COMMA:
 
         If VB.Trim(i_key) = "" Then
             DmyReadDB = False
+            Exit Function
         End If
         ' String keys (i_type 1) are quoted with their single quotes doubled. Numeric keys must
         ' pass IsNumeric.
