@@ -504,7 +504,7 @@ filex_catch:
     Private Sub NCPArcxOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPArcxOpt.CheckedChanged
         ' CheckedChanged fires for both the button being cleared and the one being set. Testing
         ' Checked reacts once per switch.
-        If eventSender.Checked Then
+        If eventSender.Checked And Not FormLoadFlg Then
             Dim Index As Short = NCPArcxOpt.GetIndex(eventSender)
             TB_NCPRM_Touched = True
         End If
@@ -514,11 +514,12 @@ filex_catch:
     ''' This also fires when the combo is cleared or its selection is set in code.
     ''' </summary>
     Private Sub NCPdriver_filexCmb_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPdriver_filexCmb.SelectedIndexChanged
+        If FormLoadFlg Then Exit Sub
         TB_NCPRM_Touched = True
     End Sub
 
     Private Sub NCPshaxOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPshaxOpt.CheckedChanged
-        If eventSender.Checked Then
+        If eventSender.Checked And Not FormLoadFlg Then
             Dim Index As Short = NCPshaxOpt.GetIndex(eventSender)
             TB_NCPRM_Touched = True
         End If
@@ -529,7 +530,7 @@ filex_catch:
     End Sub
 
     Private Sub NCPPtoxOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPPtoxOpt.CheckedChanged
-        If eventSender.Checked Then
+        If eventSender.Checked And Not FormLoadFlg Then
             Dim Index As Short = NCPPtoxOpt.GetIndex(eventSender)
             TB_NCPRM_Touched = True
         End If
@@ -692,29 +693,31 @@ filex_catch:
     ''' This also fires when SetGlobalToGamenNCPRM sets the selection during load.
     ''' </summary>
     Private Sub NCPUmnxCmb_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPUmnxCmb.SelectedIndexChanged
+        If FormLoadFlg Then Exit Sub
         TB_NCPRM_Touched = True
     End Sub
 
     Private Sub NCPUntxOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPUntxOpt.CheckedChanged
-        If eventSender.Checked Then
+        If eventSender.Checked And Not FormLoadFlg Then
             Dim Index As Short = NCPUntxOpt.GetIndex(eventSender)
             TB_NCPRM_Touched = True
         End If
     End Sub
 
     Private Sub NCPCpuxCmb_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPCpuxCmb.SelectedIndexChanged
+        If FormLoadFlg Then Exit Sub
         TB_NCPRM_Touched = True
     End Sub
 
     Private Sub NCPG25xOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPG25xOpt.CheckedChanged
-        If eventSender.Checked Then
+        If eventSender.Checked And Not FormLoadFlg Then
             Dim Index As Short = NCPG25xOpt.GetIndex(eventSender)
             TB_NCPRM_Touched = True
         End If
     End Sub
 
     Private Sub NCPInfxOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NCPInfxOpt.CheckedChanged
-        If eventSender.Checked Then
+        If eventSender.Checked And Not FormLoadFlg Then
             Dim Index As Short = NCPInfxOpt.GetIndex(eventSender)
             TB_NCPRM_Touched = True
         End If
