@@ -128,11 +128,14 @@ Friend Class RailInfForm
         OkBtn.Enabled = False
 
         Ret = GetTK_RAIL_INF(SelectMcnk)
+        SizeFrm.Enabled = True
+        OnOpt.Enabled = True
+        OffOpt.Enabled = True
         ' When the load fails, no tabs are built and the page is left empty.
         If Ret = False Then
         Else
             ' Errors from building the tabs or filling the first page are swallowed, so the form
-            ' still opens.
+            ' still opens, with the size boxes and ON/OFF buttons disabled until the next open.
             Try
                 'ＴＡＢストリップ生成
                 CreTabStrip()
@@ -140,6 +143,9 @@ Friend Class RailInfForm
                 'UPGRADE_WARNING: オブジェクト TabStrip1.SelectedItem.Index の既定のプロパティが新しいプロパティに変わりました。 詳細については、'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6BA9B8D2-2A32-4B6E-8D36-44949974A5B4"' をクリックしてください。
                 DspCurSizeFrmData(TabStrip1.SelectedItem.Index)
             Catch excep As Exception
+                SizeFrm.Enabled = False
+                OnOpt.Enabled = False
+                OffOpt.Enabled = False
             End Try
         End If
 
@@ -172,7 +178,7 @@ Friend Class RailInfForm
 			'コピー時
 			sql = "select * from " & Table
 		Else
-			sql = "select * from " & Table & " where Mac_name = '" & Replace(Trim(i_mcnk), "'", "''") & "'"
+			sql = "select * from " & Table & " where Mac_name = '" & Replace(Trim(i_mcnk), "'", "''") & "'" & " order by Rail_number"
 		End If
 		
 		' Opened dynamic with locking so that rows can be edited or deleted in place.
@@ -181,12 +187,13 @@ Friend Class RailInfForm
 		' counts as a failure.
 		If UpgradeSupport.RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 0 Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 1 Then
 		Else
-			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors.Item(1).Description)
-			' Returns True on this path too, so OkBtn_Click closes the form after the message.
-			UpdateTB_TK_RAIL_INF = True
+			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors.Item(0).Description)
+			' Returns False on this path, so OkBtn_Click keeps the form open after the message.
+			UpdateTB_TK_RAIL_INF = False
 			Exit Function
 		End If
 		
+		Err.Clear()
 		If i_mode = 200 Then 
 		ElseIf i_mode = 300 Then 
 			' Writes slot i into the i-th row of the result set, so the rows must come back in the
@@ -201,6 +208,7 @@ Friend Class RailInfForm
 				wrk_rs.rdoColumns("Size_x3").Value = TB_TK_RAIL_INFTbl(i).Size_x3
 				wrk_rs.rdoColumns("Size_y3").Value = TB_TK_RAIL_INFTbl(i).Size_y3
 				wrk_rs.Update()
+				If Err.Number <> 0 Then Exit For
 				wrk_rs.MoveNext()
 			Next 
 		ElseIf i_mode = 500 Then 
@@ -209,6 +217,11 @@ Friend Class RailInfForm
 				wrk_rs.Delete()
 				wrk_rs.MoveNext()
 			Loop 
+		End If
+		If Err.Number <> 0 Then
+			MsgBox(Err.Description)
+			wrk_rs.Close()
+			Exit Function
 		End If
 		
 		wrk_rs.Close()
