@@ -94,6 +94,7 @@ Friend Class SensorInfForm
 		
 		'ｾﾝｻ設定位置ｘ座標の変換
 		'入力文字列を位置(X)の変数に読み込む
+		If TabStrip1.SelectedItem Is Nothing Then Exit Sub
 		TB_TK_SENSOR_INFTbl(TabStrip1.SelectedItem.Index).Position_x = CSng(MyVal((Position_xTxt.Text)))
 	End Sub
 	Private Sub Position_xTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Position_xTxt.Enter
@@ -118,6 +119,7 @@ Friend Class SensorInfForm
 		
 		'ｾﾝｻ設定位置ｙ座標の変換
 		'入力文字列を位置(Y)の変数に読み込む
+		If TabStrip1.SelectedItem Is Nothing Then Exit Sub
 		TB_TK_SENSOR_INFTbl(TabStrip1.SelectedItem.Index).Position_y = CSng(MyVal((Position_yTxt.Text)))
 	End Sub
 	Private Sub Position_yTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Position_yTxt.Enter
@@ -139,6 +141,7 @@ Friend Class SensorInfForm
 		Input2Num(Size_xTxt, 4, gl_keta, 0)
 		
 		'入力文字列をサイズ(X)の変数に読み込む
+		If TabStrip1.SelectedItem Is Nothing Then Exit Sub
 		TB_TK_SENSOR_INFTbl(TabStrip1.SelectedItem.Index).Size_x = CSng(MyVal((Size_xTxt.Text)))
 	End Sub
 	Private Sub Size_xTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Size_xTxt.Enter
@@ -159,6 +162,7 @@ Friend Class SensorInfForm
 		Input2Num(Size_yTxt, 4, gl_keta, 0)
 		
 		'入力文字列をサイズ(Y)の変数に読み込む
+		If TabStrip1.SelectedItem Is Nothing Then Exit Sub
 		TB_TK_SENSOR_INFTbl(TabStrip1.SelectedItem.Index).Size_y = CSng(MyVal((Size_yTxt.Text)))
 	End Sub
 	Private Sub Size_yTxt_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Size_yTxt.Enter
@@ -286,17 +290,18 @@ Friend Class SensorInfForm
 		If i_mode = 200 Then
 			sql_text = "select * from " & tbl_nam
 		Else
-			sql_text = "select * from " & tbl_nam & " where Mac_name = '" & Replace(Trim(i_mcnk), "'", "''") & "'"
+			sql_text = "select * from " & tbl_nam & " where Mac_name = '" & Replace(Trim(i_mcnk), "'", "''") & "' order by Sensor_number"
 		End If
 		' A dynamic, locked resultset is needed because Edit, Update and Delete are called on it.
 		TK_SENSOR_INFSql = MasinfDB.OpenResultset(sql_text, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock)
 		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			'戻り値をFalseにする
 			UpdateTB_TK_SENSOR_INF = False
 			Exit Function
 		End If
+		Err.Clear()
 		'テーブル更新（テーブルのALL保存)
 		If i_mode = 200 Then
 		ElseIf i_mode = 300 Then 
@@ -308,6 +313,7 @@ Friend Class SensorInfForm
 				TK_SENSOR_INFSql.rdoColumns("Position_x").Value = TB_TK_SENSOR_INFTbl(cnt).Position_x
 				TK_SENSOR_INFSql.rdoColumns("Position_y").Value = TB_TK_SENSOR_INFTbl(cnt).Position_y
 				TK_SENSOR_INFSql.Update()
+				If Err.Number <> 0 Then Exit For
 				TK_SENSOR_INFSql.MoveNext()
 			Next cnt
 		ElseIf i_mode = 500 Then 
@@ -315,8 +321,14 @@ Friend Class SensorInfForm
 			Do Until TK_SENSOR_INFSql.EOF = True
 				' After Delete, MoveNext is needed to advance; the loop ends at EOF.
 				TK_SENSOR_INFSql.Delete()
+				If Err.Number <> 0 Then Exit Do
 				TK_SENSOR_INFSql.MoveNext()
 			Loop 
+		End If
+		If Err.Number <> 0 Then
+			MsgBox(Err.Description)
+			TK_SENSOR_INFSql.Close()
+			Exit Function
 		End If
 		'RDO.rdoResultsetオブジェクトをクローズ
 		TK_SENSOR_INFSql.Close()
