@@ -421,6 +421,7 @@ Partial Friend Class SetuChildrenForm
 			ErrArgCnt = 0
 			Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			GetCurDBCEDGE = False
+			CedgeRS.Close()
 			Exit Function
 		End If
 		' With no matching rows the function returns False and CedgeCnt keeps its previous value.

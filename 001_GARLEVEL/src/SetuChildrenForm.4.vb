@@ -375,6 +375,7 @@ Partial Friend Class SetuChildrenForm
             '
             TmpCuthdChk = False
             GetCurDBCUTHD = TmpCuthdChk
+            CuthdRS.Close()
             Exit Function
             '
         End If

@@ -25,6 +25,7 @@ Partial Friend Class SetuChildrenForm
         Else
             ErrArgCnt = 0
             Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            CdecsRS.Close()
             GetCurDBCDECS = False
             Exit Function
         End If
@@ -53,6 +54,8 @@ Partial Friend Class SetuChildrenForm
         Exit Function
 
 DATAERR:
+        On Error GoTo -1
+        On Error Resume Next
         CdecsRS.Close()
         GetCurDBCDECS = False
     End Function

@@ -164,6 +164,7 @@ Partial Friend Class SetuChildrenForm
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			GetCurDBCPIAS = False
+			CpiasRS.Close()
 			Exit Function
 		End If 
 		
@@ -322,6 +323,7 @@ Partial Friend Class SetuChildrenForm
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			GetCurDBCPROC = False
+			CprocRS.Close()
 			Exit Function
 		End If 
 		
