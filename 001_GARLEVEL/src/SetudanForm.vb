@@ -84,6 +84,7 @@ Friend Class SetudanForm
 			ErrArgCnt = 0
 			Call DspErrMsg((32000), ErrArgCnt, ErrArgTbl)
 			CopyCPINF = False
+			FromRS.Close()
 			Exit Function
 		End If
 		
@@ -367,6 +368,7 @@ LOOP_ERR:
 			ErrArgCnt = 0
 			Call DspErrMsg((32000), ErrArgCnt, ErrArgTbl)
 			CopyCUTHD = False
+			FromRS.Close()
 			Exit Function
 		End If
 		
@@ -431,6 +433,7 @@ LOOP_ERR:
 			ErrArgCnt = 0
 			Call DspErrMsg((32000), ErrArgCnt, ErrArgTbl)
 			CopyCPIAS = False
+			FromRS.Close()
 			Exit Function
 		End If
 		
@@ -503,6 +506,7 @@ LOOP_ERR:
 			ErrArgCnt = 0
 			Call DspErrMsg((32000), ErrArgCnt, ErrArgTbl)
 			CopyCDECS = False
+			FromRS.Close()
 			Exit Function
 		End If
 		
@@ -571,6 +575,7 @@ LOOP_ERR:
 			ErrArgCnt = 0
 			Call DspErrMsg((32000), ErrArgCnt, ErrArgTbl)
 			CopyCEDGE = False
+			FromRS.Close()
 			Exit Function
 		End If
 		
@@ -639,6 +644,7 @@ LOOP_ERR:
 			ErrArgCnt = 0
 			Call DspErrMsg((32000), ErrArgCnt, ErrArgTbl)
 			CopyCPROC = False
+			FromRS.Close()
 			Exit Function
 		End If
 		
@@ -1304,7 +1310,6 @@ LOOP_ERR:
 					ErrArgCnt = 1
 					ErrArgTbl(0) = "BrirevanPDLOthMacLasCutFileDelete()"
 					Call DspErrMsg((30501), ErrArgCnt, ErrArgTbl)
-					Exit Sub
 				End If
 			End If
 			ErrArgCnt = 2
