@@ -234,7 +234,7 @@ Partial Friend Class PadInfForm
 
         Else
             MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
-            UpdateTB_TK_ADPAD_INF = True
+            UpdateTB_TK_ADPAD_INF = False
             Exit Function
         End If
 
@@ -559,7 +559,7 @@ Partial Friend Class PadInfForm
 
         Else
             MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
-            UpdateTB_TK_GROUP_INF = True
+            UpdateTB_TK_GROUP_INF = False
             Exit Function
         End If
 

@@ -278,8 +278,8 @@ Friend Class SubPunchInfForm
 		If UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = SQL_SUCCESS Or UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = SQL_SUCCESS_WITH_INFO Then
 		Else
 			'SQL失敗の場合
-			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
-			UpdateTB_TK_SUBPUNCH = True
+			MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
+			UpdateTB_TK_SUBPUNCH = False
 			Exit Function
 		End If
 		
@@ -309,7 +309,14 @@ Friend Class SubPunchInfForm
 			rs_tksub.rdoColumns("Sub_Use").Value = Trim(Sub_UseTbl(Sub_UseCmb.SelectedIndex + 1).key)
 			rs_tksub.rdoColumns("Station_type").Value = VB6.GetItemData(Station_typeCmb, Station_typeCmb.SelectedIndex)
 			rs_tksub.rdoColumns("Press_ability").Value = MyVal(Press_abilityTxt.Text)
+			' A failed Edit leaves nothing to write, so this Update fails too.
+			Err.Clear()
 			rs_tksub.Update()
+			If Err.Number <> 0 Then
+				MsgBox(Err.Description)
+				rs_tksub.Close()
+				Exit Function
+			End If
 		ElseIf i_mode = 500 Then 
 			'削除の時
 			
