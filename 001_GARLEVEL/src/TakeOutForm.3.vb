@@ -33,6 +33,7 @@ Partial Friend Class TakeOutForm
             Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
             ret_bool = False
             SetTB_TK_RAIL_CON = ret_bool
+            TB_TK_RAIL_CON_rs.Close()
             Exit Function
         End If
 
@@ -49,6 +50,7 @@ Partial Friend Class TakeOutForm
             Ad_std_yTxt.Text = ""
             ret_bool = False
             Tk_kindDspCmb_LC.SelectedIndex = -1
+            Tk_kindDspCmb.Items.Clear()
         Else
             ' Tk_kind is stored zero-based while RAIL_CON_Tk_kindTbl is read from index 1, so a
             ' stored 0 shows entry 1 and a stored 5 shows entry 6.
