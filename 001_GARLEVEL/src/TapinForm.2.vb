@@ -182,8 +182,10 @@ Partial Friend Class TapinForm
 		End If
 		
 		' Setting CheckState from code also raises this event, so filling the form runs this
-		' handler for every loaded slot.
-		TB_TAPIN_Touched = True
+		' handler for every loaded slot. FormLoadFlg keeps that from counting as an edit.
+		If Not FormLoadFlg Then
+			TB_TAPIN_Touched = True
+		End If
 		
 		Dim ChkCheck As Boolean
 		If TapinChk(Index).CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -297,6 +299,7 @@ Partial Friend Class TapinForm
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			ret = False
 			GetCurDBTAPIN = ret
+			TapinRS.Close()
 			Exit Function
 		End If
 		
