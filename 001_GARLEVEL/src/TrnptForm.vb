@@ -77,8 +77,8 @@ End Sub
             BasePicTrnpt.Visible = True
             ' Filling the controls raises their TextChanged handlers, so each loaded value goes
             ' through Input2Num. Checking option index 1 here also raises CheckedChanged, which
-            ' sets TB_TRNPT_Touched. Index 0 is already checked from the designer, so checking it
-            ' on the first load raises nothing.
+            ' ignores it while FormLoadFlg is set. Index 0 is already checked from the designer, so
+            ' checking it on the first load raises nothing.
             Call SetGlobalToGamenTRNPT()
         Else
             NonDataLbl.Visible = True
@@ -118,13 +118,14 @@ End Sub
         ' back.
         TrnptRS = MasinfDB.OpenResultset(OpnSQL, RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly)
         ' Return codes 0 and 1 are the ODBC success and success-with-info codes. Any other code
-        ' shows message 32000 and returns False without closing TrnptRS.
+        ' shows message 32000, closes TrnptRS and returns False.
         If (UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
             ' No message arguments are passed with 32000.
             ErrArgCnt = 0
             Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
             GetCurDBTRNPT = False
+            TrnptRS.Close()
             Exit Function
         End If
 
@@ -232,7 +233,7 @@ End Sub
     Private Sub TRNChkxOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TRNChkxOpt.CheckedChanged
         ' CheckedChanged fires for both the button that is cleared and the one that is set. Only
         ' the newly checked button marks the record, so one click sets the flag once.
-        If eventSender.Checked Then
+        If eventSender.Checked And Not FormLoadFlg Then
             Dim Index As Short = TRNChkxOpt.GetIndex(eventSender)
             TB_TRNPT_Touched = True
         End If
@@ -284,7 +285,7 @@ End Sub
 
     Private Sub TRNFlgxOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TRNFlgxOpt.CheckedChanged
         ' Same rule as TRNChkxOpt: only the button being checked marks the record.
-        If eventSender.Checked Then
+        If eventSender.Checked And Not FormLoadFlg Then
             Dim Index As Short = TRNFlgxOpt.GetIndex(eventSender)
             TB_TRNPT_Touched = True
         End If
