@@ -18,6 +18,9 @@ Module VbRegCommon
             ByVal lpData As String, _
             ByRef lpcbData As Integer) As Integer
 
+    Private Declare Function RegCloseKey Lib "advapi32.dll" _
+            (ByVal hKey As Integer) As Integer
+
     Public Const MASTER_PATH = "SOFTWARE\CYDABEXNetwork"
     Public Const HKEY_CLASSES_ROOT = &H80000000
     Public Const HKEY_CURRENT_USER = &H80000001
@@ -70,6 +73,7 @@ Module VbRegCommon
         buflen = 1024
 
         ret = RegQueryValueEx(hKey, i_key_name, 0, regType, buffer.Value, buflen)
+        RegCloseKey(hKey)
         If ret <> ERROR_SUCCESS Then
             MsgBox("RegQueryValueEx() Error = " & ret)
             BRIREVANRegQueryValueEx = False

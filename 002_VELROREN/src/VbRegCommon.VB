@@ -37,6 +37,8 @@ Module VbRegCommon
 
 	Declare Function RegQueryValueEx Lib "advapi32.dll"  Alias "RegQueryValueExA"(ByVal hKey As Integer, ByVal lpValueName As String, ByVal lpReserved As Integer, ByRef lpType As Integer, ByVal lpData As String, ByRef lpcbData As Integer) As Integer
 
+	Declare Function RegCloseKey Lib "advapi32.dll" (ByVal hKey As Integer) As Integer
+
 	Public Function BRIREVANRegQueryValueEx(ByRef i_app_name As String, ByRef i_sec_name As String, ByRef i_key_name As String, ByRef o_buf As String) As Boolean
         Dim b_data As New VB6.FixedLengthString(1024)
         Dim Temp As Integer
@@ -63,6 +65,7 @@ Module VbRegCommon
 		' query registry value
 		Temp = 1024
 		return_code = RegQueryValueEx(keyhand, i_key_name, 0, DepositoType, b_data.Value, Temp)
+		RegCloseKey(keyhand)
 		If return_code <> ERROR_SUCCESS Then
 			MsgBox("RegQueryValueEx() Error = " & CStr(return_code))
 			result = False
