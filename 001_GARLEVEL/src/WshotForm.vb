@@ -506,7 +506,7 @@ Friend Class WshotForm
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
             GetCurDBWSHOT = False
-            ' The result set is not closed on this path.
+            WshotRS.Close()
             Exit Function
         End If
 
