@@ -9,11 +9,11 @@ Partial Friend Class CopyForm
 	
 	''' <summary>
 	''' Copies every TB_TK_SUBPUNCH row of the source machine under the target machine name. It
-	''' returns False only when a resultset cannot be opened.
+	''' returns False when a resultset cannot be opened or a row cannot be copied.
 	''' </summary>
 	Public Function CopyTB_TK_SUBPUNCH(ByRef i_from_mcnk As String, ByRef i_to_mcnk As String) As Boolean
-		' With errors suppressed, a failed AddNew, Update or column copy does not stop the loop,
-		' and the function still returns True. Only the two open checks can return False.
+		' With errors suppressed, a failed AddNew, Update or column copy is found by the Err check
+		' at the end of the loop, which shows message 32000 and returns False, as the two open checks do.
 		On Error Resume Next
 		CopyTB_TK_SUBPUNCH = True
 		
@@ -52,10 +52,12 @@ Partial Friend Class CopyForm
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			CopyTB_TK_SUBPUNCH = False
+			Call Data_rs.Close()
             Exit Function
         End If
         ' Rows already stored under the target name are kept, so each call appends one new row per
         ' source row. Only the columns listed below are copied.
+        Err.Clear()
         Do While Not Data_rs.EOF
 			Call mr.AddNew()
 			mr.rdoColumns("mac_name").Value = VB.Trim(i_to_mcnk)
@@ -76,6 +78,12 @@ Partial Friend Class CopyForm
 			mr.rdoColumns("Press_ability").Value = Data_rs.rdoColumns("Press_ability").Value
 			Call mr.Update()
 			Call Data_rs.MoveNext()
+			If Err.Number <> 0 Then
+				ErrArgCnt = 0
+				DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+				CopyTB_TK_SUBPUNCH = False
+				Exit Do
+			End If
 		Loop 
 		Call mr.Close()
 		Call Data_rs.Close()
@@ -120,11 +128,13 @@ End Function
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
             CopyDZONE = False
+            Call Data_rs.Close()
             Exit Function
         End If
 		
         ' Each source row gives one new row under the trimmed target name. Only the five listed
         ' settings are copied.
+        Err.Clear()
         Do While Not Data_rs.EOF
             Call mr.AddNew()
             mr.rdoColumns("DZEmcnk").Value = VB.Trim(i_to_mcnk)
@@ -135,6 +145,12 @@ End Function
             mr.rdoColumns("DZEslt3offsetx").Value = Data_rs.rdoColumns("DZEslt3offsetx").Value
             Call mr.Update()
             Call Data_rs.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyDZONE = False
+                Exit Do
+            End If
         Loop 
         Call mr.Close()
         Call Data_rs.Close()
@@ -178,11 +194,13 @@ End Function
             ErrArgCnt = 0
             DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
             CopyHOLDR = False
+            Call Data_rs.Close()
             Exit Function
         End If
 		
         ' Each source row gives one new row under the trimmed target name. Only the six listed
         ' holder columns are copied.
+        Err.Clear()
         Do While Not Data_rs.EOF
             Call mr.AddNew()
             mr.rdoColumns("HLDmcnk").Value = VB.Trim(i_to_mcnk)
@@ -194,6 +212,12 @@ End Function
             mr.rdoColumns("HLDpsyx").Value = Data_rs.rdoColumns("HLDpsyx").Value
             Call mr.Update()
             Call Data_rs.MoveNext()
+            If Err.Number <> 0 Then
+                ErrArgCnt = 0
+                DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+                CopyHOLDR = False
+                Exit Do
+            End If
         Loop 
         Call mr.Close()
         Call Data_rs.Close()
