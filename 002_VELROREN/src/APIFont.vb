@@ -82,7 +82,7 @@ Class APIFont
 
         r2 = SelectClipRgn(o.hdc, Rgn)
 
-        r2 = TextOut(o.hdc, x, y, txt, Len(txt))
+        r2 = TextOut(o.hdc, x, y, txt, System.Text.Encoding.Default.GetByteCount(txt))
 
         ' SelectClipRgn copies the region into the device context, so the handle can be deleted
         ' straight after.
@@ -227,7 +227,7 @@ Class APIFont
             FaceName = m_LF.lfFaceName
         End Get
         Set(ByVal Value As String)
-            m_LF.lfFaceName = Value
+            m_LF.lfFaceName = Value.PadRight(50, ChrW(0))
         End Set
     End Property
 
@@ -252,7 +252,7 @@ Class APIFont
         End If
 
         ' The face name gets an explicit null terminator for the API.
-        m_LF.lfFaceName = MyLoadResString(hLib, 10000) & vbNullChar
+        m_LF.lfFaceName = (MyLoadResString(hLib, 10000) & vbNullChar).PadRight(50, ChrW(0))
     End Sub
 
     Public Sub New()
