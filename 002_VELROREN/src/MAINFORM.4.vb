@@ -31,8 +31,11 @@ Partial Friend Class MainForm
 		Dim fDrawRect As System.Drawing.Rectangle = i_pic.DisplayRectangle
 		' Drawing goes to this off-screen bitmap. The bitmap becomes the picture's image only at
 		' the end.
-		Dim fPicture As System.Drawing.Image = New System.Drawing.Bitmap(fDrawRect.Width, i_pic.DisplayRectangle.Height, i_pic.CreateGraphics())
+		Dim fPicGraphicsSrc As Graphics = i_pic.CreateGraphics()
+		Dim fPicture As System.Drawing.Image = New System.Drawing.Bitmap(fDrawRect.Width, i_pic.DisplayRectangle.Height, fPicGraphicsSrc)
+		fPicGraphicsSrc.Dispose()
 		Dim fPicGraphics As Graphics = Graphics.FromImage(fPicture)
+		Dim fOldImage As System.Drawing.Image
 		
 		i_pic.Controls.Clear() ' ޽RHg[Nw
 		
@@ -40,6 +43,8 @@ Partial Friend Class MainForm
 		' no new image.
 		If VB.Trim(Dir(i_file_name)) = "" Then
 			i_pic.Controls.Clear() ' RHg[Nw
+			fPicGraphics.Dispose()
+			fPicture.Dispose()
 		Else
 			i_count = 0
 			FileOpen(1, i_file_name, OpenMode.Binary)
@@ -183,7 +188,7 @@ Partial Friend Class MainForm
 								' A character record holds the character at byte 2 and then two
 								' doubles. The first double (byte 3) is Y and the second (byte 11)
 								' is X, the reverse of the other kinds.
-								P_char = BitConverter.ToChar(.Contents.DataRec, 2)
+								P_char = Convert.ToChar(.Contents.DataRec(2))
 								Array.Copy(.Contents.DataRec, 3, DataRecByteArray, 0, 8)
 								DataRecStamp.Sy = BitConverter.ToDouble(DataRecByteArray, 0) * SpPara * PicScaleRatio
 								
@@ -206,7 +211,10 @@ Partial Friend Class MainForm
 ' cover that path.
 EventExitSub: 
 			FileClose(1)
+			fPicGraphics.Dispose()
+			fOldImage = i_pic.Image
 			i_pic.Image = fPicture
+			If Not fOldImage Is Nothing Then fOldImage.Dispose()
 		End If
 	End Sub
 	
@@ -265,6 +273,7 @@ EventExitSub:
 		
 		o_KIInfo.CharWidth = mytChars.rdoColumns("IDSszxx").Value
 		o_KIInfo.CharHeight = mytChars.rdoColumns("IDSszyx").Value
+		mytChars.Close()
 		
 		myWork = "select * from TB_ISTIF(nolock) where ISTinmk = '" & VB.Replace(VB.Trim(i_tnmk), "'", "''") & "' order by ISTlnok ASC"
 		mytIchstr = MasinfDB.OpenResultset(myWork, RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly)
