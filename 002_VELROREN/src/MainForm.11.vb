@@ -74,6 +74,18 @@ Partial Friend Class MainForm
         Else
             ErrArgCnt = 0
             Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
+            w_rs2.Close()
+            Exit Sub
+        End If
+
+        ' No row for this code: the record fields are cleared and the record buttons disabled.
+        If w_rs2.EOF Then
+            w_rs2.Close()
+            Call ClearBasePNHSubItems(True)
+            ShapeImg.Image = Nothing
+            KanrenBtn.Enabled = False
+            SituationBtn.Enabled = False
+            If EditMode = 300 Then ApplyBtn.Enabled = False
             Exit Sub
         End If
 
