@@ -128,8 +128,8 @@ Partial Friend Class MainForm
 	''' <summary>
 	''' Opens TB_SPTOL for the given key and applies i_mode: 500 deletes the first matching row, 300
 	''' edits it, writing only the columns whose flag (i_cmt_f, i_se_f, i_pro_f) is True. Returns
-	''' False only when the open check fails; later statement errors are skipped by On Error Resume
-	''' Next and the result stays True.
+	''' False when the open check fails, or when the delete (mode 500) or update (mode 300) raises
+	''' an error, including an update with no matching row.
 	''' </summary>
 	Public Function UpdateSPTOL(ByRef i_mode As Short, ByRef i_tnmk As String, ByRef i_cmt_f As Boolean, ByRef i_se_f As Boolean, ByRef i_pro_f As Boolean) As Boolean
 		On Error Resume Next
@@ -160,10 +160,12 @@ Partial Friend Class MainForm
 			Exit Function
 		End If
 		
+		Err.Clear()
 		If i_mode = 500 Then
 			If SptolRS.EOF = False Then
 				SptolRS.Delete()
 			End If
+			If Err.Number <> 0 Then UpdateSPTOL = False
 		Else
 			If i_mode = 200 Then
 			ElseIf i_mode = 300 Then
@@ -181,6 +183,7 @@ Partial Friend Class MainForm
 				End If
 			End If
 			SptolRS.Update()
+			If i_mode = 300 And Err.Number <> 0 Then UpdateSPTOL = False
 		End If
 		SptolRS.Close()
 		
@@ -445,9 +448,9 @@ ExitGrid:
 		
 		Exit Sub
 		
-' Any error while printing ends here and is dropped without a message.
+' Any error while printing ends here and is reported in a message box.
 HandlerF_PrintOut_Click: 
-		
+		MsgBox(Err.Description, MsgBoxStyle.Critical, "")
 	End Sub
 	
 	Public Sub F_PrintPrev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles F_PrintPrev.Click
