@@ -5,6 +5,8 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class MDIForm1
     Inherits System.Windows.Forms.Form
 
+    Private Declare Function OdbcFreeConnect Lib "odbc32.dll" Alias "SQLFreeConnect" (ByVal hdbc As Integer) As Short
+
     '*********************************************************************************
     '*　機能：初期処理　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　
     '*　引数： なし　　　　　　　                                          　　　　  
@@ -179,6 +181,7 @@ Partial Friend Class MDIForm1
 
             'ODBCの接続用メモリ領域が確保出来なかった時の処理(省略しています)
             MsgBox("Unable to allocate a Handle for ODBC connection. ")
+            ReturnCode = SQLFreeEnv(env)
 
         Else
 
@@ -192,6 +195,8 @@ Partial Friend Class MDIForm1
 
                 '接続に失敗した時の処理(省略しています)
                 MsgBox("Unable to connect to a data source. ")
+                ReturnCode = OdbcFreeConnect(con)
+                ReturnCode = SQLFreeEnv(env)
 
             Else
 
@@ -199,6 +204,7 @@ Partial Friend Class MDIForm1
                 If env Then
                     If con Then
                         ReturnCode = SQLDisconnect(con)
+                        ReturnCode = OdbcFreeConnect(con)
                     End If
                     ReturnCode = SQLFreeEnv(env)
                 End If

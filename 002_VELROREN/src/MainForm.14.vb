@@ -9,6 +9,8 @@ Partial Friend Class MainForm
 	
 #End Region
 	
+	Private Declare Function OdbcFreeConnect Lib "odbc32.dll" Alias "SQLFreeConnect" (ByVal hdbc As Integer) As Short
+	
 	Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
 		Dim WkStr As String
@@ -239,6 +241,7 @@ Partial Friend Class MainForm
 		'コネクションハンドルを割り当て。
 		If SQLAllocConnect(henv, hdbc) <> SQL_SUCCESS Then
 			MsgBox("Unable to allocate a Handle for ODBC connection. ", MsgBoxStyle.OKOnly)
+			rc = SQLFreeEnv(henv)
 		Else
 			Dim outstrlen As Short
 			'DBのオープン
@@ -248,11 +251,14 @@ Partial Friend Class MainForm
 			' returns SQL_NO_DATA.
 			If rc = SQL_ERROR Or rc = -2 Or rc = 100 Then
 				MsgBox("Unable to connect to a data source. ", MsgBoxStyle.OKOnly)
+				rc = OdbcFreeConnect(hdbc)
+				rc = SQLFreeEnv(henv)
 			Else
 				'不要ハンドル開放
 				If henv Then
 					If hdbc Then
 						rc = SQLDisconnect(hdbc)
+						rc = OdbcFreeConnect(hdbc)
 					End If
 					rc = SQLFreeEnv(henv)
 				End If
