@@ -576,6 +576,7 @@ HandlerF_PrintOut_Click:
 			
 			'DB Update
 			CommitProc()
+			If CommitErrMsg <> "" Then MsgBox(CommitErrMsg)
 			'Load Form Operation
 			MasinfDB.BeginTrans()
 		End If

@@ -369,6 +369,10 @@ LABEL_2:
         End If
         ' In add mode the commit follows directly, with no ApplyProc call here.
         Call CommitProc()
+        If CommitErrMsg <> "" Then
+            MsgBox(CommitErrMsg)
+            GoTo LABEL_2
+        End If
         TouchedFlg = False
 
         If SSTab1.SelectedIndex = 0 Then
@@ -406,10 +410,15 @@ LABEL_2:
         Exit Sub
 
     End Sub
+    Private CommitErrMsg As String
+
     Sub CommitProc()
-        ' Errors are ignored, so CloseAllRS still runs even if CommitTrans raises.
+        ' Errors do not stop this procedure, so CloseAllRS still runs even if CommitTrans raises.
+        ' A commit error is kept in CommitErrMsg for the caller.
+        CommitErrMsg = ""
         On Error Resume Next
         MasinfDB.CommitTrans()
+        If Err.Number <> 0 Then CommitErrMsg = Err.Description
         Call CloseAllRS()
 
     End Sub
