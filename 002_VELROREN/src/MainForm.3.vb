@@ -106,7 +106,7 @@ Partial Friend Class MainForm
 		Dim angle1, angle2 As Single
 		Dim r As Single
 		
-		Dim pencolor As New System.Drawing.Pen(System.Drawing.Color.FromArgb(i_color))
+		Dim pencolor As New System.Drawing.Pen(System.Drawing.ColorTranslator.FromOle(i_color))
 		
 		' Values under EPS in magnitude are snapped to exactly 0 before any use.
 		If Abs(i_x1) < EPS Then
@@ -115,7 +115,7 @@ Partial Friend Class MainForm
 		If Abs(i_y1) < EPS Then
 			i_y1 = 0
 		End If
-		If Abs(i_x2) < EPS Then
+		If i_kind <> 4 AndAlso Abs(i_x2) < EPS Then
 			i_x2 = 0
 		End If
 		If Abs(i_y2) < EPS Then
@@ -136,7 +136,7 @@ Partial Friend Class MainForm
 			msy2 = CSng(PicScaleMaxY - i_y2 + PicScaleMinY)
 			AlignCenterOfPicAreaX(msx2)
 			AlignCenterOfPicAreaY(msy2)
-			graphic.DrawLine(System.Drawing.Pens.Red, msx1, msy1, msx2, msy2)
+			graphic.DrawLine(pencolor, msx1, msy1, msx2, msy2)
 		ElseIf i_kind = 2 Then
 			' Circle
 			graphic.PageUnit = Drawing.GraphicsUnit.Pixel
@@ -160,7 +160,7 @@ Partial Friend Class MainForm
 			' pixel.
 			If rect.Width = 0 Then rect.Width = 1
 			If rect.Height = 0 Then rect.Height = 1
-			graphic.DrawArc(System.Drawing.Pens.Red, rect, 0, 359)
+			graphic.DrawArc(pencolor, rect, 0, 360)
 		ElseIf i_kind = 3 Then
 			' Arc
 			graphic.PageUnit = Drawing.GraphicsUnit.Pixel
@@ -208,13 +208,15 @@ Partial Friend Class MainForm
 			If rect.Height = 0 Then rect.Height = 1
 			' Screen Y points down, so GDI+ angles run clockwise; a start of 360 - angle1 with a
 			' negative sweep traces the arc anticlockwise on screen.
-			graphic.DrawArc(System.Drawing.Pens.Red, rect, 360 - angle1, -r)
+			graphic.DrawArc(pencolor, rect, 360 - angle1, -r)
 		ElseIf i_kind = 4 Then
 			' Text
-			Dim brush As New Drawing.SolidBrush(System.Drawing.Color.FromArgb(i_color))
+			Dim brush As New Drawing.SolidBrush(System.Drawing.ColorTranslator.FromOle(i_color))
 
 			graphic.DrawString(Trim(CStr(i_x2)), Me.Font, brush, msx1, msy1)
+			brush.Dispose()
 		End If
+		pencolor.Dispose()
 	End Sub
 	'>-----------------------------------------------------------------------------<
 	'> FUNCTION       CalcRadByStEdPos
