@@ -20,7 +20,9 @@ Partial Friend Class MainForm
 		objrec = pic.DisplayRectangle
 		' Drawing goes to an off-screen bitmap the size of the box, which then replaces the whole
 		' image.
-		b_img = New Bitmap(objrec.Width, pic.DisplayRectangle.Height, pic.CreateGraphics)
+		Using b_picGrp As Graphics = pic.CreateGraphics
+			b_img = New Bitmap(objrec.Width, pic.DisplayRectangle.Height, b_picGrp)
+		End Using
 		
 		ObjGrp = Graphics.FromImage(b_img)
 		
@@ -31,9 +33,12 @@ Partial Friend Class MainForm
 			b_KI.Weight = i_KIInfo.Chars(k).dspWeight
 			b_KI.Escapement = i_KIInfo.Chars(k).dspAng
 			b_font = New Font(New String(b_KI.LGFont.lfFaceName), CSng(b_KI.Width / 10), GraphicsUnit.Point)
-			b_brush = New SolidBrush(System.Drawing.Color.FromArgb(i_KIInfo.CharColor Or &HFFFF00FF))
+			b_brush = New SolidBrush(System.Drawing.Color.FromArgb(i_KIInfo.CharColor Or &HFF000000))
 			ObjGrp.DrawString(Trim(New String(i_KIInfo.Chars(k).Word)), b_font, b_brush, CSng(i_KIInfo.Chars(k).dspX / 15), CSng(i_KIInfo.Chars(k).dspY / 15))
+			b_font.Dispose()
+			b_brush.Dispose()
 		Next 
+		ObjGrp.Dispose()
 		pic.Image = b_img
 	End Sub
 	
@@ -143,6 +148,7 @@ Partial Friend Class MainForm
 			ErrArgCnt = 0
 			DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 			MakeTB_PUNCH_TMP = False
+			b_PUNCHDyna.Close()
 			Exit Function
 		End If
 		'First Delete any existing records
@@ -195,6 +201,8 @@ Partial Friend Class MainForm
 					ErrArgCnt = 0
 					DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 					MakeTB_PUNCH_TMP = False
+					b_PUNCHDyna.Close()
+					b_TMPDyna.Close()
 					Exit Function
 				End If
 				' A tool with no dies for its shape and size still gets one row, with an empty die
@@ -203,6 +211,7 @@ Partial Friend Class MainForm
 					'No Existing records
 					b_TMPDyna.rdoColumns("DIFdnmk").Value = ""
 					b_TMPDyna.rdoColumns("DICclax").Value = 0.0
+					b_DAIIFdyna.Close()
 				Else
 					'loop thru DAIIF and DAICT for userdefined default values.
 					Do While Not b_DAIIFdyna.EOF
@@ -216,6 +225,9 @@ Partial Friend Class MainForm
 							ErrArgCnt = 0
 							DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
 							MakeTB_PUNCH_TMP = False
+							b_DAIIFdyna.Close()
+							b_PUNCHDyna.Close()
+							b_TMPDyna.Close()
 							Exit Function
 						End If
 						' A False flag means an earlier die already wrote this tool's row, so a
@@ -249,13 +261,17 @@ Partial Friend Class MainForm
 							b_TMPDyna.rdoColumns("PNHtbarcdx").Value = b_PUNCHDyna.rdoColumns("PNHtbarcdx").Value
 							b_TMPDyna.rdoColumns("PNHtlcmtx").Value = b_PUNCHDyna.rdoColumns("PNHtlcmtx").Value
 						End If
-						' With no DAICT row for this die, nothing is written here and the row
-						' stays pending. The next die writes into the same row, or it is written
-						' after the loop.
+						' With no DAICT row for this die, the row gets the die name with class 0
+						' and is written here.
 						If c_DAICTDyna.EOF Then 
 							' No Existing records
-							b_TMPDyna.rdoColumns("DIFdnmk").Value = ""
+							b_TMPDyna.rdoColumns("DIFdnmk").Value = b_DAIIFdyna.rdoColumns("DIFdnmk").Value
 							b_TMPDyna.rdoColumns("DICclax").Value = 0.0
+							c_DAICTDyna.Close()
+							Err.Clear()
+							b_TMPDyna.Update()
+							If Err.Number <> 0 Then MakeTB_PUNCH_TMP = False
+							b_AddedFlag = False
 						Else
 							b_hassho = False
 							'loop thru DAIIF and DAICT for userdefined default values.
@@ -275,17 +291,20 @@ Partial Friend Class MainForm
 							c_DAICTDyna.Close()
 							' Each die with DAICT rows ends its own row here. Clearing the flag
 							' makes the next die start a fresh one.
+							Err.Clear()
 							b_TMPDyna.Update()
+							If Err.Number <> 0 Then MakeTB_PUNCH_TMP = False
 							b_AddedFlag = False
 						End If
 						b_DAIIFdyna.MoveNext()
 					Loop 
 					b_DAIIFdyna.Close()
 				End If
-				' Writes a row that is still pending, because the tool had no dies or its last die
-				' had no DAICT row.
+				' Writes a row that is still pending, because the tool had no dies.
 				If b_AddedFlag = True Then
+					Err.Clear()
 					b_TMPDyna.Update()
+					If Err.Number <> 0 Then MakeTB_PUNCH_TMP = False
 					b_AddedFlag = False
 				End If
 			End If

@@ -181,7 +181,7 @@ Public Class MainFormTests
                    f.F_PrintOut.PerformClick()
                    Ui.Pump()
                    Dim rows = Db.Scalar("select group_concat(concat(PNHtnmk, ':', ifnull(DIFdnmk, '-'), ':', ifnull(DICclax, '-')) order by TMPRecNo) from TB_PUNCH_TMP")
-                   Assert.Equal("P001:D001:0.1,P001::0,P002::0", rows)
+                   Assert.Equal("P001:D001:0.1,P001:D002:0,P002::0", rows)
                End Sub)
     End Sub
 
