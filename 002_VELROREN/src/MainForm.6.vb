@@ -23,7 +23,7 @@ Partial Friend Class MainForm
 		ay = VB6.PixelsToTwipsY(i_combo.Top) / VB6.TwipsPerPixelY
 		awidth = VB6.PixelsToTwipsX(i_combo.Width) / VB6.TwipsPerPixelX
 		
-		aheight = (Int(FontHeight * 1.5) * i_combo.Items.Count + VB6.PixelsToTwipsY(i_combo.Height) + 2) / VB6.TwipsPerPixelY
+		aheight = (VB6.PixelsToTwipsY(Int(FontHeight * 1.5) * i_combo.Items.Count) + VB6.PixelsToTwipsY(i_combo.Height) + 2) / VB6.TwipsPerPixelY
 		
 		ret = Module1.MoveWindow(i_combo.Handle.ToInt32(), ax, ay, awidth, aheight, 1)
 		
@@ -157,6 +157,7 @@ Partial Friend Class MainForm
 			ShapeImg.Image = bitmap1
 			
 			ShapeImg.Image = Nothing
+			bitmap1.Dispose()
 			Call DrawPic(ShapeImg, PathName, &HFF00FF, 0)
 		ElseIf i_shapex = 13 Then 
 			ShapeImg.Image = Nothing
@@ -220,7 +221,7 @@ Partial Friend Class MainForm
 		TxtPNHvipmcdx.Text = ""
 		TxtPNHsltnmx.Text = ""
 		TxtPNHudclmcdx.Text = ""
-		Call GetUsesCmbIdxByDB(CmbPNHuses2x, "", ii)
+		Call GetUsesCmbIdxByDB(CmbPNHuses1x, "", ii)
 		CmbPNHuses1x.SelectedIndex = ii
 		Call GetUsesCmbIdxByDB(CmbPNHuses2x, "", ii)
 		CmbPNHuses2x.SelectedIndex = ii
@@ -262,7 +263,7 @@ Partial Friend Class MainForm
 	
 	''' <summary>
 	''' Removes every TB_SPTOL row for the key, together with the file each row names. Returns False
-	''' only when the query fails. Errors while deleting a file are passed over by Resume Next.
+	''' when the query or a row delete fails. Errors while deleting a file are passed over by Resume Next.
 	''' </summary>
 	Public Function DelSPTOL(ByRef i_tnmk As String) As Boolean
 		Dim ii As Boolean
@@ -301,7 +302,9 @@ Partial Friend Class MainForm
 			If Trim(Dir(Trim(foldname.Value), vbNormal)) <> "" Then
 				Call DeleteFile(foldname.Value)
 			End If
+			Err.Clear()
 			SptolRS.Delete()
+			If Err.Number <> 0 Then ii = False
 			' Delete does not move the cursor, so MoveNext is needed to reach the next row.
 			SptolRS.MoveNext()
 		Loop 
@@ -396,6 +399,8 @@ ApplyProcEnd:
 					HelpContextID = 0
 					Call MsgBox(pono, k, g)
 					AskBeforeDelDaiif = False
+				Else
+					IdxstRS.Close()
 				End If
 			End If
 		End If
@@ -467,6 +472,7 @@ ApplyProcEnd:
 				AskBeforeDelPunch = False
 				Exit Function
 			End If
+			IdxtlRS.Close()
 		End If
 		
 		If SelectShapex = 13 Then
@@ -501,6 +507,7 @@ ApplyProcEnd:
 				AskBeforeDelPunch = False
 				Exit Function
 			End If
+			IdxstRS.Close()
 			
 		End If
 		
