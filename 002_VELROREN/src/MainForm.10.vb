@@ -18,7 +18,7 @@ Partial Friend Class MainForm
         ' trimmed PNHtnmk is not blank.
         PNHGrid.set_TextMatrix(e_rows, 0, VB.Trim(CurRS.rdoColumns("PNHtnmk").Value))
         ' sWork is shared by every lookup column below. If a lookup throws, its cell gets whatever
-        ' sWork held before.
+        ' sWork held before; the range column starts from blank.
         Dim sWork As String
         If VB.IsDBNull(CurRS.rdoColumns("PNHshapex").Value) Then
             PNHGrid.set_TextMatrix(e_rows, 1, "")
@@ -41,6 +41,7 @@ Partial Friend Class MainForm
         Else
             Dim work1 As RDO.rdoColumn
             Dim work2 As Short
+            sWork = ""
             Try
                 work1 = CurRS.rdoColumns("PNHrszx")
                 work2 = work1.Value

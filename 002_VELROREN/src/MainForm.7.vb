@@ -38,6 +38,7 @@ Partial Friend Class MainForm
 		If IsDBNull(CurRS.rdoColumns.Item("DIFrszx").Value) Then
 			DIFGrid.set_TextMatrix(w_rows, 2, "")
 		Else
+			w_strDIF = ""
 			Try
 				Call GetRszxStrOfDB(CurRS.rdoColumns.Item("DIFrszx").Value, w_strDIF)
 			Catch ex As Exception
@@ -307,7 +308,11 @@ Partial Friend Class MainForm
 		Do Until DaictRS.EOF
 			'''DAICT DELETE''
 
+			Err.Clear()
 			DaictRS.Delete()
+			If Err.Number <> 0 Then
+				DelDAICT = False
+			End If
 
 			DaictRS.MoveNext()
 
