@@ -213,7 +213,7 @@ Partial Friend Class MainForm
                     Else  'ERROR
                         ErrArgCnt = 1
                         ErrArgTbl(0) = Msg
-                        ErrMsgString = GetErrMsg(30053, ErrLevel, ErrArgCnt, ErrArgTbl)
+                        ErrMsgString = GetErrMsg(30055, ErrLevel, ErrArgCnt, ErrArgTbl)
                         MsgBox(ErrMsgString)
                         MySetFocus(TxtDIFxsgx)
                         DIFChkAndReplaceProc = False
