@@ -15,8 +15,8 @@ Partial Friend Class MainForm
         Dim chkDEL_SPTOL As Boolean
         Dim dsp_tnmk As String
 
-        ' Errors do not stop execution. Only the resultset open is checked through rdoErrors, so a
-        ' failed field write or Update does not by itself make the result False.
+        ' Errors do not stop execution. The resultset open is checked through rdoErrors, and a
+        ' failed Delete or Update makes the result False; a failed field write alone does not.
         On Error Resume Next
         Err.Clear()
 
@@ -65,6 +65,7 @@ Partial Friend Class MainForm
                 End If
             End If
 
+            Err.Clear()
             PunchRS.Delete()
 
         Else
@@ -158,12 +159,15 @@ Partial Friend Class MainForm
             PunchRS.rdoColumns("PNHudclmcdx").Value = MyVal(CStr(TxtPNHudclmcdx.Text))
             PunchRS.rdoColumns("PNHtlcmtx").Value = Trim(TxtPNHtlcmtx.Text)
 
+            Err.Clear()
             PunchRS.Update()
 
         End If
+        If Err.Number <> 0 Then UpdatePunch = False
 
         ' The punch resultset is closed in every mode before the related records are changed.
         PunchRS.Close()
+        If Not UpdatePunch Then Exit Function
 
 
         '금형코드 수정

@@ -47,7 +47,7 @@ Partial Friend Class MainForm
         If Trim(DIFSeaDnmkTxt.Text) = "*" Or Trim(DIFSeaDnmkTxt.Text) = "" Then
             formular_daiif = ""
         Else
-            formular_daiif = " {TB_DAIIF.DIFdnmk} like '" & Trim(DIFSeaDnmkTxt.Text) & "'"
+            formular_daiif = " {TB_DAIIF.DIFdnmk} like '" & Replace(Trim(DIFSeaDnmkTxt.Text), "'", "''") & "'"
         End If
 		If formular_shape = "" Then
 			and_str1 = ""
@@ -336,7 +336,7 @@ ErrPrint_Punch_List:
 		On Error Resume Next
 		Err.Clear()
 		
-		' Stays True unless the open check or DelDAICT fails.
+		' Stays True unless the open check, the row change or DelDAICT fails.
 		UpdateDaiif = True
 		
         ' Mode 200 adds, 300 edits and 500 deletes. Adding opens the whole table only to call
@@ -360,6 +360,7 @@ ErrPrint_Punch_List:
             Exit Function
         End If
 
+        Err.Clear()
         If i_mode = 500 Then
             DaiifRS.Delete()
         Else
@@ -396,8 +397,14 @@ ErrPrint_Punch_List:
 
             DaiifRS.Update()
         End If
+        If Err.Number <> 0 Then
+            UpdateDaiif = False
+        End If
 
         DaiifRS.Close()
+        If Not UpdateDaiif Then
+            Exit Function
+        End If
  
 		' The TB_DAIIF row is deleted and closed before the linked rows. If DelDAICT fails, the
 		' function returns False with the main row already gone.
