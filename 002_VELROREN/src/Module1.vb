@@ -389,6 +389,8 @@ RetryLoad:
         Dim res As Integer : res = OpenClipboard(i_hwnd)
         res = EmptyClipboard()
         res = SetClipboardData(2, Bhd)
+        ' Once set, the bitmap belongs to the clipboard and must not be deleted here.
+        Dim Owned As Boolean : Owned = (res <> 0)
         ' The clipboard must be closed here, because GetImage opens it itself.
         res = CloseClipboard()
 
@@ -397,7 +399,7 @@ RetryLoad:
         res = GetBitmapFile(Bhd, BmpFile, 260)
         MyLoadResPicture = System.Drawing.Image.FromFile(Left(BmpFile, res))
 
-        res = DeleteObject(Bhd)
+        If Not Owned Then res = DeleteObject(Bhd)
 
         Exit Function
 
@@ -442,8 +444,13 @@ TrapError:
         ' File number 1 is fixed. Closing it first releases a handle left open by an earlier call,
         ' and also closes anything else using number 1.
         FileClose(1)
+        Err.Clear()
         FileOpen(1, ASISRootDir & "bin\" & ERR_MSG_FILE, OpenMode.Input, OpenAccess.Read)
         errMsg = "error occured!"
+        If Err.Number <> 0 Then
+            GetErrMsgFromFile = errMsg
+            Exit Function
+        End If
         Do While Not EOF(1)
             strFileLine = LineInput(1)
 
