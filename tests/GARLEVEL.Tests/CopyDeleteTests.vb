@@ -29,6 +29,18 @@ Public Class CopyDeleteTests
     End Sub
 
     <Fact>
+    Public Sub ACopyThatCannotWriteARowIsReportedAndUndone()
+        Ui.Run(Sub()
+                   Dim f = Machine()
+                   Db.Exec("insert into TB_WSHOT (WSTmcnk, WSTwnok) values ('M2', 1)") ' left by a delete of a machine of an unlisted maker
+                   Copy(f, "M2")
+                   Assert.Equal(Text(32000), Ui.LastMessage().Split(ChrW(10)).Last())
+                   Assert.Equal(0, CInt(Db.Scalar("select count(*) from TB_MACMT where MACmcnk = 'M2'")))
+                   Assert.Equal(1, f.TreeView_window.Nodes.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CopyRefusesABlankAnInvalidAndAnExistingName()
         Ui.Run(Sub()
                    Dim f = Machine()
