@@ -94,6 +94,23 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub AChangeToARowAnotherUserDeletedMeanwhileIsNotReportedAsDone()
+        Ui.Run(Sub()
+                   For Each page In {0, 1}
+                       Dim f = Fresh("P", "P001", 1, 1, 10, "D", "D001", 1, 1, 10, "D", "D002", 1, 1, 11)
+                       f.SSTab1.SelectedIndex = page
+                       If page = 1 Then f.DIFGrid.Row = 2
+                       f.E_Chg.PerformClick()
+                       Type(If(page = 0, f.TxtPNHxsgx, f.TxtDIFxsgx), "15")
+                       Db.Exec(If(page = 0, "delete from TB_PUNCH", "delete from TB_DAIIF where DIFdnmk = 'D002'"))
+                       f.ApplyBtn.PerformClick()
+                       Assert.EndsWith(MyLoadResString(hLib, 31000).Substring(2), Ui.LastMessage())
+                       Assert.Equal("", f.StatusBar1.Panels(1).Text)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ADieWithANameInUseIsRefused()
         Ui.Run(Sub()
                    Dim f = Fresh("D", "D001", 1, 1, 10)
