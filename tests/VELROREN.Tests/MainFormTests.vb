@@ -230,4 +230,39 @@ Public Class MainFormTests
                    Assert.Equal({"D000", "D001"}, Column(f.DIFGrid, 0))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ASpecialPunchIsDrawnFromItsFileInTheGivenColour()
+        Ui.Run(Sub()
+                   ' The file: a header, then from byte 129 a line record and a character record, 64 bytes apart.
+                   Dim data(128 + 64 * 2 + 1) As Byte
+                   BitConverter.GetBytes(CShort(1)).CopyTo(data, 128 + 2)
+                   BitConverter.GetBytes(-100.0).CopyTo(data, 128 + 8)
+                   BitConverter.GetBytes(100.0).CopyTo(data, 128 + 24)
+                   BitConverter.GetBytes(CShort(4)).CopyTo(data, 192 + 2)
+                   data(192 + 6) = AscW("A")
+                   Dim file = IO.Path.GetTempFileName()
+                   IO.File.WriteAllBytes(file, data)
+                   Dim f = Fresh("P", "P000", 1, 1, 10, "P", "P001", 12, 1, 10)
+                   Db.Exec("insert into TB_SPTOL (SPTtnmk, SPT2dfilenmx) values ('P001', ?)", file)
+                   f.PNHGrid.Row = 2
+                   IO.File.Delete(file)
+                   Dim img = DirectCast(f.ShapeImg.Image, Drawing.Bitmap)
+                   Dim ys = (From x In Enumerable.Range(0, img.Width), y In Enumerable.Range(0, img.Height)
+                             Let c = img.GetPixel(x, y) Where c.A = 255 AndAlso c.R > 128 AndAlso c.G < 128 AndAlso c.B > 128 Select y).ToList()
+                   Assert.True(ys.Where(Function(y) y = ys(0)).Count() > img.Width \ 2) ' the line across, in the caller's magenta
+                   Assert.True(ys.Distinct().Count() > 1) ' and the character
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshAfterThePunchShownWasDeletedMeanwhileClearsIt()
+        Ui.Run(Sub()
+                   Dim f = Fresh("P", "P001", 1, 1, 10, "P", "P002", 1, 1, 20)
+                   Db.Exec("delete from TB_PUNCH where PNHtnmk = 'P001'")
+                   f.V_Refresh.PerformClick()
+                   Assert.Equal({"P002"}, Column(f.PNHGrid, 0))
+                   Assert.Equal({"", "-1", "0.00", "False"}, {f.LblPNHtnmk.Text, CStr(f.CmbPNHshapex.SelectedIndex), f.TxtPNHxsgx.Text, CStr(f.SituationBtn.Enabled)})
+               End Sub)
+    End Sub
 End Class
