@@ -139,6 +139,25 @@ Public Class TakeOutTests
                End Sub)
     End Sub
 
+    ' No rail rows: the rail dialog has no size or ON/OFF to edit (nothing to write them to); once a rail exists, the next open has.
+    <Fact>
+    Public Sub RailDialogOfAMachineWithoutRailsOffersNoSizesUntilARailExists()
+        Ui.Run(Sub()
+                   Machine()
+                   Db.Exec("delete from TB_TK_RAIL_INF")
+                   Dim p = Page()
+                   Dim usable As New List(Of Boolean)
+                   Dim look = Sub(d As RailInfForm)
+                                  usable.Add(d.SizeFrm.Enabled And d.OnOpt.Enabled)
+                                  d.CancelBtn.PerformClick()
+                              End Sub
+                   Dialog(Of RailInfForm)(p.RailInfBtn, look)
+                   Db.Exec("insert into TB_TK_RAIL_INF values ('TK', 1, 1, 1, 2, 3, 4, 5, 6)")
+                   Dialog(Of RailInfForm)(p.RailInfBtn, look)
+                   Assert.Equal({False, True}, usable.ToArray())
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub SensorDialogOkWritesTheEditedSensor()
         Ui.Run(Sub()
@@ -152,6 +171,26 @@ Public Class TakeOutTests
                                                          End Sub)
                    MainOk()
                    Assert.Equal(9.5D, Value("select Position_x from TB_TK_SENSOR_INF where Sensor_number = 2"))
+               End Sub)
+    End Sub
+
+    ' No sensor rows: a size typed into the sensor dialog has no sensor to go to, and the dialog goes on.
+    <Fact>
+    Public Sub SensorDialogOfAMachineWithoutSensorsTakesATypedSize()
+        Ui.Run(Sub()
+                   Machine()
+                   Db.Exec("delete from TB_TK_SENSOR_INF")
+                   Dim p = Page()
+                   Dim failure As Exception = Nothing
+                   Dialog(Of SensorInfForm)(p.SensorBtn, Sub(d)
+                                                             Try
+                                                                 Type(d.Size_xTxt, "5")
+                                                             Catch ex As Exception
+                                                                 failure = ex
+                                                             End Try
+                                                             d.CancelBtn.PerformClick()
+                                                         End Sub)
+                   Assert.Null(failure)
                End Sub)
     End Sub
 
