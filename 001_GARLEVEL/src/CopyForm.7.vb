@@ -450,7 +450,7 @@ Partial Friend Class CopyForm
             'OK
         Else
             ' A connection failure shows the driver's own description instead of message 32000.
-            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(UpgradeSupport.RDOrdoEngine_definst.rdoErrors(0).Description)
             CopyREFMCN = False
             Exit Function
         End If

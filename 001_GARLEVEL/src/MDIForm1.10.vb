@@ -35,7 +35,7 @@ Partial Friend Class MDIForm1
 		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			'general success
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			UpdateLULPT = False
 			Exit Function
 		End If
@@ -145,7 +145,7 @@ Partial Friend Class MDIForm1
 		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			'general success
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			UpdateLASHDOVS = False
 			Exit Function
 		End If
@@ -201,7 +201,7 @@ Partial Friend Class MDIForm1
 		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			'general success
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			UpdateLASHD = False
 			Exit Function
 		End If

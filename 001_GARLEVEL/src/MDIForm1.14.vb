@@ -32,7 +32,7 @@ Partial Friend Class MDIForm1
 		If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 			
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 			Exit Sub
 			
 		End If

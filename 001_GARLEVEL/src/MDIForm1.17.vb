@@ -227,7 +227,7 @@ Partial Friend Class MDIForm1
 				End If
 			End If
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors.Item(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors.Item(0).Description)
 			nc_type = 0
 		End If
 		' Close ResultSet 
@@ -284,7 +284,7 @@ Partial Friend Class MDIForm1
 		NcprmRS = MasinfDB.OpenResultset(sSqlWk, RDO.ResultsetTypeConstants.rdOpenStatic, RDO.LockTypeConstants.rdConcurReadOnly)
 		If RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors.Item(0).SQLRetcode = 1 Then
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors.Item(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors.Item(0).Description)
 			IsExistInNCPRM = False
 			Exit Function
 		End If

@@ -33,7 +33,7 @@ Partial Friend Class MDIForm1
 			UpdateREFMCN = UpdateByMcnk(i_mode, PRCDB, "TB_REFMCN", "RMC_MachineName", i_mcnk)
 			PRCDB.Close()
 		Else
-			MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+			MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
 		End If
 	End Function
 

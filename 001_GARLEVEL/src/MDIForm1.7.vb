@@ -49,7 +49,7 @@ Friend Partial Class MDIForm1
         ' shows a message and returns False before any row is touched.
         If (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0) Or (RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1) Then
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description, MsgBoxStyle.OkOnly)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description, MsgBoxStyle.OkOnly)
             UpdateTKOUT = False
             Exit Function
         End If

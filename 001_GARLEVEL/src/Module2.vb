@@ -199,14 +199,14 @@ Module Module2
 
     ''' <summary>
     ''' Opens an updatable resultset for the Update* routines, i_vals for the ? markers of i_sql; shows
-    ''' rdoErrors(1) and returns Nothing when the open fails.
+    ''' rdoErrors(0) and returns Nothing when the open fails.
     ''' </summary>
     Public Function OpenLockRS(ByVal i_sql As String, ByVal i_db As RDO.rdoConnection, ByVal ParamArray i_vals() As Object) As RDO.rdoResultset
         On Error Resume Next
         OpenLockRS = Nothing
         OpenLockRS = OpenQuery(i_db, i_sql, RDO.ResultsetTypeConstants.rdOpenDynamic, RDO.LockTypeConstants.rdConcurLock, i_vals)
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then Exit Function
-        MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+        MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
         OpenLockRS = Nothing
     End Function
 

@@ -162,7 +162,7 @@ Partial Friend Class PadInfForm
             Else
                 ErrArgCnt = 0
                 DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
-                MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+                MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
                 GetTK_ADPAD_INF = False
                 Exit Function
             End If
@@ -233,7 +233,7 @@ Partial Friend Class PadInfForm
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_ADPAD_INF = False
             Exit Function
         End If
@@ -558,7 +558,7 @@ Partial Friend Class PadInfForm
         If RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 0 Or RDOrdoEngine_definst.rdoErrors(0).SQLRetcode = 1 Then
 
         Else
-            MsgBox(RDOrdoEngine_definst.rdoErrors(1).Description)
+            MsgBox(RDOrdoEngine_definst.rdoErrors(0).Description)
             UpdateTB_TK_GROUP_INF = False
             Exit Function
         End If
