@@ -94,6 +94,23 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub AChangeToARowAnotherUserDeletedMeanwhileIsNotReportedAsDone()
+        Ui.Run(Sub()
+                   For Each page In {0, 1}
+                       Dim f = Fresh("P", "P001", 1, 1, 10, "D", "D001", 1, 1, 10, "D", "D002", 1, 1, 11)
+                       f.SSTab1.SelectedIndex = page
+                       If page = 1 Then f.DIFGrid.Row = 2
+                       f.E_Chg.PerformClick()
+                       Type(If(page = 0, f.TxtPNHxsgx, f.TxtDIFxsgx), "15")
+                       Db.Exec(If(page = 0, "delete from TB_PUNCH", "delete from TB_DAIIF where DIFdnmk = 'D002'"))
+                       f.ApplyBtn.PerformClick()
+                       Assert.EndsWith(MyLoadResString(hLib, 31000).Substring(2), Ui.LastMessage())
+                       Assert.Equal("", f.StatusBar1.Panels(1).Text)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ADieWithANameInUseIsRefused()
         Ui.Run(Sub()
                    Dim f = Fresh("D", "D001", 1, 1, 10)
@@ -181,7 +198,7 @@ Public Class MainFormTests
                    f.F_PrintOut.PerformClick()
                    Ui.Pump()
                    Dim rows = Db.Scalar("select group_concat(concat(PNHtnmk, ':', ifnull(DIFdnmk, '-'), ':', ifnull(DICclax, '-')) order by TMPRecNo) from TB_PUNCH_TMP")
-                   Assert.Equal("P001:D001:0.1,P001::0,P002::0", rows)
+                   Assert.Equal("P001:D001:0.1,P001:D002:0,P002::0", rows)
                End Sub)
     End Sub
 
@@ -211,6 +228,41 @@ Public Class MainFormTests
                    Db.Exec("insert into TB_DAIIF (DIFdnmk, DIFshapex, DIFrszx, DIFxsgx) values ('D000', 1, 1, 9)")
                    f.V_Refresh.PerformClick()
                    Assert.Equal({"D000", "D001"}, Column(f.DIFGrid, 0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASpecialPunchIsDrawnFromItsFileInTheGivenColour()
+        Ui.Run(Sub()
+                   ' The file: a header, then from byte 129 a line record and a character record, 64 bytes apart.
+                   Dim data(128 + 64 * 2 + 1) As Byte
+                   BitConverter.GetBytes(CShort(1)).CopyTo(data, 128 + 2)
+                   BitConverter.GetBytes(-100.0).CopyTo(data, 128 + 8)
+                   BitConverter.GetBytes(100.0).CopyTo(data, 128 + 24)
+                   BitConverter.GetBytes(CShort(4)).CopyTo(data, 192 + 2)
+                   data(192 + 6) = AscW("A")
+                   Dim file = IO.Path.GetTempFileName()
+                   IO.File.WriteAllBytes(file, data)
+                   Dim f = Fresh("P", "P000", 1, 1, 10, "P", "P001", 12, 1, 10)
+                   Db.Exec("insert into TB_SPTOL (SPTtnmk, SPT2dfilenmx) values ('P001', ?)", file)
+                   f.PNHGrid.Row = 2
+                   IO.File.Delete(file)
+                   Dim img = DirectCast(f.ShapeImg.Image, Drawing.Bitmap)
+                   Dim ys = (From x In Enumerable.Range(0, img.Width), y In Enumerable.Range(0, img.Height)
+                             Let c = img.GetPixel(x, y) Where c.A = 255 AndAlso c.R > 128 AndAlso c.G < 128 AndAlso c.B > 128 Select y).ToList()
+                   Assert.True(ys.Where(Function(y) y = ys(0)).Count() > img.Width \ 2) ' the line across, in the caller's magenta
+                   Assert.True(ys.Distinct().Count() > 1) ' and the character
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshAfterThePunchShownWasDeletedMeanwhileClearsIt()
+        Ui.Run(Sub()
+                   Dim f = Fresh("P", "P001", 1, 1, 10, "P", "P002", 1, 1, 20)
+                   Db.Exec("delete from TB_PUNCH where PNHtnmk = 'P001'")
+                   f.V_Refresh.PerformClick()
+                   Assert.Equal({"P002"}, Column(f.PNHGrid, 0))
+                   Assert.Equal({"", "-1", "0.00", "False"}, {f.LblPNHtnmk.Text, CStr(f.CmbPNHshapex.SelectedIndex), f.TxtPNHxsgx.Text, CStr(f.SituationBtn.Enabled)})
                End Sub)
     End Sub
 End Class
