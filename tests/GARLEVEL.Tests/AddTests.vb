@@ -1,4 +1,4 @@
-' Add a machine from a definition file, and import cutting conditions from an NC file (issue 14).
+' Add a machine from a definition file, and import cutting conditions from an NC file.
 Public Class AddTests
     ' Writes TEST.def (machine of the kind, NC type, one condition T1 with a process row) into a definition folder of the run folder.
     Private Shared Sub Definition(folder As String, kind As Integer, nctype As Integer)

@@ -1,4 +1,4 @@
-' The clamp page (issues 10, 21) and the front/rear device page (issue 12).
+' The clamp page and the front/rear device page.
 Public Class ClumpZengoTests
     <Fact>
     Public Sub ClampPageStoresASlotSwitchedOnWithItsPositionAndASlotSwitchedOffAsUnused()

@@ -1,4 +1,4 @@
-' Copy a machine and delete a machine (issue 15).
+' Copy a machine and delete a machine.
 Public Class CopyDeleteTests
     ' Every table of a machine's settings: name, machine column, the other key columns (given 1). TB_REFMCN is in PRCMNG.
     Private Shared ReadOnly Tables As String() = {

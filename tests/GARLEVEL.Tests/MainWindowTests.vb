@@ -1,4 +1,4 @@
-' Start-up, the machine tree and the main window's own jobs (issue 8).
+' Start-up, the machine tree and the main window's own jobs.
 Public Class MainWindowTests
     <Fact>
     Public Sub TreeShowsOneNodePerMachineWithThePagesOfItsKind()

@@ -1,4 +1,4 @@
-' The machine setting pages of issue 9, part A: machine master, laser head, oval-hole sensor, LIBRA, NC parameters, L_SHA.
+' The machine setting pages, part A: machine master, laser head, oval-hole sensor, LIBRA, NC parameters, L_SHA.
 Public Class PagesATests
     ' Change, the edit, OK: back in display mode with message 30002 for the machine in the status bar.
     Private Shared Sub ChangeAndOk(machine As String, edit As Action)

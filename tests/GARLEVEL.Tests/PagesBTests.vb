@@ -1,4 +1,4 @@
-' The machine setting pages of issue 9, part B: holder / repositioning cylinder, work shot, tap-in,
+' The machine setting pages, part B: holder / repositioning cylinder, work shot, tap-in,
 ' transfer point, oscillator pages and the IJP / MJC dialogs; each opened from its tree node, then
 ' Change, an edit typed into the page, OK (or a refused check, or Cancel).
 Public Class PagesBTests

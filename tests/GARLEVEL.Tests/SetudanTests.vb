@@ -1,4 +1,4 @@
-' The cutting-condition page (SetudanForm) and its jobs: edit, add, copy, delete, laser material change (issue 13).
+' The cutting-condition page (SetudanForm) and its jobs: edit, add, copy, delete, laser material change.
 Public Class SetudanTests
     ' A laser machine (kind 30, NC type 40: all four tabs), a condition C1 of SS 1.6 with its child rows, raw
     ' material pairs SS 1.6 / SS 2.3 / AL 1.0, and the page opened from the tree. twoHeads: C1 also names SS 2.3.

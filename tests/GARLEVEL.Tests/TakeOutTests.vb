@@ -1,4 +1,4 @@
-' The take-out page and its pad, rail, sensor and sub-punch dialogs (issue 11).
+' The take-out page and its pad, rail, sensor and sub-punch dialogs.
 Public Class TakeOutTests
     ' A pattern layout of machine TK, whose presence takes the extra kind off the kind combo.
     Private Shared Function Layout() As String

@@ -1,4 +1,4 @@
-' Start-up and the punch and die jobs of the main window (issues 16 and 17).
+' Start-up and the punch and die jobs of the main window.
 Public Class MainFormTests
     <Fact>
     Public Sub StartUpListsThePunchesAndDiesInBothGrids()
