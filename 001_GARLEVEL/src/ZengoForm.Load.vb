@@ -2,7 +2,7 @@ Partial Friend Class ZengoForm
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' The handlers below follow ZengoForm.2.vb for the fields it leaves out. The code fields (cx,
+	''' The handlers below follow ZengoForm.Handlers.vb for the fields it leaves out. The code fields (cx,
 	''' Rm) take whole numbers, the min/max fields (nx, xx, Rn, Rx) follow gl_keta.
 	''' </summary>
 	Private Sub LULCodeTxt_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LULM1cxTxt.TextChanged, LULM2cxTxt.TextChanged, LULRm4xTxt.TextChanged, LULRm5xTxt.TextChanged
@@ -33,7 +33,7 @@ Partial Friend Class ZengoForm
 	End Sub
 
 	''' <summary>
-	''' The shelf type is saved with the LULPT flag (TB_TK_SUBPUNCH.Station_type, MDIForm1.15.vb).
+	''' The shelf type is saved with the LULPT flag (TB_TK_SUBPUNCH.Station_type, MDIForm1.DBProcs.vb).
 	''' </summary>
 	Private Sub CheckBox_AS_C1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckBox_AS_C1.CheckedChanged
 		If FormLoadFlg Then Exit Sub
