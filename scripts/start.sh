@@ -5,8 +5,8 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 case "${1:-}" in
-  GARLEVEL) src=001_GARLEVEL/src ;;
-  VELROREN) src=002_VELROREN/src ;;
+  GARLEVEL) src=GARLEVEL ;;
+  VELROREN) src=VELROREN ;;
   *) echo "usage: $0 GARLEVEL|VELROREN" >&2; exit 2 ;;
 esac
 bash scripts/install.sh
