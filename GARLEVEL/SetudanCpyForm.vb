@@ -322,18 +322,18 @@ Friend Class SetudanCpyForm
 	
 	Public Function ChkDuplCUTHD(ByRef i_mcnk As String, ByRef i_mtlk As String, ByRef i_thnk As String, ByRef i_lascrmk As String, ByRef i_tohk As String) As Boolean
 		Dim i As Short
-		Dim wstr_lsno As String
 		Dim wstr_lascrmk As String
-		Dim wstr_MAXno As String
+		Dim wstr_mtlk As String
+		Dim wstr_thnk As String
 		Dim ilist_cnt As Short
 		ilist_cnt = SetudanForm.AriLst.ListItems.Count
 		' ListItems is 1-based. Only each row's Default text is compared, after trimming, with the
 		' entered name.
 		For i = 1 To ilist_cnt
-			wstr_lsno = SetudanForm.AriLst.ListItems(i).Default
-			wstr_lascrmk = SetudanForm.AriLst.ListItems(i).SubItems(1)
-			wstr_MAXno = SetudanForm.AriLst.ListItems(i).SubItems(2)
-			If Trim(wstr_lsno) = Trim(i_lascrmk) Then
+			wstr_lascrmk = SetudanForm.AriLst.ListItems(i).Default
+			wstr_mtlk = SetudanForm.AriLst.ListItems(i).SubItems(1)
+			wstr_thnk = SetudanForm.AriLst.ListItems(i).SubItems(2)
+			If Trim(wstr_lascrmk) = Trim(i_lascrmk) Then
 				ChkDuplCUTHD = True
 				Exit Function
 			End If
