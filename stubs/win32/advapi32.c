@@ -1,4 +1,4 @@
-/* Stands in for advapi32.dll: RegOpenKeyExA, RegQueryValueExA and RegCloseKey read the registry from the INI-style file named
+/* Stands in for advapi32.dll: RegOpenKeyExA and RegQueryValueExA read the registry from the INI-style file named
    by WINREG_FILE, where a section is a full key path ([HKEY_LOCAL_MACHINE\SOFTWARE\...]) and lines are Name=value. */
 #include <stdio.h>
 #include <stdlib.h>
