@@ -104,15 +104,9 @@ Partial Friend Class CopyForm
             rs_TB_LASHD.rdoColumns("LAScamerayx").Value = rs.rdoColumns("LAScamerayx").Value
 
             ' Each Update inserts one row at once, so rows written before a later failure remain.
+            If Err.Number = 0 Then rs_TB_LASHD.Update()
             If Err.Number <> 0 Then
                 rs_TB_LASHD.CancelUpdate()
-                ErrArgCnt = 0
-                Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
-                CopyLASHD = False
-                Exit While
-            End If
-            rs_TB_LASHD.Update()
-            If Err.Number <> 0 Then
                 ErrArgCnt = 0
                 Call DspErrMsg(32000, ErrArgCnt, ErrArgTbl)
                 CopyLASHD = False
