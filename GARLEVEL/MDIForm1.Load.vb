@@ -5,8 +5,6 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class MDIForm1
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function OdbcFreeConnect Lib "odbc32.dll" Alias "SQLFreeConnect" (ByVal hdbc As Integer) As Short
-
     '*********************************************************************************
     '*　機能：初期処理　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　
     '*　引数： なし　　　　　　　                                          　　　　  
@@ -195,7 +193,7 @@ Partial Friend Class MDIForm1
 
                 '接続に失敗した時の処理(省略しています)
                 MsgBox("Unable to connect to a data source. ")
-                ReturnCode = OdbcFreeConnect(con)
+                ReturnCode = SQLFreeConnect(con)
                 ReturnCode = SQLFreeEnv(env)
 
             Else
@@ -204,7 +202,7 @@ Partial Friend Class MDIForm1
                 If env Then
                     If con Then
                         ReturnCode = SQLDisconnect(con)
-                        ReturnCode = OdbcFreeConnect(con)
+                        ReturnCode = SQLFreeConnect(con)
                     End If
                     ReturnCode = SQLFreeEnv(env)
                 End If

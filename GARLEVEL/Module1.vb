@@ -804,6 +804,7 @@ ChkNumEnd:
     Public Declare Function SQLDriverConnect Lib "odbc32.dll" (ByVal hdbc As Integer, ByVal hwnd As Integer, ByVal szCSIn As String, ByVal cbCSIn As Short, ByVal szCSOut As String, ByVal cbCSMax As Short, ByRef cbCSOut As Short, ByVal fDrvrComp As Short) As Short
     Public Declare Function SQLDisconnect Lib "odbc32.dll" (ByVal hdbc As Integer) As Short
     Public Declare Function SQLFreeEnv Lib "odbc32.dll" (ByVal henv As Integer) As Short
+    Public Declare Function SQLFreeConnect Lib "odbc32.dll" (ByVal hdbc As Integer) As Short
 
     Declare Function SMmGetServerName Lib "SDDMDH2.DLL" (ByRef hwnd As Integer) As String
 

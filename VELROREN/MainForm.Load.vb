@@ -9,8 +9,6 @@ Partial Friend Class MainForm
 	
 #End Region
 	
-	Private Declare Function OdbcFreeConnect Lib "odbc32.dll" Alias "SQLFreeConnect" (ByVal hdbc As Integer) As Short
-	
 	Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
 		Dim WkStr As String
@@ -251,14 +249,14 @@ Partial Friend Class MainForm
 			' returns SQL_NO_DATA.
 			If rc = SQL_ERROR Or rc = -2 Or rc = 100 Then
 				MsgBox("Unable to connect to a data source. ", MsgBoxStyle.OKOnly)
-				rc = OdbcFreeConnect(hdbc)
+				rc = SQLFreeConnect(hdbc)
 				rc = SQLFreeEnv(henv)
 			Else
 				'不要ハンドル開放
 				If henv Then
 					If hdbc Then
 						rc = SQLDisconnect(hdbc)
-						rc = OdbcFreeConnect(hdbc)
+						rc = SQLFreeConnect(hdbc)
 					End If
 					rc = SQLFreeEnv(henv)
 				End If

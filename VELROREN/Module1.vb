@@ -179,6 +179,7 @@ Module Module1
     Public Declare Function SQLDriverConnect Lib "odbc32.dll" (ByVal hdbc As Integer, ByVal hwnd As Integer, ByVal szCSIn As String, ByVal cbCSIn As Short, ByVal szCSOut As String, ByVal cbCSMax As Short, ByRef cbCSOut As Short, ByVal fDrvrComp As Short) As Short
     Public Declare Function SQLDisconnect Lib "odbc32.dll" (ByVal hdbc As Integer) As Short
     Public Declare Function SQLFreeEnv Lib "odbc32.dll" (ByVal henv As Integer) As Short
+    Public Declare Function SQLFreeConnect Lib "odbc32.dll" (ByVal hdbc As Integer) As Short
 
     Private Declare Function SetWindowPos Lib "user32" (ByVal hwnd As Integer, ByVal hWndInsertAfter As Integer, ByVal vLeft As Integer, ByVal vTop As Integer, ByVal vWidth As Integer, ByVal vHeight As Integer, ByVal vFlag As Integer) As Integer
     Public Declare Function MoveWindow Lib "user32" (ByVal hwnd As Integer, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal bRepaint As Integer) As Integer
