@@ -252,7 +252,7 @@ Class APIFont
         End If
 
         ' The face name gets an explicit null terminator for the API.
-        m_LF.lfFaceName = (MyLoadResString(hLib, 10000) & vbNullChar).PadRight(50, ChrW(0))
+        FaceName = MyLoadResString(hLib, 10000) & vbNullChar
     End Sub
 
     Public Sub New()
