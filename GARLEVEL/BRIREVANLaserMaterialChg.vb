@@ -335,7 +335,7 @@ Public Class BRIREVANLaserMaterialChg
     '
     '   機能：レーザー加工条件データの更新
     ' ********************************************************************************
-    Function UpdateCUTHD(ByRef i_mcnk As String, ByRef i_mtlk As String, ByRef i_thnk As String, ByRef i_lascrmk As String) As Boolean
+    Function UpdateCUTHD(ByRef i_mcnk As String, ByRef i_lascrmk As String, ByRef i_thnk As String, ByRef i_mtlk As String) As Boolean
         Dim mthn As Double
         Dim strSQLSTR As String
         Dim qy As RDO.rdoQuery
@@ -346,7 +346,7 @@ Public Class BRIREVANLaserMaterialChg
         UpdateCUTHD = False
 
         strSQLSTR = "select * from TB_CUTHD where CUTmcnk = '" & Replace(Trim(i_mcnk), "'", "''") & "'"
-        strSQLSTR = strSQLSTR + " and CUTlascrmk = '" & Replace(Trim(i_mtlk), "'", "''") & "'"
+        strSQLSTR = strSQLSTR + " and CUTlascrmk = '" & Replace(Trim(i_lascrmk), "'", "''") & "'"
         strSQLSTR = strSQLSTR + " and CUTthnk = ?"
         ' A dynamic resultset with lock concurrency is opened so that the record can be edited.
         qy = MasinfDB.CreateQuery("", strSQLSTR)
@@ -369,7 +369,7 @@ Public Class BRIREVANLaserMaterialChg
         ' 更新処理
         Err.Clear()
         CuthdRS.Edit()
-        CuthdRS.rdoColumns("CUTmtlk").Value = Trim(i_lascrmk)
+        CuthdRS.rdoColumns("CUTmtlk").Value = Trim(i_mtlk)
         CuthdRS.Update()
         If (Err.Number <> 0) Then
             MessageBox.Show(Err.Description)
