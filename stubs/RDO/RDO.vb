@@ -72,7 +72,6 @@ Namespace RDO
                         list.Add(New rdoError(RetCodeConstants.rdSQLError, e.Message))
                     Next
                 End If
-                If list.Count < 2 Then list.Add(list(0))
                 Throw
             End Try
         End Sub
