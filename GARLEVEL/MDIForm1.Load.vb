@@ -141,8 +141,8 @@ Partial Friend Class MDIForm1
     '**********************************************************************************
 
     Public Function GetDataBaseInfo(ByRef i_dbname As String, ByRef o_connect_string As String, ByRef o_db_name As String) As Boolean
-        ' Only a runtime error makes the result False. ODBC return codes below just show a message
-        ' box and leave the result True.
+        ' A runtime error, a failed connection-handle allocation or a failed connect makes the result
+        ' False, each after a message box.
         On Error GoTo Error_Renamed
 
         Dim db_name As String   'データベース名
@@ -179,6 +179,7 @@ Partial Friend Class MDIForm1
 
             'ODBCの接続用メモリ領域が確保出来なかった時の処理(省略しています)
             MsgBox("Unable to allocate a Handle for ODBC connection. ")
+            GetDataBaseInfo = False
             ReturnCode = SQLFreeEnv(env)
 
         Else
@@ -193,6 +194,7 @@ Partial Friend Class MDIForm1
 
                 '接続に失敗した時の処理(省略しています)
                 MsgBox("Unable to connect to a data source. ")
+                GetDataBaseInfo = False
                 ReturnCode = SQLFreeConnect(con)
                 ReturnCode = SQLFreeEnv(env)
 

@@ -205,8 +205,8 @@ Partial Friend Class MainForm
 	End Function
 	
 	''' <summary>
-	''' Returns False only when a runtime error reaches gcw_err. A failed allocation or connection
-	''' only shows a message, still returns True and leaves the outputs unchanged.
+	''' Returns False when a runtime error reaches gcw_err, or when the connection handle cannot be
+	''' allocated or the connect fails: each shows a message first and leaves the outputs unchanged.
 	''' </summary>
 	Function GetDataBaseInfo(ByRef i_dbname As String, ByRef o_connect_string As String, ByRef o_db_name As String) As Boolean
 		
@@ -239,6 +239,7 @@ Partial Friend Class MainForm
 		'コネクションハンドルを割り当て。
 		If SQLAllocConnect(henv, hdbc) <> SQL_SUCCESS Then
 			MsgBox("Unable to allocate a Handle for ODBC connection. ", MsgBoxStyle.OKOnly)
+			GetDataBaseInfo = False
 			rc = SQLFreeEnv(henv)
 		Else
 			Dim outstrlen As Short
@@ -249,6 +250,7 @@ Partial Friend Class MainForm
 			' returns SQL_NO_DATA.
 			If rc = SQL_ERROR Or rc = -2 Or rc = 100 Then
 				MsgBox("Unable to connect to a data source. ", MsgBoxStyle.OKOnly)
+				GetDataBaseInfo = False
 				rc = SQLFreeConnect(hdbc)
 				rc = SQLFreeEnv(henv)
 			Else
