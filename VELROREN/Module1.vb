@@ -574,14 +574,13 @@ Continue_Next:
         SendKeys.SendWait("% R")
         End
 
+TrapError:
         On Error GoTo 0
         DBToGamenSettingNow = False
         'フォームロード
         MainForm.Show()
 
         Exit Sub
-
-TrapError:
 
         End
 

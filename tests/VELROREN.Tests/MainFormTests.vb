@@ -13,6 +13,17 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub MainShowsTheMainFormWhenNoOtherWindowHasItsTitle()
+        Ui.Run(Sub()
+                   Dim f = Main(), title = f.Text
+                   f.Hide()
+                   Module1.Main() ' AppActivate finds no window with the title and raises
+                   Assert.True(f.Visible)
+                   f.Text = title
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub WithTheDatabaseUnreachableStartUpSaysSoAndDisablesTheMenus()
         Ui.Run(Sub()
                    Dim f = Fresh("P", "P001", 1, 1, 10)
