@@ -172,7 +172,8 @@ Partial Friend Class MDIForm1
 
     ''' <summary>
     ''' Mode 300 writes the format-check limits typed on TakeOutForm into the current row, which is
-    ''' the first row found for the machine. The other modes behave as in UpdateTB_TK_SENSOR_INF.
+    ''' the first row found for the machine; with no row, Edit and Update fail and False is
+    ''' returned. The other modes behave as in UpdateTB_TK_SENSOR_INF.
     ''' </summary>
     Function UpdateTB_TK_FORMAT_CHK(ByRef i_mode As Short, ByRef i_mcnk As String) As Boolean
         On Error Resume Next
@@ -196,6 +197,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_FORMAT_CHK = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
             Rst.Edit()
@@ -236,12 +238,12 @@ Partial Friend Class MDIForm1
             Loop
         End If
         Rst.Close()
-        UpdateTB_TK_FORMAT_CHK = True
+        If Err.Number = 0 Then UpdateTB_TK_FORMAT_CHK = True
     End Function
 
     ''' <summary>
     ''' Mode 300 stores the movement ranges from TakeOutForm in the first row found for the machine
-    ''' and in no other row.
+    ''' and in no other row; with no row, Edit and Update fail and False is returned.
     ''' </summary>
     Function UpdateTB_TK_MOVEMENT_RANGE(ByRef i_mode As Short, ByRef i_mcnk As String) As Boolean
         On Error Resume Next
@@ -265,6 +267,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_MOVEMENT_RANGE = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
             Rst.Edit()
@@ -286,7 +289,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
         Rst.Close()
-        UpdateTB_TK_MOVEMENT_RANGE = True
+        If Err.Number = 0 Then UpdateTB_TK_MOVEMENT_RANGE = True
     End Function
 
     ''' <summary>

@@ -63,6 +63,25 @@ Public Class TakeOutTests
                End Sub)
     End Sub
 
+    ' A section's row removed after the page was shown (at another station, or outside the program): OK reports the failed write and rolls the change back.
+    <Fact>
+    Public Sub OkWithoutASectionsRowReportsTheFailureAndRollsTheChangeBack()
+        Ui.Run(Sub()
+                   For Each table In {"TB_TK_FORMAT_CHK", "TB_TK_MOVEMENT_RANGE"}
+                       Dim f = Machine()
+                       Dim p = Page()
+                       f.B_Chg.PerformClick()
+                       Db.Exec("delete from " & table)
+                       Type(p.Ad_std_xTxt, "12.5")
+                       Type(p.Add_iTxt, "1.75")
+                       Type(p.RTR_Y_MaxTxt, "99")
+                       MainOk()
+                       Assert.EndsWith(MyLoadResString(hLib, 31000).Substring(2), Ui.LastMessage())
+                       Assert.Equal(10.5D, Value("select Ad_std_x from TB_TK_RAIL_CON"))
+                   Next
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub PadDialogAppliesAnEditedPadAndOkStoresIt()
         Ui.Run(Sub()
