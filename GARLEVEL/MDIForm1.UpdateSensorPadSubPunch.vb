@@ -5,8 +5,8 @@ Partial Friend Class MDIForm1
 	
     ''' <summary>
     ''' Mode 200 reads the whole table, mode 500 deletes every row of machine i_mcnk, and mode 300
-    ''' changes nothing in this table. Returns True on every path, so a caller learns of a database
-    ''' error only from the message.
+    ''' changes nothing in this table. Returns False when a delete fails. A failed open still returns
+    ''' True, so a caller learns of that error only from the message.
     ''' </summary>
     Function UpdateTB_TK_SENSOR_INF(ByRef i_mode As Short, ByRef i_mcnk As String) As Boolean
         ' Any run-time error is passed over, so a failure in open, delete or close does not stop
@@ -39,6 +39,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_SENSOR_INF = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
         ElseIf i_mode = 500 Then
@@ -50,7 +51,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
         Rst.Close()
-        UpdateTB_TK_SENSOR_INF = True
+        If Err.Number = 0 Then UpdateTB_TK_SENSOR_INF = True
     End Function
 
     ''' <summary>
@@ -81,6 +82,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_ADPAD_INF = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
         ElseIf i_mode = 500 Then
@@ -90,7 +92,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
         Rst.Close()
-        UpdateTB_TK_ADPAD_INF = True
+        If Err.Number = 0 Then UpdateTB_TK_ADPAD_INF = True
     End Function
 
     ''' <summary>
@@ -119,6 +121,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_PAD_RAIL_REL = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
         ElseIf i_mode = 500 Then
@@ -128,7 +131,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
         Rst.Close()
-        UpdateTB_TK_PAD_RAIL_REL = True
+        If Err.Number = 0 Then UpdateTB_TK_PAD_RAIL_REL = True
     End Function
 
     ''' <summary>
@@ -157,6 +160,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_SENSOR_RAIL_REL = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
         ElseIf i_mode = 500 Then
@@ -166,7 +170,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
         Rst.Close()
-        UpdateTB_TK_SENSOR_RAIL_REL = True
+        If Err.Number = 0 Then UpdateTB_TK_SENSOR_RAIL_REL = True
     End Function
 
 
@@ -318,6 +322,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_SUBPUNCH = True
             Exit Function
         End If
+        Err.Clear()
 
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
@@ -342,7 +347,7 @@ Partial Friend Class MDIForm1
         End If
 
         Rst.Close()
-        UpdateTB_TK_SUBPUNCH = True
+        If Err.Number = 0 Then UpdateTB_TK_SUBPUNCH = True
     End Function
 
 End Class
