@@ -237,6 +237,7 @@ Partial Friend Class PadInfForm
             UpdateTB_TK_ADPAD_INF = False
             Exit Function
         End If
+        Err.Clear()
 
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
@@ -265,7 +266,7 @@ Partial Friend Class PadInfForm
 
         rs.Close()
 
-        UpdateTB_TK_ADPAD_INF = True
+        If Err.Number = 0 Then UpdateTB_TK_ADPAD_INF = True
 		
 	End Function
     Function GetTK_GROUP_INF(ByRef i_mcnk As String) As Boolean

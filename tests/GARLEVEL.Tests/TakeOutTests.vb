@@ -103,6 +103,25 @@ Public Class TakeOutTests
                End Sub)
     End Sub
 
+    ' The group's pads removed after the dialog was opened (at another station): Apply cannot write them and stays to be done.
+    <Fact>
+    Public Sub PadApplyThatCannotWriteThePadsIsNotTakenAsDone()
+        Ui.Run(Sub()
+                   Machine()
+                   Dim p = Page()
+                   Main().B_Chg.PerformClick()
+                   Dim pending As Boolean
+                   Dialog(Of PadInfForm)(p.PadInfBtn, Sub(d)
+                                                          Db.Exec("delete from TB_TK_ADPAD_INF where Group_name = 'A'")
+                                                          Type(d.Size_yTxt, "6.5")
+                                                          d.PadApplyBtn.PerformClick()
+                                                          pending = d.PadApplyBtn.Enabled
+                                                          d.BackBtn.PerformClick()
+                                                      End Sub)
+                   Assert.True(pending)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub PadRowApplyAddsTheRowCompensationToEveryPadOfTheRow()
         Ui.Run(Sub()
