@@ -199,8 +199,10 @@ ErrorHandler:
 
     ''' <summary>
     ''' Converts the selected file with the routine for the checked type, then deletes the machine's
-    ''' stored conditions and imports the converted data. On Error Resume Next means a runtime error
-    ''' does not stop the sequence; only a False result from the helpers jumps to SYORISTOP.
+    ''' stored conditions and imports the converted data in one transaction, committed only after the
+    ''' import; at SYORISTOP it is rolled back, which keeps the old conditions. On Error Resume Next
+    ''' means a runtime error does not stop the sequence; only a False result from the helpers jumps
+    ''' to SYORISTOP.
     ''' </summary>
     Private Sub OkBtn_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OkBtn.Click
         Dim ret As Short
@@ -279,9 +281,6 @@ ErrorHandler:
         MasinfDB.BeginTrans()
         ChkFlg = MDIForm1.DelCUTHDFamily(SelectMcnk)
         If Not ChkFlg Then GoTo SYORISTOP
-        ' The delete is committed before the import starts, so later failures cannot bring the old
-        ' conditions back through this transaction.
-        MasinfDB.CommitTrans()
 
         ' FullPathName now names the converted file in the Temp folder, which the import reads and
         ' Kill removes only after success.
@@ -296,6 +295,7 @@ ErrorHandler:
         If Not ChkFlg Then
             GoTo SYORISTOP
         End If
+        MasinfDB.CommitTrans()
 
         CloseAllDB()
 
@@ -311,9 +311,6 @@ ErrorHandler:
 
 SYORISTOP:
         MasinfDB.RollbackTrans()
-        '切断条件の構成要素を削除する
-        ChkFlg = MDIForm1.DelCUTHDFamily(SelectMcnk)
-        If ChkFlg Then MasinfDB.CommitTrans() Else MasinfDB.RollbackTrans()
         MasinfDB.QueryTimeout = 15
         Me.Enabled = True
         CloseAllDB()

@@ -140,7 +140,7 @@ Public Class AddTests
     End Sub
 
     <Fact>
-    Public Sub NcImportThatFailsRemovesOnlyTheConditions()
+    Public Sub NcImportThatFailsKeepsTheMachinesConditionsAndStoresNothingOfTheFile()
         Ui.Run(Sub()
                    Dim p = NcFile("[TB_CUTHD]", "CUTmcnk=*", "CUTmtlk=AL", "CUTthnk=2.0", "CUTlascrmk=N1", "[TB_CPROC]", "PROmcnk=*", "PROlascrmk=N1", "NOSUCHCOLUMN=1")
                    Db.Exec("insert into TB_CLUMP (CLPmcnk, CLPpnok) values ('LAS', 1)")
@@ -149,7 +149,8 @@ Public Class AddTests
                    Assert.Contains(MyLoadResString(hLib, 32000).Substring(2), Ui.LastMessage())
                    Assert.Equal(1, CInt(Db.Scalar("select count(*) from TB_MACMT where MACmcnk = 'LAS'")))
                    Assert.Equal(1, CInt(Db.Scalar("select count(*) from TB_CLUMP where CLPmcnk = 'LAS'")))
-                   Assert.Equal(0, CInt(Db.Scalar("select count(*) from TB_CUTHD where CUTmcnk = 'LAS'")))
+                   Assert.Equal("SS 1.600 C1", Db.Scalar("select group_concat(concat_ws(' ', CUTmtlk, CUTthnk, CUTlascrmk)) from TB_CUTHD where CUTmcnk = 'LAS'") & "")
+                   Assert.Equal("C1 100", Db.Scalar("select group_concat(concat_ws(' ', PROlascrmk, PROspdx)) from TB_CPROC where PROmcnk = 'LAS'") & "")
                End Sub)
     End Sub
 End Class
