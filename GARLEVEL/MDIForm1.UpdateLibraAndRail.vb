@@ -10,13 +10,13 @@ Partial Friend Class MDIForm1
 
     Public Function UpdateTB_LB_SHAFT(ByRef i_mode As Short, ByRef i_mcnk As String) As Boolean
         ' Any runtime error is skipped and the next statement runs, so a failed Edit, Update or
-        ' Delete does not stop the loop or change the result.
+        ' Delete does not stop the loop, but the result then stays False.
         On Error Resume Next
 
         Dim sSql, sqlColumn, sqlTable As String
         Dim MasRs As RDO.rdoResultset
-        ' The result stays False only when mode 300 finds no row for the machine. Every other
-        ' path, including the message box path, ends True.
+        ' The result stays False when mode 300 finds no row for the machine or an error follows
+        ' the open check. Every other path, including the message box path, ends True.
         UpdateTB_LB_SHAFT = False
         sqlTable = "TB_LB_SHAFT"
         sqlColumn = "Mac_name"
@@ -39,6 +39,7 @@ Partial Friend Class MDIForm1
             UpdateTB_LB_SHAFT = True
             Exit Function
         End If
+        Err.Clear()
         ' Mode 200 selects the whole table and changes nothing. Mode 300 writes the form values
         ' into the machine's rows, and 500 deletes those rows. Any other mode also ends True with
         ' no change.
@@ -92,7 +93,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
         MasRs.Close()
-        UpdateTB_LB_SHAFT = True
+        If Err.Number = 0 Then UpdateTB_LB_SHAFT = True
     End Function
     ''' <summary>
     ''' Same open, check and mode flow as UpdateTB_LB_SHAFT, for the slide clamp table.
@@ -119,6 +120,7 @@ Partial Friend Class MDIForm1
             UpdateTB_LB_SLIDE_CLAMP = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
             ' Only the first row found for the machine is edited. Any further rows keep their
@@ -142,7 +144,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
         MasRs.Close()
-        UpdateTB_LB_SLIDE_CLAMP = True
+        If Err.Number = 0 Then UpdateTB_LB_SLIDE_CLAMP = True
     End Function
     ''' <summary>
     ''' Same flow as UpdateTB_LB_SHAFT, for the loader table. It writes a single row.
@@ -169,6 +171,7 @@ Partial Friend Class MDIForm1
             UpdateTB_LB_UL_INF = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
             If MasRs.EOF Then
@@ -198,7 +201,7 @@ Partial Friend Class MDIForm1
             Loop
         End If
         MasRs.Close()
-        UpdateTB_LB_UL_INF = True
+        If Err.Number = 0 Then UpdateTB_LB_UL_INF = True
     End Function
     ''' <summary>
     ''' Same flow as UpdateTB_LB_SHAFT, for the take-out rail table. It closes the resultset on the
@@ -226,6 +229,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_RAIL_CON = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
             If MasRs.EOF Then
@@ -246,6 +250,8 @@ Partial Friend Class MDIForm1
             MasRs.rdoColumns("Ad_std_y").Value = MyVal(TakeOutForm.Ad_std_yTxt.Text)
             ' Final_cut_dev is also stored as the item data of the selected combo entry.
             MasRs.rdoColumns("Final_cut_dev").Value = VB6.GetItemData(TakeOutForm.Final_cut_devCmb, TakeOutForm.Final_cut_devCmb.SelectedIndex)
+            ' A combo with no selection keeps its stored value; only a failed Edit or Update counts.
+            Err.Clear()
             MasRs.Update()
 
         ElseIf i_mode = 500 Then
@@ -256,7 +262,7 @@ Partial Friend Class MDIForm1
         End If
         MasRs.Close()
 
-        UpdateTB_TK_RAIL_CON = True
+        If Err.Number = 0 Then UpdateTB_TK_RAIL_CON = True
     End Function
     ''' <summary>
     ''' Mode 300 changes nothing in this table. Only mode 500 removes the machine's rows.
@@ -283,6 +289,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_RAIL_INF = True
             Exit Function
         End If
+        Err.Clear()
         ' The empty 300 branch means saving leaves this table as it is.
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
@@ -295,7 +302,7 @@ Partial Friend Class MDIForm1
 
         MasRs.Close()
 
-        UpdateTB_TK_RAIL_INF = True
+        If Err.Number = 0 Then UpdateTB_TK_RAIL_INF = True
     End Function
     ''' <summary>
     ''' Same as UpdateTB_TK_RAIL_INF. Only mode 500 changes rows here.
@@ -322,6 +329,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_ADPAD_CON = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
         ElseIf i_mode = 500 Then
@@ -332,7 +340,7 @@ Partial Friend Class MDIForm1
         End If
         MasRs.Close()
 
-        UpdateTB_TK_ADPAD_CON = True
+        If Err.Number = 0 Then UpdateTB_TK_ADPAD_CON = True
     End Function
     ''' <summary>
     ''' Same as UpdateTB_TK_RAIL_INF. Only mode 500 changes rows here.
@@ -359,6 +367,7 @@ Partial Friend Class MDIForm1
             UpdateTB_TK_GROUP_INF = True
             Exit Function
         End If
+        Err.Clear()
         If i_mode = 200 Then
         ElseIf i_mode = 300 Then
         ElseIf i_mode = 500 Then
@@ -369,6 +378,6 @@ Partial Friend Class MDIForm1
         End If
         MasRs.Close()
 
-        UpdateTB_TK_GROUP_INF = True
+        If Err.Number = 0 Then UpdateTB_TK_GROUP_INF = True
     End Function
 End Class

@@ -157,4 +157,25 @@ Public Class PagesATests
                    Assert.Equal("20.00", Pages.LibraForm.SLIDE_CLUMPSpaceTxt(1).Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AShaftValueTheDatabaseRefusesIsReportedAndNoShaftIsStored()
+        Ui.Run(Sub()
+                   Dim f = Fresh("LIB", 9, 40)
+                   Db.Exec("insert into TB_LB_SHAFT (Mac_name, Shaft_name, Origin) values ('LIB', 'X', 1), ('LIB', 'Y', 2)")
+                   Db.Exec("alter table TB_LB_SHAFT add constraint OriginBelow5 check (Origin < 5)") ' the server refuses the 5.5 typed for Y, after X's row is written
+                   Try
+                       Click("LIB", ID_ITEM_LIBRA_INF)
+                       f.B_Chg.PerformClick()
+                       Type(Pages.LibraForm.SHAFTXOriginTxt, "3")
+                       Type(Pages.LibraForm.SHAFTYOriginTxt, "5.5")
+                       f.OkBtn.PerformClick()
+                       Ui.Pump()
+                   Finally
+                       Db.Exec("alter table TB_LB_SHAFT drop constraint OriginBelow5")
+                   End Try
+                   Assert.Contains("31000", Ui.LastMessage())
+                   Assert.Equal(1D, CDec(Db.Scalar("select Origin from TB_LB_SHAFT where Shaft_name = 'X'")))
+               End Sub)
+    End Sub
 End Class
