@@ -63,6 +63,21 @@ Public Class TakeOutTests
                End Sub)
     End Sub
 
+    ' A final-cut device that the INI file does not list leaves the combo empty: OK still stores the other values and keeps the device.
+    <Fact>
+    Public Sub OkWithAnUnlistedFinalCutDeviceStoresTheRestAndKeepsIt()
+        Ui.Run(Sub()
+                   Dim f = Machine()
+                   Db.Exec("update TB_TK_RAIL_CON set Final_cut_dev = 9")
+                   Dim p = Page()
+                   f.B_Chg.PerformClick()
+                   Type(p.Ad_std_xTxt, "12.5")
+                   MainOk()
+                   Assert.Equal(12.5D, Value("select Ad_std_x from TB_TK_RAIL_CON"))
+                   Assert.Equal(9, Value("select Final_cut_dev from TB_TK_RAIL_CON"))
+               End Sub)
+    End Sub
+
     ' A section's row removed after the page was shown (at another station, or outside the program): OK reports the failed write and rolls the change back.
     <Fact>
     Public Sub OkWithoutASectionsRowReportsTheFailureAndRollsTheChangeBack()
