@@ -37,6 +37,9 @@ Public Class AddTests
                    f.B_Add_MACHINE_D.PerformClick()
                    Assert.Equal({MyLoadResString(hLib, 201) & "|False|", MyLoadResString(hLib, 201) & "|False|",
                                  MyLoadResString(hLib, 216) & "|True|" & Add_Machine_MakerTbl(1).Data}, seen.ToArray())
+                   Ui.Replies.Enqueue(AddAs("OWN061", seen))
+                   f.B_Add_FENVILIN.PerformClick()
+                   Assert.False(f.B_Copy.Enabled Or f.Toolbar1.Buttons(6).Enabled) ' a machine whose name ends in a listed suffix is not offered for copy
                    For Each m In {"OWN1 11 40", "PDL1 12000 12000", "MD1 24000 24000"}.Select(Function(s) s.Split(" "c))
                        Assert.Equal(CInt(m(1)), CInt(Db.Scalar("select MACmctx from TB_MACMT where MACmcnk = ?", m(0))))
                        Assert.Equal(CInt(m(2)), CInt(Db.Scalar("select NCPnctx from TB_NCPRM where NCPmcnk = ?", m(0))))
