@@ -582,8 +582,6 @@ TrapError:
 
         Exit Sub
 
-        End
-
     End Sub
 
     'テスト用
